@@ -1,0 +1,53 @@
+Partial Class RalsanexForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox6thCWNextPhase As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxCW6thJudgement As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCW6thJudgement As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCW6thWaitCondition As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelFwNextPhase6th As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownCW6thWaitCondition As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCW6thLastPhase As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCW6thWaitConditionUnit As System.Windows.Forms.Label
+    Friend WithEvents LabelCW6thLastPhase As System.Windows.Forms.Label
+    Friend WithEvents LabelCW6thWaitCondition As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6thCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelFwOKCondition6th As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCW6thCondition As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelCW6thCondition As System.Windows.Forms.Label
+    Friend WithEvents LabelCW6thConditionUnit As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownCW6thCondition As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox6thCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelCW6thIndicate As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCW6thOKIndicate As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownCW6thSlowstart As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelFwParameter6th As System.Windows.Forms.Label
+    Friend WithEvents LabelCW6thRadical As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCW6thDirection As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelCW6thSlowstart As System.Windows.Forms.Label
+    Friend WithEvents LabelCW6thDirection As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownCW6thMaskTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCW6thSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelCW6thMaskTime As System.Windows.Forms.Label
+    Friend WithEvents LabelCW6thSpeed As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6thCWPhaseNOK As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCW6thUnderCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCW6thUnderCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCW6thOverCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCW6thUnderTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCW6thOverTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCW6thUnderAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCW6thOverAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCW6thClutch As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownCW6thOverCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCW6thUnderTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCW6thOverTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCW6thUnderAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCW6thOverAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelFwNOKCondition6th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7thCWNextPhase As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxCW7thJudgement As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCW7thJudgement As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCW7thWaitCondition As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelFwNextPhase7th As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class RalsanexForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelCCW1stWaitCondition As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1stCCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReOKCondition1st As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1stCCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW1stSlowstart As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxCCW1stOKIndicate As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelCCW1stIndicate As System.Windows.Forms.Label
+    Friend WithEvents LabelReParameter1st As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1stCCWPhaseNOK As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW1stUnderCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW1stUnderCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW1stOverCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW1stUnderTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW1stOverTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW1stUnderAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW1stOverAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW1stClutch As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownCCW1stOverCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW1stUnderTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW1stOverTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW1stUnderAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW1stOverAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelReNOKCondition1st As System.Windows.Forms.Label
+    Friend WithEvents CCW2ndPhase As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2ndCCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReOKCondition2nd As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2ndCCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReParameter2nd As System.Windows.Forms.Label
+    Friend WithEvents CCW3rdPhase As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox3rdCCWNextPhase As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxCCW3rdJudgement As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW3rdJudgement As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCCW3rdWaitCondition As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelReNextPhase3rd As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownCCW3rdWaitCondition As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW3rdLastPhase As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW3rdWaitConditionUnit As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW3rdLastPhase As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW3rdWaitCondition As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3rdCCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReOKCondition3rd As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3rdCCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW3rdSlowstart As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxCCW3rdOKIndicate As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelCCW3rdIndicate As System.Windows.Forms.Label
+    Friend WithEvents LabelReParameter3rd As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3rdCCWPhaseNOK As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW3rdUnderCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW3rdUnderCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW3rdOverCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW3rdUnderTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW3rdOverTime As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,60 @@
+Partial Class RalsanexForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBoxCCW5thWaitCondition As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelReNextPhase5th As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownCCW5thWaitCondition As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW5thLastPhase As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW5thWaitConditionUnit As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW5thLastPhase As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW5thWaitCondition As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5thCCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReOKCondition5th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5thCCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW5thSlowstart As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxCCW5thOKIndicate As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelCCW5thIndicate As System.Windows.Forms.Label
+    Friend WithEvents LabelReParameter5th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5thCCWPhaseNOK As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW5thUnderCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW5thUnderCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW5thOverCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW5thUnderTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW5thOverTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW5thUnderAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW5thOverAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW5thClutch As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownCCW5thOverCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW5thUnderTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW5thOverTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW5thUnderAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW5thOverAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelReNOKCondition5th As System.Windows.Forms.Label
+    Friend WithEvents CCW6thPhase As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox6thCCWNextPhase As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxCCW6thJudgement As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW6thJudgement As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCCW6thWaitCondition As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelReNextPhase6th As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownCCW6thWaitCondition As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW6thLastPhase As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW6thWaitConditionUnit As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW6thLastPhase As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW6thWaitCondition As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6thCCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReOKCondition6th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6thCCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW6thSlowstart As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelReParameter6th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6thCCWPhaseNOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReNOKCondition6th As System.Windows.Forms.Label
+    Friend WithEvents CCW7thPhase As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox7thCCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReOKCondition7th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7thCCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelCCW7thIndicate As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCCW7thOKIndicate As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownCCW7thSlowstart As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelReParameter7th As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class RalsanexForm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class RalsanexForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDownCW4thOverTime As NumericUpDown
+    Friend WithEvents NumericUpDownCW4thUnderAngle As NumericUpDown
+    Friend WithEvents NumericUpDownCW4thOverAngle As NumericUpDown
+    Friend WithEvents LabelFwNOKCondition4th As Label
+    Friend WithEvents GroupBox5thCWNextPhase As GroupBox
+    Friend WithEvents CheckBoxCW5thJudgement As CheckBox
+    Friend WithEvents LabelCW5thJudgement As Label
+    Friend WithEvents ComboBoxCW5thWaitCondition As ComboBox
+    Friend WithEvents LabelFwNextPhase5th As Label
+    Friend WithEvents NumericUpDownCW5thWaitCondition As NumericUpDown
+    Friend WithEvents CheckBoxCW5thLastPhase As CheckBox
+    Friend WithEvents LabelCW5thWaitConditionUnit As Label
+    Friend WithEvents LabelCW5thLastPhase As Label
+    Friend WithEvents LabelCW5thWaitCondition As Label
+    Friend WithEvents GroupBox5thCWPhaseOK As GroupBox
+    Friend WithEvents LabelFwOKCondition5th As Label
+    Friend WithEvents ComboBoxCW5thCondition As ComboBox
+    Friend WithEvents LabelCW5thCondition As Label
+    Friend WithEvents NumericUpDownCW5thCondition As NumericUpDown
+    Friend WithEvents LabelCW5thConditionUnit As Label
+    Friend WithEvents GroupBox5thCWPhaseParameter As GroupBox
+    Friend WithEvents NumericUpDownCW5thSlowstart As NumericUpDown
+    Friend WithEvents ComboBoxCW5thDirection As ComboBox
+    Friend WithEvents NumericUpDownCW5thMaskTime As NumericUpDown
+    Friend WithEvents LabelCW5thSlowstart As Label
+    Friend WithEvents LabelCW5thMaskTime As Label
+    Friend WithEvents LabelCW5thDirection As Label
+    Friend WithEvents ComboBoxCW5thOKIndicate As ComboBox
+    Friend WithEvents LabelCW5thIndicate As Label
+    Friend WithEvents LabelFwParameter5th As Label
+    Friend WithEvents NumericUpDownCW5thSpeed As NumericUpDown
+    Friend WithEvents LabelCW5thRadical As Label
+    Friend WithEvents LabelCW5thSpeed As Label
+    Friend WithEvents GroupBox5thCWPhaseNOK As GroupBox
+    Friend WithEvents NumericUpDownCW5thUnderCurrent As NumericUpDown
+    Friend WithEvents CheckBoxCW5thUnderCurrent As CheckBox
+    Friend WithEvents CheckBoxCW5thOverCurrent As CheckBox
+    Friend WithEvents CheckBoxCW5thUnderTime As CheckBox
+    Friend WithEvents CheckBoxCW5thOverTime As CheckBox
+    Friend WithEvents CheckBoxCW5thUnderAngle As CheckBox
+    Friend WithEvents CheckBoxCW5thOverAngle As CheckBox
+    Friend WithEvents CheckBoxCW5thClutch As CheckBox
+    Friend WithEvents NumericUpDownCW5thOverCurrent As NumericUpDown
+    Friend WithEvents NumericUpDownCW5thUnderTime As NumericUpDown
+    Friend WithEvents NumericUpDownCW5thOverTime As NumericUpDown
+    Friend WithEvents NumericUpDownCW5thUnderAngle As NumericUpDown
+    Friend WithEvents NumericUpDownCW5thOverAngle As NumericUpDown
+    Friend WithEvents LabelFwNOKCondition5th As Label
+End Class

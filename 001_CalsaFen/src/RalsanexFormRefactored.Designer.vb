@@ -1,0 +1,50 @@
+Partial Class RalsanexForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBoxCCW3rdUnderAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW3rdOverAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW3rdClutch As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownCCW3rdOverCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW3rdUnderTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW3rdOverTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW3rdUnderAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW3rdOverAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelReNOKCondition3rd As System.Windows.Forms.Label
+    Friend WithEvents CCW4thPhase As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4thCCWNextPhase As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxCCW4thJudgement As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW4thJudgement As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxCCW4thWaitCondition As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelReNextPhase4th As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownCCW4thWaitCondition As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW4thLastPhase As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW4thWaitConditionUnit As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW4thLastPhase As System.Windows.Forms.Label
+    Friend WithEvents LabelCCW4thWaitCondition As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4thCCWPhaseOK As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelReOKCondition4th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4thCCWPhaseParameter As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW4thSlowstart As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxCCW4thOKIndicate As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelCCW4thIndicate As System.Windows.Forms.Label
+    Friend WithEvents LabelReParameter4th As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4thCCWPhaseNOK As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownCCW4thUnderCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxCCW4thUnderCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW4thOverCurrent As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW4thUnderTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW4thOverTime As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW4thUnderAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW4thOverAngle As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxCCW4thClutch As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownCCW4thOverCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW4thUnderTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW4thOverTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW4thUnderAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownCCW4thOverAngle As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelReNOKCondition4th As System.Windows.Forms.Label
+    Friend WithEvents CCW5thPhase As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox5thCCWNextPhase As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxCCW5thJudgement As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelCCW5thJudgement As System.Windows.Forms.Label
+End Class
