@@ -8,25 +8,12 @@ Partial Public Class UserMode
 
     ' コマンド文字列
 
+    ' (The COMMAND_CCW_*_WRITE_STRING constants 0838-083E are declared in UserMode.vb.)
     ''' <summary>
     ''' These addresses are written in pairs, one pair per request: 0838 with 0839, 083A with 083B,
     ''' and 083C with 083D. 083E is sent alone, with FFFF in the second address slot. A changed
     ''' value here changes the header, and with it the checksum of that request.
     ''' </summary>
-    Public Const COMMAND_CCW_ERROR_OVER_TIME_WRITE_STRING As String _
-                                                    = "0838"                ' CCWエラー時間一括設定書込(アドレス 10進：2104 16進：838)
-    Public Const COMMAND_CCW_ERROR_UNDER_TIME_WRITE_STRING As String _
-                                                    = "0839"                ' CCWエラー時間一括設定書込(アドレス 10進：2105 16進：839)
-    Public Const COMMAND_CCW_ERROR_OVER_CURRENT_WRITE_STRING As String _
-                                                    = "083A"                ' CCWエラー電流一括設定書込(アドレス 10進：2106 16進：83A)
-    Public Const COMMAND_CCW_ERROR_UNDER_CURRENT_WRITE_STRING As String _
-                                                    = "083B"                ' CCWエラー電流一括設定書込(アドレス 10進：2107 16進：83B)
-    Public Const COMMAND_CCW_SLOW_START_TIME_WRITE_STRING As String _
-                                                    = "083C"                ' CCWスローストー時間一括設定書込(アドレス 10進：2108 16進：83C)
-    Public Const COMMAND_CCW_CURRENT_MASK_TIME_WRITE_STRING As String _
-                                                    = "083D"                ' CCW電流選択時間一括設定書込(アドレス 10進：2109 16進：83D)
-    Public Const COMMAND_CCW_PHASE_WAIT_TIME_WRITE_STRING As String _
-                                                    = "083E"                ' CCWフェーズワイト時間一括設定書込(アドレス 10進：2110 16進：83E)
 
 #Region "■CCW設定書込み"
 
