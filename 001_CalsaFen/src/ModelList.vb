@@ -82,7 +82,7 @@ Partial Public Class ModelList
         Me.DataGridViewML.Location = New System.Drawing.Point(32, 114)
         Me.DataGridViewML.Name = "DataGridViewML"
         Me.DataGridViewML.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.AutoSizeToFirstHeader
-        Me.DataGridViewML.RowTemplate.Height = 21
+        Me.DataGridViewML.RowTemplate.Height = 32
         Me.DataGridViewML.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridViewML.Size = New System.Drawing.Size(657, 208)
         Me.DataGridViewML.TabIndex = 8
@@ -281,6 +281,9 @@ Partial Public Class ModelList
             ' Indexes 0 and 1 rely on the AddRange order putting model number and file name first.
             .Columns(0).DefaultCellStyle.Font = New Font("MS UI Gothic", 15.75)
             .Columns(1).DefaultCellStyle.Font = New Font("MS UI Gothic", 15.75)
+            ' Rows (RowTemplate) and header are as high as this font needs: text that does not fit
+            ' its cell is not drawn at all under Mono.
+            .ColumnHeadersHeight = .RowTemplate.Height
         End With
 
     End Sub
@@ -330,7 +333,7 @@ Partial Public Class ModelList
 
                 ' Files that give no model number are skipped, so only files that yield one appear
                 ' in the list.
-                strModelNo = GetKeyValue("PRODUCT", "ModelNoF2", result)
+                strModelNo = GetKeyValue("PRODUCT", RalsanexForm.KEY_MODEL_NO_STRING, result)
                 If String.IsNullOrEmpty(strModelNo) Then
                     Continue For
                 Else

@@ -9,7 +9,7 @@ Partial Public Class RalsanexForm
     ''' sends the settings with one retry after re-reading product info. On success it copies the
     ''' on-screen values into the UserMode Before fields and sets G_iWriteFlag.
     ''' </summary>
-    Private Sub ButtonWritesettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonWritesettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWritesettings.Click
 
         Dim iRet As Integer = 0
         Dim iCount As Integer = 0

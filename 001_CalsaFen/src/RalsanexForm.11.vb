@@ -218,7 +218,7 @@ Partial Public Class RalsanexForm
 
     End Sub
 
-    Private Sub ButtonIniatialize_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonIniatialize_Click(sender As System.Object, e As System.EventArgs) Handles ButtonIniatialize.Click
 
         ' An empty G_strInitLighting stops the reset before anything changes. It must not be
         ' Nothing, because Equals is called on it.

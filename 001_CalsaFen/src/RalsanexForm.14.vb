@@ -363,9 +363,9 @@ Partial Public Class RalsanexForm
 
 
     ''' <summary>
-    ''' This handler has no Handles clause. It runs only if it is attached with AddHandler.
+    ''' Runs when focus leaves the 1st CW speed.
     ''' </summary>
-    Private Sub NumericUpDownCW1stSpeed_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub NumericUpDownCW1stSpeed_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDownCW1stSpeed.Leave
 
         ' Empty text is replaced by the minimum. The Value read below then works from a number and
         ' not from a blank entry.
@@ -397,10 +397,9 @@ Partial Public Class RalsanexForm
     End Sub
 
     ''' <summary>
-    ''' Like the 1st speed handler, this has no Handles clause. It runs only if it is attached with
-    ''' AddHandler.
+    ''' Runs when focus leaves the 1st CW condition, with the same empty and zero rules.
     ''' </summary>
-    Private Sub NumericUpDownCW1stCondition_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub NumericUpDownCW1stCondition_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDownCW1stCondition.Leave
 
         If String.IsNullOrEmpty(NumericUpDownCW1stCondition.Text) = True Then
             NumericUpDownCW1stCondition.Text = NumericUpDownCW1stCondition.Minimum.ToString()

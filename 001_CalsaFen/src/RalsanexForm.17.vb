@@ -209,7 +209,7 @@ Partial Public Class RalsanexForm
     ''' Reacts to a new 1st CW direction. It enables or disables the 1st phase inputs, chains OFF to
     ''' the 2nd direction, and sets which brake choices the 1st phase gets.
     ''' </summary>
-    Private Sub ComboBoxCW1stDirection_SelectedValueChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBoxCW1stDirection_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBoxCW1stDirection.SelectedValueChanged
         Dim iSelect As Integer = 0
         Dim strSelect As String = ""
 

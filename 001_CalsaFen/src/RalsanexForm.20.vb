@@ -85,7 +85,7 @@ Partial Public Class RalsanexForm
     '   頼り先  ： N/A
     '   頼られ先： N/A
     '******************************************************************
-    Private Sub ComboBoxCW1stCondition_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxCW1stCondition_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxCW1stCondition.SelectedValueChanged
         ' This handler keeps the condition value in step with the chosen end condition. It saves
         ' the old value to the buffers, sets which limit checks are offered, converts between
         ' angle and time, and sets the control's unit, precision and range. It then re-evaluates

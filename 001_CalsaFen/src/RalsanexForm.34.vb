@@ -337,7 +337,7 @@ Partial Public Class RalsanexForm
 
     End Sub
 
-    Private Sub TextBoxTool_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxTool_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxTool.KeyPress
         Dim iCharCode As Integer
 
         ' Asc returns the character code. Only printable ASCII from 32 to 126 and backspace (8)
@@ -351,7 +351,7 @@ Partial Public Class RalsanexForm
         End If
     End Sub
 
-    Private Sub TextBoxControl_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxControl_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxControl.KeyPress
         Dim iCharCode As Integer
 
         ' Same filter as the tool box: 32 to 126 plus backspace 8.
@@ -363,7 +363,7 @@ Partial Public Class RalsanexForm
         End If
     End Sub
 
-    Private Sub NumericUpDownRetriggerDelay_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownRetriggerDelay_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownRetriggerDelay.Leave
         ' A cleared text box would otherwise leave nothing visible, so the minimum is written back
         ' in.
         If (String.IsNullOrEmpty(NumericUpDownRetriggerDelay.Text)) Then
@@ -378,7 +378,7 @@ Partial Public Class RalsanexForm
         End If
     End Sub
 
-    Private Sub ButtonMaintenance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonMaintenance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMaintenance.Click
         My.Forms.MaintenanceInfomation.StartPosition = FormStartPosition.CenterParent
         My.Forms.MaintenanceInfomation.ShowDialog()
     End Sub
@@ -411,49 +411,49 @@ Partial Public Class RalsanexForm
     ''' A new speed makes the stored angle, time and current for this phase stale. Each is set to -1
     ''' and the change flag is raised.
     ''' </summary>
-    Private Sub NumericUpDownCW1stSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCW1stSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCW1stSpeed.ValueChanged
         G_CWAngleBuf.i1stAngle = -1
         G_CWTimeBuf.d1stTime = -1
         G_CWCurrentBuf.d1stCurrent = -1
         G_bCW1stSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCW2ndSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCW2ndSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCW2ndSpeed.ValueChanged
         G_CWAngleBuf.i2ndAngle = -1
         G_CWTimeBuf.d2ndTime = -1
         G_CWCurrentBuf.d2ndCurrent = -1
         G_bCW2ndSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCW3rdSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCW3rdSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCW3rdSpeed.ValueChanged
         G_CWAngleBuf.i3rdAngle = -1
         G_CWTimeBuf.d3rdTime = -1
         G_CWCurrentBuf.d3rdCurrent = -1
         G_bCW3rdSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCW4thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCW4thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCW4thSpeed.ValueChanged
         G_CWAngleBuf.i4thAngle = -1
         G_CWTimeBuf.d4thTime = -1
         G_CWCurrentBuf.d4thCurrent = -1
         G_bCW4thSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCW5thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCW5thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCW5thSpeed.ValueChanged
         G_CWAngleBuf.i5thAngle = -1
         G_CWTimeBuf.d5thTime = -1
         G_CWCurrentBuf.d5thCurrent = -1
         G_bCW5thSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCW6thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCW6thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCW6thSpeed.ValueChanged
         G_CWAngleBuf.i6thAngle = -1
         G_CWTimeBuf.d6thTime = -1
         G_CWCurrentBuf.d6thCurrent = -1
         G_bCW6thSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCW7thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCW7thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCW7thSpeed.ValueChanged
         G_CWAngleBuf.i7thAngle = -1
         G_CWTimeBuf.d7thTime = -1
         G_CWCurrentBuf.d7thCurrent = -1
@@ -463,49 +463,49 @@ Partial Public Class RalsanexForm
     ''' <summary>
     ''' Same invalidation for the reverse side: -1 in the CCW slots for this phase, then the flag.
     ''' </summary>
-    Private Sub NumericUpDownCCW1stSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCCW1stSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCCW1stSpeed.ValueChanged
         G_CCWAngleBuf.i1stAngle = -1
         G_CCWTimeBuf.d1stTime = -1
         G_CCWCurrentBuf.d1stCurrent = -1
         G_bCCW1stSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCCW2ndSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCCW2ndSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCCW2ndSpeed.ValueChanged
         G_CCWAngleBuf.i2ndAngle = -1
         G_CCWTimeBuf.d2ndTime = -1
         G_CCWCurrentBuf.d2ndCurrent = -1
         G_bCCW2ndSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCCW3rdSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCCW3rdSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCCW3rdSpeed.ValueChanged
         G_CCWAngleBuf.i3rdAngle = -1
         G_CCWTimeBuf.d3rdTime = -1
         G_CCWCurrentBuf.d3rdCurrent = -1
         G_bCCW3rdSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCCW4thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCCW4thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCCW4thSpeed.ValueChanged
         G_CCWAngleBuf.i4thAngle = -1
         G_CCWTimeBuf.d4thTime = -1
         G_CCWCurrentBuf.d4thCurrent = -1
         G_bCCW4thSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCCW5thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCCW5thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCCW5thSpeed.ValueChanged
         G_CCWAngleBuf.i5thAngle = -1
         G_CCWTimeBuf.d5thTime = -1
         G_CCWCurrentBuf.d5thCurrent = -1
         G_bCCW5thSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCCW6thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCCW6thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCCW6thSpeed.ValueChanged
         G_CCWAngleBuf.i6thAngle = -1
         G_CCWTimeBuf.d6thTime = -1
         G_CCWCurrentBuf.d6thCurrent = -1
         G_bCCW6thSpeedChange = True
     End Sub
 
-    Private Sub NumericUpDownCCW7thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDownCCW7thSpeed_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownCCW7thSpeed.ValueChanged
         G_CCWAngleBuf.i7thAngle = -1
         G_CCWTimeBuf.d7thTime = -1
         G_CCWCurrentBuf.d7thCurrent = -1

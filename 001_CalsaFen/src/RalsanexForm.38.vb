@@ -103,7 +103,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub HelpHToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub HelpHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpHToolStripMenuItem.Click
         ' The version dialog is modal, so the main form waits until it closes.
         VersionDlg.StartPosition = FormStartPosition.CenterParent
         VersionDlg.ShowDialog()
@@ -184,7 +184,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub JToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub JToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles JToolStripMenuItem.Click
         ' The numbers 0 to 10 are saved to My.Settings.DefaultLanguage by SetLanguage, so each one
         ' must keep its meaning. Renumbering would change which language a stored value selects.
         G_iLanguage = 0
@@ -195,7 +195,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub EToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EToolStripMenuItem.Click
         G_iLanguage = 1
         SetLanguage()
     End Sub
@@ -204,7 +204,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub FToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FToolStripMenuItem.Click
         G_iLanguage = 2
         SetLanguage()
     End Sub
@@ -213,7 +213,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub GToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GToolStripMenuItem.Click
         G_iLanguage = 3
         SetLanguage()
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub IToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub IToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IToolStripMenuItem.Click
         G_iLanguage = 4
         SetLanguage()
     End Sub
@@ -231,7 +231,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub DToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DToolStripMenuItem.Click
         G_iLanguage = 5
         SetLanguage()
     End Sub
@@ -240,7 +240,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub SToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SToolStripMenuItem.Click
         G_iLanguage = 6
         SetLanguage()
     End Sub
@@ -249,7 +249,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub CheToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheToolStripMenuItem.Click
         G_iLanguage = 7
         SetLanguage()
     End Sub
@@ -258,7 +258,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub SlovakToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SlovakToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SlovakToolStripMenuItem.Click
         G_iLanguage = 8
         SetLanguage()
     End Sub
@@ -267,7 +267,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub HungarianToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub HungarianToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HungarianToolStripMenuItem.Click
         G_iLanguage = 9
         SetLanguage()
     End Sub
@@ -277,7 +277,7 @@ Partial Public Class RalsanexForm
     ' @param[in]	 sender
     ' @param[in] e Event Argument
     ' @retval none
-    Private Sub PToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PToolStripMenuItem.Click
         G_iLanguage = 10
         SetLanguage()
     End Sub

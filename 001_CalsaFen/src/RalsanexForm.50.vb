@@ -306,16 +306,16 @@ Partial Public Class RalsanexForm
     Private Sub ComboBoxIndication_Click(sender As Object, e As EventArgs) Handles ComboBoxIndication.Click
         ComboBoxIndication.DroppedDown = True
     End Sub
-    Private Sub ComboBoxCW1stDirection_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ComboBoxCW1stDirection_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxCW1stDirection.KeyPress
         e.Handled = True
     End Sub
-    Private Sub ComboBoxCW1stDirection_Click(sender As Object, e As EventArgs)
+    Private Sub ComboBoxCW1stDirection_Click(sender As Object, e As EventArgs) Handles ComboBoxCW1stDirection.Click
         ComboBoxCW1stDirection.DroppedDown = True
     End Sub
-    Private Sub ComboBoxCW1stCondition_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ComboBoxCW1stCondition_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxCW1stCondition.KeyPress
         e.Handled = True
     End Sub
-    Private Sub ComboBoxCW1stCondition_Click(sender As Object, e As EventArgs)
+    Private Sub ComboBoxCW1stCondition_Click(sender As Object, e As EventArgs) Handles ComboBoxCW1stCondition.Click
         ComboBoxCW1stCondition.DroppedDown = True
     End Sub
     Private Sub ComboBoxCW1stOKIndicate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxCW1stOKIndicate.KeyPress

@@ -487,7 +487,7 @@ Partial Public Class RalsanexForm
 
 #Region "ボタンイベント"
     ''現在のデータ閲覧
-    Private Sub ButtonViewdata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonViewdata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonViewdata.Click
         Dim modelList As New ModelList(Me)
         Dim objCommon As New CommonLib
 
@@ -560,7 +560,7 @@ Partial Public Class RalsanexForm
     End Sub
 
     ''個体情報書く
-    Private Sub ButtonWriteToolNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonWriteToolNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWriteToolNo.Click
         Dim iRet As Integer = 0
         Dim ComPort As New UserMode
         Dim iCount As Integer = 0

@@ -5,7 +5,7 @@ Imports System.Reflection
 Partial Public Class RalsanexForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub ButtonWritesereal_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonWritesereal_Click(sender As Object, e As EventArgs) Handles ButtonWritesereal.Click
         '20171019 Start
         Dim iRecvRslt As Integer = 0
         Dim iLoopCount As Integer = 0
@@ -170,7 +170,7 @@ Partial Public Class RalsanexForm
 
     End Sub
 
-    Private Sub ButtonSavesettings_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonSavesettings_Click(sender As Object, e As EventArgs) Handles ButtonSavesettings.Click
 
         Dim objCmn As New CommonLib
 
@@ -186,7 +186,7 @@ Partial Public Class RalsanexForm
 
     End Sub
 
-    Private Sub ButtonRestrieve_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonRestrieve_Click(sender As Object, e As EventArgs) Handles ButtonRestrieve.Click
 
         Dim iRecvRslt As Integer = 0
         ' Read after UserModeRestrieveMain returns 0. A value of 1 adds the MSG_ERR_REFLECT

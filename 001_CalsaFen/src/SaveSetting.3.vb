@@ -91,7 +91,7 @@ Partial Public Class SaveSetting
     ''' 表示する
     ''' </remarks>
     Private Sub ButtonSSPath_Click(ByVal sender As System.Object, _
-                             ByVal e As System.EventArgs)
+                             ByVal e As System.EventArgs) Handles ButtonSSPath.Click
         Dim fbd As New FolderBrowserDialog()
         Dim strTarget As String = TextBoxSSSearch.Text
 
@@ -131,7 +131,7 @@ Partial Public Class SaveSetting
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub TextBoxSSPath_Leave(ByVal sender As System.Object, _
-                             ByVal e As System.EventArgs)
+                             ByVal e As System.EventArgs) Handles TextBoxSSPath.Leave
         Dim fbd As New FolderBrowserDialog()
         Dim strWork As String = String.Empty
         Dim iDelete As Integer = 0
@@ -164,7 +164,7 @@ Partial Public Class SaveSetting
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub TextBoxSSPath_Enter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBoxSSPath_Enter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxSSPath.KeyDown
         If System.Windows.Forms.Keys.Enter = e.KeyCode Then
             ' Moving focus to the grid raises the path box's Leave event, so Enter here also
             ' reloads the list when the path text changed.
@@ -186,9 +186,9 @@ Partial Public Class SaveSetting
             ''フォルダ内の一覧を表示
             DataGridViewSS.Rows.Clear()
             For Each strFilePath As String In IO.Directory.GetFiles(strPath)
-                ' Only files that yield a PRODUCT/ModelNoF2 value are listed. Files without it, or
-                ' whose read failed, are skipped.
-                strWork = GetKeyValue("PRODUCT", "ModelNoF2", strFilePath)
+                ' Only files that yield a PRODUCT model number (the program's KEY_MODEL_NO_STRING) are
+                ' listed. Files without it, or whose read failed, are skipped.
+                strWork = GetKeyValue("PRODUCT", RalsanexForm.KEY_MODEL_NO_STRING, strFilePath)
                 If String.IsNullOrEmpty(strWork) Then
                     Continue For
                 End If
@@ -274,7 +274,7 @@ Partial Public Class SaveSetting
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub ButtonSSSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSSSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSSSearch.Click
         Dim cmnLib As CommonLib
         Dim strTarget = TextBoxSSSearch.Text
         Dim iCount As Integer = DataGridViewSS.RowCount
@@ -293,7 +293,7 @@ Partial Public Class SaveSetting
     ''' TextBoxSSFilenameにグリッドのファイルネームをコピーする
     ''' </summary>
     ''' <remarks>モデル名をクリックしたらテキストボックスに表示させる</remarks>
-    Private Sub DataGridViewSS_CellClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DataGridViewSS_CellClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridViewSS.CellClick
         Dim strWork As String = String.Empty
         Dim iDelete As Integer = 0
         If DataGridViewSS.CurrentRow Is Nothing Then
@@ -312,7 +312,7 @@ Partial Public Class SaveSetting
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ButtonSSDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSSDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSSDelete.Click
         Dim strPath As String = TextBoxSSPath.Text
         Dim strDeletePath As String = String.Empty
         Dim strFilename As String = String.Empty

@@ -22,7 +22,7 @@ Partial Public Class SaveSetting
     '   Local Variables : objCommCls, objSaveFileDlg, strFilename, iStatus, strInValidChar, strDateTime
     '   Return          : None
     ' -------------------------------------------------------------------------------------------------------
-    Private Sub ButtonSSOK_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonSSOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonSSOK.Click
         Dim objCommCls As CommonLib
         Dim objSaveFileDlg As SaveFileDialog
         Dim strFilename As String             	' Filename

@@ -347,7 +347,7 @@ Partial Public Class ShowSetting
     '		  e	:
     '
     '=======================================================================================
-    Private Sub ShowSetting_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub ShowSetting_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
 
         ' Refresh invalidates each picture box and repaints it at once, before the axes and graphs
         ' below are drawn again.
@@ -409,7 +409,7 @@ Partial Public Class ShowSetting
     '		  e	:
     '
     '=======================================================================================
-    Private Sub ShowSetting_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub ShowSetting_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' The four point lists belong to RalsanexForm and outlive this form. Clearing them on
         ' close means the next opening starts from empty lists instead of holding points from this
         ' session. Clearing a list that is already empty does nothing.
@@ -420,6 +420,9 @@ Partial Public Class ShowSetting
         RalsanexForm.G_listPointCCW.Clear()
         ' This is the reverse Before list, matching the forward one above.
         RalsanexForm.G_listPointCCWBefore.Clear()
+        ' The main form stops repainting this closed form and lets its button open a new one.
+        RalsanexForm.gSettingGraph = True
+        RalsanexForm.ButtonSettingGraph.Enabled = True
     End Sub
 
     '-------------------------------------------------------------------------------

@@ -75,6 +75,36 @@ Partial Public Class UserMode
                 strResponse.Substring(30, 2))
 
             '----------------------------------------------------------
+            ' Common/Unique Valid (setting steps)
+            '----------------------------------------------------------
+            'Send Command to Get Info
+            strCommand = GetStrRequestCommonValid()
+            strResponse = String.Empty
+
+            'Get Common/Unique Valid from MCU
+            iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+            If 0 <> iRC Then
+                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Common Valid error", iRC.ToString)
+                Return iRC
+            End If
+
+            CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
+                strResponse.Substring(26, 2), _
+                strResponse.Substring(28, 2), _
+                strResponse.Substring(30, 2))
+
+            strData1 = strResponse.Substring(32, 32)
+            strData2 = strResponse.Substring(64, 32)
+
+            ' This sets the rotation, angle, time, slow start and current steps that every display
+            ' step below rounds to, so it has to come first.
+            iRC = SetCommonSettingsValid(MF, strData1, strData2)
+            If 0 <> iRC Then
+                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetCommonSettingsValid error", iRC.ToString)
+                iErrFlg = 1
+            End If
+
+            '----------------------------------------------------------
             ' 3-2.U146 and U147.RestartDelayMaxMin
             '----------------------------------------------------------
             'Send Command to Get Info

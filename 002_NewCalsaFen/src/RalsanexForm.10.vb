@@ -634,7 +634,7 @@ Partial Public Class RalsanexForm
         End If
     End Sub
 
-    Private Sub TextBoxTool_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextBoxTool_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxTool.KeyPress
         ' Only printable ASCII (32 to 126) and backspace (8) reach the box. For example, Tab (9)
         ' and Enter (13) are swallowed. And binds tighter than Or, so the test reads (C >= 32 And
         ' C <= 126) Or C = 8.
@@ -643,7 +643,7 @@ Partial Public Class RalsanexForm
         e.Handled = True
     End Sub
 
-    Private Sub TextBoxControl_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TextBoxControl_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxControl.KeyPress
         Dim szKeyChar As Integer = Asc(e.KeyChar)
 
         ' Same filter as TextBoxTool_KeyPress: printable ASCII and backspace pass, and every other
@@ -660,7 +660,7 @@ Partial Public Class RalsanexForm
     End Sub
 
 
-    Private Sub ButtonMaintenance_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonMaintenance_Click(sender As Object, e As EventArgs) Handles ButtonMaintenance.Click
         MaintenanceInfomation.StartPosition = FormStartPosition.CenterParent
         MaintenanceInfomation.ShowDialog()
     End Sub
@@ -675,7 +675,7 @@ Partial Public Class RalsanexForm
 
     End Sub
 
-    Private Sub HelpHToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub HelpHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpHToolStripMenuItem.Click
         VersionDlg.StartPosition = FormStartPosition.CenterParent
         VersionDlg.ShowDialog()
     End Sub

@@ -330,52 +330,52 @@ Partial Public Class RalsanexForm
     ''' German, Italian, Dutch, Spanish, Portuguese, Chinese, Thai, Indonesian. This matches the
     ''' culture branches in SetLanguage, so both must change together.
     ''' </summary>
-    Private Sub JToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub JToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles JToolStripMenuItem.Click
         Language.G_iLanguage = 0
         SetLanguage()
     End Sub
 
-    Private Sub EToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EToolStripMenuItem.Click
         Language.G_iLanguage = 1
         SetLanguage()
     End Sub
 
-    Private Sub FToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FToolStripMenuItem.Click
         Language.G_iLanguage = 2
         SetLanguage()
     End Sub
 
-    Private Sub GToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GToolStripMenuItem.Click
         Language.G_iLanguage = 3
         SetLanguage()
     End Sub
 
-    Private Sub IToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub IToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IToolStripMenuItem.Click
         Language.G_iLanguage = 4
         SetLanguage()
     End Sub
 
-    Private Sub DToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DToolStripMenuItem.Click
         Language.G_iLanguage = 5
         SetLanguage()
     End Sub
 
-    Private Sub SToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SToolStripMenuItem.Click
         Language.G_iLanguage = 6
         SetLanguage()
     End Sub
 
-    Private Sub PorToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PorToolStripMenuItem.Click
         Language.G_iLanguage = 7
         SetLanguage()
     End Sub
 
-    Private Sub ChiToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ChiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChiToolStripMenuItem.Click
         Language.G_iLanguage = 8
         SetLanguage()
     End Sub
 
-    Private Sub ThaiToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ThaiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ThaiToolStripMenuItem.Click
         Language.G_iLanguage = 9
         SetLanguage()
     End Sub

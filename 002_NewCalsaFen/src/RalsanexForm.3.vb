@@ -592,7 +592,6 @@ Partial Public Class RalsanexForm
         DicUserModeCommand.Add("00A4", 48)
         DicUserModeCommand.Add("00A6", 48)
         DicUserModeCommand.Add("00B2", 32)
-        DicUserModeCommand.Add("00A0", 16)
         DicUserModeCommand.Add("00A9", 32)
         DicUserModeCommand.Add("00AB", 32)
         DicUserModeCommand.Add("00AD", 48)

@@ -408,7 +408,7 @@ Partial Public Class RalsanexForm
     ''' <summary>
     ''' Lists the saved model settings files. It stops if the settings folder is missing.
     ''' </summary>
-    Private Sub ButtonViewdata_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonViewdata_Click(sender As Object, e As EventArgs) Handles ButtonViewdata.Click
 
         Dim objModelList As New ModelList(Me)
 
@@ -445,7 +445,7 @@ Partial Public Class RalsanexForm
     ''' <summary>
     ''' Writes the tool number, retrying once, then shows the outcome and re-enables the form.
     ''' </summary>
-    Private Sub ButtonWriteToolNo_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonWriteToolNo_Click(sender As Object, e As EventArgs) Handles ButtonWriteToolNo.Click
 
         Dim iRet As Integer = 0
         Dim iCount As Integer = 0

@@ -11,7 +11,7 @@ Partial Public Class RalsanexForm
     ''' Writes the serial number from TextBoxID to the tool. Result 1 triggers one basic info
     ''' refresh and retry, and any nonzero end result is reported once the loop is done.
     ''' </summary>
-    Private Sub ButtonWritesereal_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonWritesereal_Click(sender As Object, e As EventArgs) Handles ButtonWritesereal.Click
         Dim objCommon As CommonLib
         Dim msgList As List(Of String)
         Dim retryCount As Integer
@@ -157,7 +157,7 @@ Partial Public Class RalsanexForm
         End If
     End Sub
 
-    Private Sub ButtonSavesettings_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonSavesettings_Click(sender As Object, e As EventArgs) Handles ButtonSavesettings.Click
         Dim objCommon As New CommonLib()
         objCommon.OutputLog(MethodBase.GetCurrentMethod().Name, "Start", String.Empty)
         ' SaveSetting receives this form. ShowDialog blocks until the dialog closes, and
@@ -171,7 +171,7 @@ Partial Public Class RalsanexForm
     ''' Reads the settings from the tool. On success, it copies the phase and loosening values into
     ''' the Shared buffers and clears the change flags.
     ''' </summary>
-    Private Sub ButtonRestrieve_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonRestrieve_Click(sender As Object, e As EventArgs) Handles ButtonRestrieve.Click
         Dim objCommon As CommonLib
         Dim msgList As List(Of String)
         Dim retryCount, reflectFlag As Integer
@@ -375,7 +375,7 @@ Partial Public Class RalsanexForm
     ''' Writes the settings to the tool. Zero torque and rundown levels are rejected first, then the
     ''' password is asked for when security is on and not yet passed.
     ''' </summary>
-    Private Sub ButtonWritesettings_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonWritesettings_Click(sender As Object, e As EventArgs) Handles ButtonWritesettings.Click
         Dim objCommon As CommonLib
         Dim msgList As List(Of String)
         Dim retryCount As Integer

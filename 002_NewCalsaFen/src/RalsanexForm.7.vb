@@ -514,7 +514,7 @@ Partial Public Class RalsanexForm
             End If
             NumericPrePhaseSFw_Update()
 
-            If UserMode.G_strInitPrePhaseValidFw.Equals("AA") Then
+            If UserMode.G_strInitPostPhaseValidFw.Equals("AA") Then
                 CheckBoxPostPhaseFw.Checked = True
             Else
                 CheckBoxPostPhaseFw.Checked = False
@@ -547,7 +547,7 @@ Partial Public Class RalsanexForm
         End Try
     End Sub
 
-    Private Sub ButtonCCWInitialize_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonCCWInitialize_Click(sender As System.Object, e As System.EventArgs) Handles ButtonCCWInitialize.Click
         CCWIniatialize()
     End Sub
 
@@ -656,7 +656,7 @@ Partial Public Class RalsanexForm
             End If
             NumericPrePhaseSRe_Update()
 
-            If UserMode.G_strInitPrePhaseValidRe.Equals("AA") Then
+            If UserMode.G_strInitPostPhaseValidRe.Equals("AA") Then
                 CheckBoxPostPhaseRe.Checked = True
             Else
                 CheckBoxPostPhaseRe.Checked = False

@@ -446,10 +446,7 @@ Partial Public Class RalsanexForm
         NumericWorkableMaxFw_Update()
 
     End Sub
-    ''' <summary>
-    ''' This has no Handles clause, so it only runs where it is wired up in code.
-    ''' </summary>
-    Private Sub NumericPrePhaseMinFw_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseMinFw_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseMinFw.Leave
         If String.IsNullOrEmpty(NumericPrePhaseMinFw.Text) Then
             NumericPrePhaseMinFw.Text = NumericPrePhaseMinFw.Minimum.ToString
             NumericPrePhaseMinFw.Update()
@@ -460,7 +457,7 @@ Partial Public Class RalsanexForm
         End If
         NumericPrePhaseMinFw_Update()
     End Sub
-    Private Sub NumericPrePhaseSFw_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseSFw_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseSFw.Leave
         If String.IsNullOrEmpty(NumericPrePhaseSFw.Text) Then
             NumericPrePhaseSFw.Text = NumericPrePhaseSFw.Minimum.ToString
             NumericPrePhaseSFw.Update()
@@ -508,7 +505,7 @@ Partial Public Class RalsanexForm
         NumericLooseMinFw_Update()
 
     End Sub
-    Private Sub NumericLooseFw_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericLooseFw_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericLooseSFw.Leave
         If String.IsNullOrEmpty(NumericLooseSFw.Text) Then
             NumericLooseSFw.Text = NumericLooseSFw.Minimum.ToString
             NumericLooseSFw.Update()
@@ -559,7 +556,7 @@ Partial Public Class RalsanexForm
         NumericDetectCancelRe_Update()
 
     End Sub
-    Private Sub NumericWorkableMinRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericWorkableMinRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericWorkableMinRe.Leave
 
         If String.IsNullOrEmpty(NumericWorkableMinRe.Text) Then
             NumericWorkableMinRe.Text = NumericWorkableMinRe.Minimum.ToString
@@ -581,7 +578,7 @@ Partial Public Class RalsanexForm
         NumericWorkableMinRe_Update()
 
     End Sub
-    Private Sub NumericWorkableMaxRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericWorkableMaxRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericWorkableLimitTimeRe.Leave
 
         If String.IsNullOrEmpty(NumericWorkableLimitTimeRe.Text) Then
             NumericWorkableLimitTimeRe.Text = NumericWorkableLimitTimeRe.Minimum.ToString
@@ -603,7 +600,7 @@ Partial Public Class RalsanexForm
         NumericWorkableMaxRe_Update()
 
     End Sub
-    Private Sub NumericPrePhaseMinRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseMinRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseMinRe.Leave
 
         If String.IsNullOrEmpty(NumericPrePhaseMinRe.Text) Then
             NumericPrePhaseMinRe.Text = NumericPrePhaseMinRe.Minimum.ToString
@@ -616,7 +613,7 @@ Partial Public Class RalsanexForm
         NumericPrePhaseMinRe_Update()
 
     End Sub
-    Private Sub NumericPrePhaseSRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseSRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseSRe.Leave
 
         If String.IsNullOrEmpty(NumericPrePhaseSRe.Text) Then
             NumericPrePhaseSRe.Text = NumericPrePhaseSRe.Minimum.ToString
@@ -667,7 +664,7 @@ Partial Public Class RalsanexForm
         End If
         NumericLooseMinRe_Update()
     End Sub
-    Private Sub NumericLooseRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericLooseRe_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericLooseSRe.Leave
         If String.IsNullOrEmpty(NumericLooseSRe.Text) Then
             NumericLooseSRe.Text = NumericLooseSRe.Minimum.ToString
             NumericLooseSRe.Update()
@@ -702,10 +699,10 @@ Partial Public Class RalsanexForm
     Private Sub NumericWorkableMaxFw_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericWorkableLimitTimeFw.Click
         NumericWorkableMaxFw_Update()
     End Sub
-    Private Sub NumericPrePhaseMinFw_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseMinFw_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseMinFw.Click
         NumericPrePhaseMinFw_Update()
     End Sub
-    Private Sub NumericPrePhaseSFw_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseSFw_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseSFw.Click
         NumericPrePhaseSFw_Update()
     End Sub
 
@@ -719,7 +716,7 @@ Partial Public Class RalsanexForm
     Private Sub NumericLooseMinFw_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericLooseMinFw.Click
         NumericLooseMinFw_Update()
     End Sub
-    Private Sub NumericLooseFw_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericLooseFw_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericLooseSFw.Click
         NumericLooseFw_Update()
     End Sub
     Private Sub NumericTorqueRe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericTorqueRe.Click
@@ -734,16 +731,16 @@ Partial Public Class RalsanexForm
         NumericDetectCancelRe_Update()
     End Sub
 
-    Private Sub NumericWorkableMinRe_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericWorkableMinRe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericWorkableMinRe.Click
         NumericWorkableMinRe_Update()
     End Sub
-    Private Sub NumericWorkableMaxRe_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericWorkableMaxRe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericWorkableLimitTimeRe.Click
         NumericWorkableMaxRe_Update()
     End Sub
-    Private Sub NumericPrePhaseMinRe_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseMinRe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseMinRe.Click
         NumericPrePhaseMinRe_Update()
     End Sub
-    Private Sub NumericPrePhaseSRe_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericPrePhaseSRe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericPrePhaseSRe.Click
         NumericPrePhaseSRe_Update()
     End Sub
 
@@ -757,7 +754,7 @@ Partial Public Class RalsanexForm
     Private Sub NumericLooseMinRe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericLooseMinRe.Click
         NumericLooseMinRe_Update()
     End Sub
-    Private Sub NumericLooseRe_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumericLooseRe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericLooseSRe.Click
         NumericLooseRe_Update()
     End Sub
 

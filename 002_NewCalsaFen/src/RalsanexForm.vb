@@ -109,7 +109,6 @@ Partial Public Class RalsanexForm
 #Region "Constants"
 
     '--------------------------------------------------------------------------------
-    Public Const WM_DEVICECHANGE As Integer = 537
 
     '--- Serial Communication ---
     Private Const RETRY_NUM As Integer = 2

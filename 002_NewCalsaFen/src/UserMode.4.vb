@@ -425,9 +425,9 @@ Partial Public Class UserMode
             ''strData1
             uiRet = GetUInteger(strData1.Substring(0, 8))
             ' .Equals is an ordinal, case-sensitive comparison; Option Compare Text applies only
-            ' to the = operator. A condition matching neither list item leaves both the time and
+            ' to the = operator. A condition matching neither code leaves both the time and
             ' the angle at their previous values.
-            If G_strInitPrePhaseConditionFw.Equals(RalsanexForm.LIST_ITEM_TIME) Then '' 時間
+            If G_strInitPrePhaseConditionFw.Equals(TIME_STRING) Then '' 時間
                 dRet = GetTimeValue(uiRet, G_dPrePhasetimeMAX)
 
                 ' The derived angle passes NumericPrePhaseMinFw.Value from the form, so that
@@ -438,7 +438,7 @@ Partial Public Class UserMode
                 ''画面反映後、苦難のCWケースがある事！
                 G_uiInitPrePhaseAngleFw = RalsanexForm.ConvertTimeToAngle(dRet, CUInt(RalsanexForm.NumericPrePhaseMinFw.Value), G_uiPrePhaseangleMAX)
 
-            ElseIf G_strInitPrePhaseConditionFw.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then '' 角度
+            ElseIf G_strInitPrePhaseConditionFw.Equals(ANGLE_VALID_STRING) Then '' 角度
 
                 ' uiRet is overwritten here, so the raw reply value is gone after this line.
                 uiRet = GetAngleValue(uiRet, G_uiPrePhaseangleMAX)
@@ -451,7 +451,7 @@ Partial Public Class UserMode
 
             ' Each 8-character field in strData1 is 4 bytes, least significant first.
             uiRet = GetUInteger(strData1.Substring(8, 8))
-            If G_strInitPostPhaseConditionFw.Equals(RalsanexForm.LIST_ITEM_TIME) Then '' 時間
+            If G_strInitPostPhaseConditionFw.Equals(TIME_STRING) Then '' 時間
                 dRet = GetTimeValue(uiRet, G_dPostPhasetimeMAX)
 
                 G_dInitPostPhaseTimeFw = dRet
@@ -459,7 +459,7 @@ Partial Public Class UserMode
                 ''画面反映後、苦難のCWケースがある事！
                 G_uiInitPostPhaseAngleFw = RalsanexForm.ConvertTimeToAngle(dRet, CUInt(RalsanexForm.NumericPostPhaseMinFw.Value), G_uiPostPhaseangleMAX)
 
-            ElseIf G_strInitPostPhaseConditionFw.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then '' 角度
+            ElseIf G_strInitPostPhaseConditionFw.Equals(ANGLE_VALID_STRING) Then '' 角度
                 uiRet = GetAngleValue(uiRet, G_uiPostPhaseangleMAX)
 
                 G_uiInitPostPhaseAngleFw = uiRet
@@ -471,7 +471,7 @@ Partial Public Class UserMode
             ''ルーズ検出後
             uiRet = GetUInteger(strData1.Substring(16, 8))
 
-            If G_strInitLooseConditionFw.Equals(RalsanexForm.LIST_ITEM_TIME) Then '' 時間
+            If G_strInitLooseConditionFw.Equals(TIME_STRING) Then '' 時間
                 dRet = GetTimeValue(uiRet, G_dAfterloosetimeMAX)
 
                 G_dInitLooseTimeFw = dRet
@@ -479,7 +479,7 @@ Partial Public Class UserMode
                 ''画面反映後、苦難のCWケースがある事！
                 G_uiInitLooseAngleFw = RalsanexForm.ConvertTimeToAngle(dRet, CUInt(RalsanexForm.NumericLooseMinFw.Value), G_uiAfterlooseangleMAX)
 
-            ElseIf G_strInitLooseConditionFw.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then '' 角度
+            ElseIf G_strInitLooseConditionFw.Equals(ANGLE_VALID_STRING) Then '' 角度
 
                 uiRet = GetAngleValue(uiRet, G_uiAfterlooseangleMAX)
 
@@ -648,7 +648,7 @@ Partial Public Class UserMode
 
             ' This branches on G_strInitPrePhaseConditionRe, which is assigned a few lines above
             ' from strData1.
-            If G_strInitPrePhaseConditionRe.Equals(RalsanexForm.LIST_ITEM_TIME) Then '' 時間
+            If G_strInitPrePhaseConditionRe.Equals(TIME_STRING) Then '' 時間
 
                 dRet = GetTimeValue(uiRet, G_dPrePhasetimeMAX)
 
@@ -658,7 +658,7 @@ Partial Public Class UserMode
                 ' first.
                 G_uiInitPrePhaseAngleRe = RalsanexForm.ConvertTimeToAngle(dRet, CUInt(RalsanexForm.NumericPrePhaseMinRe.Value), G_uiPrePhaseangleMAX)
 
-            ElseIf G_strInitPrePhaseConditionRe.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then '' 角度
+            ElseIf G_strInitPrePhaseConditionRe.Equals(ANGLE_VALID_STRING) Then '' 角度
 
                 uiRet = GetAngleValue(uiRet, G_uiPrePhaseangleMAX)
 
@@ -669,7 +669,7 @@ Partial Public Class UserMode
             End If
 
             uiRet = GetUInteger(strData2.Substring(8, 8))
-            If G_strInitPostPhaseConditionRe.Equals(RalsanexForm.LIST_ITEM_TIME) Then '' 時間
+            If G_strInitPostPhaseConditionRe.Equals(TIME_STRING) Then '' 時間
 
                 dRet = GetTimeValue(uiRet, G_dPostPhasetimeMAX)
 
@@ -677,7 +677,7 @@ Partial Public Class UserMode
 
                 G_uiInitPostPhaseAngleRe = RalsanexForm.ConvertTimeToAngle(dRet, CUInt(RalsanexForm.NumericPostPhaseMinRe.Value), G_uiPostPhaseangleMAX)
 
-            ElseIf G_strInitPostPhaseConditionRe.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then '' 角度
+            ElseIf G_strInitPostPhaseConditionRe.Equals(ANGLE_VALID_STRING) Then '' 角度
 
                 uiRet = GetAngleValue(uiRet, G_uiPostPhaseangleMAX)
 
@@ -688,7 +688,7 @@ Partial Public Class UserMode
             End If
 
             uiRet = GetUInteger(strData2.Substring(16, 8))
-            If G_strInitLooseConditionRe.Equals(RalsanexForm.LIST_ITEM_TIME) Then '' 時間
+            If G_strInitLooseConditionRe.Equals(TIME_STRING) Then '' 時間
 
                 dRet = GetTimeValue(uiRet, G_dAfterloosetimeMAX)
 
@@ -696,7 +696,7 @@ Partial Public Class UserMode
 
                 G_uiInitLooseAngleRe = RalsanexForm.ConvertTimeToAngle(dRet, CUInt(RalsanexForm.NumericLooseMinRe.Value), G_uiAfterlooseangleMAX)
 
-            ElseIf G_strInitLooseConditionRe.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then '' 角度
+            ElseIf G_strInitLooseConditionRe.Equals(ANGLE_VALID_STRING) Then '' 角度
 
                 uiRet = GetAngleValue(uiRet, G_uiAfterlooseangleMAX)
 

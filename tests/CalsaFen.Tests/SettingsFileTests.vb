@@ -1,0 +1,165 @@
+Imports System.IO
+Imports CalsaFen.My.Resources
+
+''' <summary>Settings files: saved by SaveSetting, listed, loaded and deleted by ModelList.</summary>
+Public Class SettingsFileTests
+
+    Private Shared Failure As Exception
+    Private Shared ReadOnly Opened As New List(Of Form)
+
+    ''' <summary>
+    ''' Runs act on the next dialog of type T from that dialog's own message loop. A failure closes
+    ''' the dialog and is thrown again by Check.
+    ''' </summary>
+    Private Shared Sub OnDialog(Of T As Form)(act As Action(Of T))
+        Dialogs.Answer(Function(d)
+                           If Not TypeOf d Is T Then Return False
+                           Opened.Add(d)
+                           d.BeginInvoke(Sub()
+                                             Try
+                                                 act(CType(d, T))
+                                             Catch ex As Exception
+                                                 Failure = ex
+                                                 d.Close()
+                                             End Try
+                                         End Sub)
+                           Return True
+                       End Function)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the dialogs the program leaves to the collector (under Mono a finalized form still
+    ''' detaches from its owner, off the UI thread), then throws a failure of OnDialog again.
+    ''' </summary>
+    Private Shared Sub Check()
+        Dim ex = Failure
+        Failure = Nothing
+        Ui.Run(Sub() Opened.ForEach(Sub(d) d.Dispose()))
+        Opened.Clear()
+        If ex IsNot Nothing Then Throw New Exception(ex.Message, ex)
+    End Sub
+
+    ''' <summary>Answers the next message box with Yes.</summary>
+    Private Shared Sub AnswerYes()
+        Dialogs.Answer(Function(d)
+                           d.DialogResult = DialogResult.Yes
+                           Return True
+                       End Function)
+    End Sub
+
+    ''' <summary>Clicks the Save button of the next file dialog, which takes the folder it shows.</summary>
+    Private Shared Sub AnswerFileDialog()
+        Dialogs.Answer(Function(d)
+                           Dim b = AllControls(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save")
+                           d.BeginInvoke(Sub() b.PerformClick())
+                           Return True
+                       End Function)
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    Private Shared Sub SelectFile(grid As DataGridView, strName As String)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = strName)
+        grid.CurrentCell = row.Cells(0)
+    End Sub
+
+    Private Shared Function DataFile(f As RalsanexForm, strName As String) As String
+        Return Path.Combine(f.G_strFilePath.Replace("\", "/"), strName)
+    End Function
+
+    <Fact>
+    Public Sub SavedSettingsLoadBackIntoTheForm()
+        Dim f As RalsanexForm = Nothing
+        Dim strName As String = "SettingsFileTests_roundtrip"
+        Dim texts = Dialogs.Run(Sub()
+                                    ToolStandIn.Reset()
+                                    f = MainForm()
+                                    File.Delete(DataFile(f, strName))
+                                    f.ButtonRestrieve.PerformClick()
+                                    f.NumericUpDownRetriggerDelay.Value = f.NumericUpDownRetriggerDelay.Maximum
+                                    f.ComboBoxBuzzer.Text = f.LIST_ITEM_OFF
+
+                                    OnDialog(Of SaveSetting)(Sub(s)
+                                                                 s.TextBoxSSFilename.Text = strName
+                                                                 s.CheckBoxSetDateTime.Checked = False
+                                                                 s.ButtonSSOK.PerformClick()
+                                                             End Sub)
+                                    AnswerFileDialog()
+                                    f.ButtonSavesettings.PerformClick()
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
+        Assert.True(File.Exists(DataFile(f, strName)))
+
+        texts = Dialogs.Run(Sub()
+                                f.NumericUpDownRetriggerDelay.Value = f.NumericUpDownRetriggerDelay.Minimum
+                                f.ComboBoxBuzzer.Text = f.LIST_ITEM_ON
+                                OnDialog(Of ModelList)(Sub(m)
+                                                           SelectFile(m.DataGridViewML, strName)
+                                                           m.ButtonMLSelect.PerformClick()
+                                                       End Sub)
+                                f.ButtonViewdata.PerformClick()
+                            End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
+        Assert.Equal(f.NumericUpDownRetriggerDelay.Maximum, f.NumericUpDownRetriggerDelay.Value)
+        Assert.Equal(f.LIST_ITEM_OFF, f.ComboBoxBuzzer.Text)
+        File.Delete(DataFile(f, strName))
+    End Sub
+
+    <Fact>
+    Public Sub ModelListShowsTheSavedFilesAndDeletesOne()
+        Dim rows As New List(Of String)
+        Dim f As RalsanexForm = Nothing
+        Dialogs.Run(Sub()
+                        f = MainForm()
+                        File.WriteAllText(DataFile(f, "SettingsFileTests_a"), "[PRODUCT]" & vbLf & "ModelNoF2=MODEL-A" & vbLf)
+                        File.WriteAllText(DataFile(f, "SettingsFileTests_b"), "[PRODUCT]" & vbLf & "ModelNoF2=MODEL-B" & vbLf)
+                        File.WriteAllText(DataFile(f, "SettingsFileTests_none"), "[TOOL]" & vbLf & "GearStep=5" & vbLf)
+                        OnDialog(Of ModelList)(Sub(m)
+                                                   rows.AddRange(m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value) & "/" & CStr(r.Cells(1).Value)))
+                                                   SelectFile(m.DataGridViewML, "SettingsFileTests_a")
+                                                   AnswerYes()
+                                                   m.ButtonMLDelete.PerformClick()
+                                                   rows.Add("after: " & m.DataGridViewML.Rows.Count)
+                                                   m.Close()
+                                               End Sub)
+                        f.ButtonViewdata.PerformClick()
+                    End Sub)
+        Check()
+        Assert.Contains("MODEL-A/SettingsFileTests_a", rows)
+        Assert.Contains("MODEL-B/SettingsFileTests_b", rows)
+        ' A file without a model number is not a settings file.
+        Assert.DoesNotContain(rows, Function(r) r.Contains("SettingsFileTests_none"))
+        Assert.False(File.Exists(DataFile(f, "SettingsFileTests_a")))
+        Assert.True(File.Exists(DataFile(f, "SettingsFileTests_b")))
+        File.Delete(DataFile(f, "SettingsFileTests_b"))
+        File.Delete(DataFile(f, "SettingsFileTests_none"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesAnEmptyOrInvalidFileNameAndStaysOpen()
+        Dim bOpen As New List(Of Boolean)
+        Dim texts = Dialogs.Run(Sub()
+                                    Dim f = MainForm()
+                                    f.ButtonSavesettings.Enabled = True
+                                    OnDialog(Of SaveSetting)(Sub(s)
+                                                                 s.TextBoxSSFilename.Text = String.Empty
+                                                                 s.ButtonSSOK.PerformClick()
+                                                                 bOpen.Add(s.Visible)
+                                                                 s.TextBoxSSFilename.Text = "a/b"
+                                                                 s.ButtonSSOK.PerformClick()
+                                                                 bOpen.Add(s.Visible)
+                                                                 s.Close()
+                                                             End Sub)
+                                    f.ButtonSavesettings.PerformClick()
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_ERR_FILENAME_EMPTY, texts)
+        Assert.Contains(Resources.MSG_ERR_INVALID_FILENAME, texts)
+        Assert.Equal({True, True}, bOpen)
+    End Sub
+
+End Class

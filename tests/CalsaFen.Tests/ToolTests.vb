@@ -1,0 +1,211 @@
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+Imports Res = CalsaFen.My.Resources
+
+''' <summary>Reading from and writing to the tool through the main form's buttons.</summary>
+Public Class ToolTests
+
+    ''' <summary>Factory tool, connected as at start and read with the Read button.</summary>
+    Private Shared Function Retrieved(ParamArray sets() As String) As RalsanexForm
+        ToolStandIn.Control({"reset"}.Concat(sets.Select(Function(s) "set " & s)).ToArray())
+        Dim f As RalsanexForm = Nothing
+        Dialogs.Run(Sub()
+                        f = MainForm()
+                        ConnectTests.Connect(f)
+                        f.ButtonRestrieve.PerformClick()
+                    End Sub)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ReadShowsTheToolsSettings()
+        ' lighting off; user gear ratio 1.50, restart delays 0.250 / 0.750 s; CW 1st over angle 540
+        Dim f = Retrieved("0300=AA6666111100FFFFFFFFFFFFFFFFFF", "0301=64006400640096006400FA00EE02FFFF",
+                          "0316=1C02D002D002D002D002D002D002FFFF")
+        Ui.Run(Sub()
+                   Assert.Equal(f.LIST_ITEM_LIGHT_OFF, f.ComboBoxLighting.Text)
+                   Assert.Equal(1.5D, f.NumericUpDownGearRationUser.Value)
+                   Assert.Equal("1.50", f.TextBoxTotalGearRation.Text)
+                   Assert.Equal(0.25D, f.NumericUpDownRetriggerDelay.Value)
+                   Assert.Equal(0.75D, f.NumericUpDownRetriggerDelayNOK.Value)
+                   Assert.Equal(540D, f.NumericUpDownCW1stOverAngle.Value)
+                   Assert.Equal(1000D, f.NumericUpDownCCW1stSpeed.Value)
+                   Assert.True(f.ButtonSavesettings.Enabled)
+                   Assert.True(f.NumericUpDownRetriggerDelay.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WriteAsksThePasswordThenTheToolKeepsTheSettings()
+        Dim f = Retrieved()
+        Dim strTitle As String = Nothing
+        Dialogs.Answer(Function(d)
+                           If TypeOf d IsNot WritePass Then Return False
+                           strTitle = d.Text
+                           CType(d, WritePass).TextBoxTool.Text = "0000"
+                           CType(d, WritePass).ButtonWritesettings.PerformClick()
+                           Return True
+                       End Function)
+        Dim texts = Dialogs.Run(Sub()
+                                    RalsanexForm.G_bSecurityPass = False
+                                    f.NumericUpDownRetriggerDelay.Value = 1.25D
+                                    f.ComboBoxBuzzer.Text = f.LIST_ITEM_OFF
+                                    f.NumericUpDownCW1stOverAngle.Value = 600D
+                                    f.ButtonWritesettings.PerformClick()
+                                End Sub)
+        Assert.Equal({strTitle, Res.MSG_INFO_WRITE_COMPLETE}, texts)
+
+        Dialogs.Run(Sub()
+                        f.NumericUpDownRetriggerDelay.Value = 0.5D
+                        f.ComboBoxBuzzer.Text = f.LIST_ITEM_ON
+                        f.NumericUpDownCW1stOverAngle.Value = 720D
+                        f.ButtonRestrieve.PerformClick()
+                    End Sub)
+        Ui.Run(Sub()
+                   Assert.Equal(1.25D, f.NumericUpDownRetriggerDelay.Value)
+                   Assert.Equal(f.LIST_ITEM_OFF, f.ComboBoxBuzzer.Text)
+                   Assert.Equal(600D, f.NumericUpDownCW1stOverAngle.Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WriteRefusedByTheToolShowsOutOfRange()
+        Dim f = Retrieved()
+        ToolStandIn.Control("mode range")
+        Dim texts = Dialogs.Run(Sub() f.ButtonWritesettings.PerformClick())
+        ToolStandIn.Reset()
+        Assert.Equal({Res.MSG_ERR_OUT_OF_RANGE}, texts)
+    End Sub
+
+    <Fact>
+    Public Sub ReadWithoutAnswerShowsTheCommunicationError()
+        Dim f = Retrieved()
+        ToolStandIn.Control("mode silent")
+        Dim texts = Dialogs.Run(Sub() f.ButtonRestrieve.PerformClick())
+        ToolStandIn.Reset()
+        Assert.Equal({Res.MSG_ERR_COMMUNICATE}, texts)
+    End Sub
+
+    <Fact>
+    Public Sub FactoryInitialiseTakesTheToolsInitialValues()
+        ' initial CW / CCW 1st over angle 900 / 1080; the current ones stay 720
+        Dim f = Retrieved("0216=8403D002D002D002D002D002D002FFFF", "0236=3804D002D002D002D002D002D002FFFF")
+        Ui.Run(Sub()
+                   f.ButtonForwardIniatialize.PerformClick()
+                   Assert.Equal(900D, f.NumericUpDownCW1stOverAngle.Value)
+                   Assert.Equal(720D, f.NumericUpDownCCW1stOverAngle.Value)
+                   f.ButtonReverseIniatialize.PerformClick()
+                   Assert.Equal(1080D, f.NumericUpDownCCW1stOverAngle.Value)
+
+                   f.NumericUpDownCW1stOverAngle.Value = 100D
+                   f.NumericUpDownCCW1stOverAngle.Value = 100D
+                   f.ComboBoxBuzzer.Text = f.LIST_ITEM_OFF
+                   f.ButtonIniatialize.PerformClick()
+                   Assert.Equal(900D, f.NumericUpDownCW1stOverAngle.Value)
+                   Assert.Equal(1080D, f.NumericUpDownCCW1stOverAngle.Value)
+                   Assert.Equal(f.LIST_ITEM_ON, f.ComboBoxBuzzer.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SerialNumberIsWrittenOnlyToAToolWithoutOne()
+        Dim f = Retrieved("0002=FFFFFFFFFFFFFFFFFFFFFFFFFFFFFFFF")
+        Dim texts = Dialogs.Run(Sub()
+                                    Assert.True(f.ButtonWritesereal.Visible)
+                                    Assert.False(f.TextBoxID.ReadOnly)
+                                    f.TextBoxID.Text = "25BCA3K042"
+                                    f.ButtonWritesereal.PerformClick()
+                                End Sub)
+        Assert.Equal({Res.MSG_INFO_WRITE_COMPLETE}, texts)
+        Ui.Run(Sub()
+                   Assert.False(f.ButtonWritesereal.Visible)
+                   Assert.True(f.TextBoxID.ReadOnly)
+                   f.TextBoxID.Text = ""
+                   ConnectTests.Connect(f)
+                   Assert.Equal("25BCA3K042", f.TextBoxID.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SerialNumberOutOfFormatIsRefused()
+        Dim f = Retrieved("0002=FFFFFFFFFFFFFFFFFFFFFFFFFFFFFFFF")
+        ' the month letter runs from B to M
+        Dim texts = Dialogs.Run(Sub()
+                                    f.TextBoxID.Text = "25ACA3K042"
+                                    f.ButtonWritesereal.PerformClick()
+                                End Sub)
+        Assert.Equal({Res.MSG_ERR_SERIAL_NO_INVALID}, texts)
+        Ui.Run(Sub()
+                   ConnectTests.Connect(f)
+                   Assert.Equal("", f.TextBoxID.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ToolAndControlNumbersReadBackAsWritten()
+        Dim f = Retrieved()
+        Dim texts = Dialogs.Run(Sub()
+                                    f.TextBoxTool.Text = "ASSY-LINE-3/ST12-R"
+                                    f.TextBoxControl.Text = "C 77"
+                                    f.ButtonWriteToolNo.PerformClick()
+                                End Sub)
+        Assert.Equal({Res.MSG_INFO_WRITE_COMPLETE}, texts)
+        Ui.Run(Sub()
+                   f.TextBoxTool.Text = ""
+                   f.TextBoxControl.Text = ""
+                   ConnectTests.Connect(f)
+                   Assert.Equal("ASSY-LINE-3/ST12-R", f.TextBoxTool.Text)
+                   Assert.Equal("C 77", f.TextBoxControl.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MaintenanceClearsTheTripCountersOnTheTool()
+        Dim f = Retrieved()
+        Dim strShownTrip As String = Nothing
+        Dialogs.Answer(Function(d)
+                           If TypeOf d IsNot MaintenanceInfomation Then Return False
+                           Dim m = CType(d, MaintenanceInfomation)
+                           strShownTrip = m.TextBoxMITripTrigger.Text & "/" & m.TextBoxMITotalTrigger.Text
+                           m.ButtonMITripClear.PerformClick()
+                           m.ButtonMIWrite.PerformClick()
+                           m.Close()
+                           Return True
+                       End Function)
+        Dim texts = Dialogs.Run(Sub() f.ButtonMaintenance.PerformClick())
+        Assert.Equal("200/1200", strShownTrip)
+        Assert.Contains(Res.MSG_INFO_WRITE_COMPLETE, texts)
+
+        Dialogs.Run(Sub() f.ButtonRestrieve.PerformClick())
+        Assert.Equal(0UI, UserMode.G_uiTripMotorDriveCount)
+        Assert.Equal(0UI, UserMode.G_uiTripClutchCount)
+        Assert.Equal(0UI, UserMode.G_uiTripWorkOKCount)
+        Assert.Equal(1200UI, UserMode.G_uiTotalMotorDriveCount)
+    End Sub
+
+    <Fact>
+    Public Sub PluggingInTheToolReadsItAgain()
+        Dim f = Retrieved()
+        ' tool number "NEW-2"
+        ToolStandIn.Control("set 0004=2A2A2A2A2A2A2A2A2A2A2A322D57454E")
+        Dialogs.Run(Sub()
+                        ' the form's state while no tool is connected
+                        f.ButtonMaintenance.Enabled = False
+                        ' DBT_DEVICEARRIVAL of a port (device type 3), as Windows sends it
+                        Dim ptr As IntPtr = Marshal.AllocHGlobal(20)
+                        Marshal.WriteInt32(ptr, 0, 20)
+                        Marshal.WriteInt32(ptr, 4, 3)
+                        Marshal.WriteInt32(ptr, 8, 0)
+                        Marshal.WriteInt32(ptr, 12, 0)
+                        Dim m As Message = Message.Create(f.Handle, RalsanexForm.WM_DEVICECHANGE, New IntPtr(&H8000), ptr)
+                        GetType(RalsanexForm).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {m})
+                        Ui.Pump()
+                        Marshal.FreeHGlobal(ptr)
+                    End Sub)
+        Ui.Run(Sub()
+                   Assert.Equal("NEW-2", f.TextBoxTool.Text)
+                   Assert.True(f.ButtonMaintenance.Enabled)
+               End Sub)
+    End Sub
+
+End Class

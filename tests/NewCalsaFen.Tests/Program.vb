@@ -1,0 +1,15 @@
+''' <summary>The program as it starts: its default main form, which the dialogs use too.</summary>
+Public Module Program
+    ''' <summary>
+    ''' Shows the default RalsanexForm once (Load connects to the tool stand-in, Shown follows) and
+    ''' returns it. Call it inside Ui.Run or Dialogs.Run.
+    ''' </summary>
+    Public Function MainForm() As RalsanexForm
+        Dim f As RalsanexForm = NewCalsaFen.My.MyProject.Forms.RalsanexForm
+        If Not f.Visible Then
+            f.Show()
+            Ui.Pump()
+        End If
+        Return f
+    End Function
+End Module

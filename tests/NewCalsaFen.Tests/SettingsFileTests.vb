@@ -1,0 +1,144 @@
+Imports System.IO
+Imports NewCalsaFen.My.Resources
+
+''' <summary>Settings files of NewCalsaFen: saved by SaveSetting, listed and loaded by ModelList.</summary>
+Public Class SettingsFileTests
+
+    ' Angle base 360 (one count per degree), time base 10 ms, rotation step 1, gear ratio 1.00.
+    Private Const PECULIAR As String = "set 0060=6801 0100 0A00 0100 6400 FFFFFFFFFFFF"
+
+    Private Shared Failure As Exception
+    Private Shared ReadOnly Opened As New List(Of Form)
+
+    ''' <summary>
+    ''' Runs act on the next dialog of type T from that dialog's own message loop. A failure closes
+    ''' the dialog and is thrown again by Check.
+    ''' </summary>
+    Private Shared Sub OnDialog(Of T As Form)(act As Action(Of T))
+        Dialogs.Answer(Function(d)
+                           If Not TypeOf d Is T Then Return False
+                           Opened.Add(d)
+                           d.BeginInvoke(Sub()
+                                             Try
+                                                 act(CType(d, T))
+                                             Catch ex As Exception
+                                                 Failure = ex
+                                                 d.Close()
+                                             End Try
+                                         End Sub)
+                           Return True
+                       End Function)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the dialogs the program leaves to the collector (under Mono a finalized form still
+    ''' detaches from its owner, off the UI thread), then throws a failure of OnDialog again.
+    ''' </summary>
+    Private Shared Sub Check()
+        Dim ex = Failure
+        Failure = Nothing
+        Ui.Run(Sub() Opened.ForEach(Sub(d) d.Dispose()))
+        Opened.Clear()
+        If ex IsNot Nothing Then Throw New Exception(ex.Message, ex)
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    Private Shared Function DataFile(f As RalsanexForm, strName As String) As String
+        Return Path.Combine(f.G_strFilePath.Replace("\", "/"), strName)
+    End Function
+
+    <Fact>
+    Public Sub SavedSettingsLoadBackIntoTheForm()
+        ToolStandIn.Control("reset", PECULIAR)
+        Dim f As RalsanexForm = Nothing
+        Dim strName As String = "SettingsFileTests_roundtrip"
+        Dim texts = Dialogs.Run(Sub()
+                                    f = MainForm()
+                                    File.Delete(DataFile(f, strName))
+                                    f.ButtonRestrieve.PerformClick()
+                                    f.NumericTorqueFw.Value = 11
+                                    f.ComboBoxLighting.Text = f.LIST_ITEM_DIM
+                                    f.CheckBoxPrePhaseFw.Checked = True
+                                    f.NumericWorkableLimitTimeRe.Value = 20
+
+                                    OnDialog(Of SaveSetting)(Sub(s)
+                                                                 s.TextBoxSSFilename.Text = strName
+                                                                 s.CheckBoxSetDateTime.Checked = False
+                                                                 s.ButtonSSOK.PerformClick()
+                                                             End Sub)
+                                    ' The file dialog saves into the folder it shows.
+                                    Dialogs.Answer(Function(d)
+                                                       Dim b = AllControls(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save")
+                                                       d.BeginInvoke(Sub() b.PerformClick())
+                                                       Return True
+                                                   End Function)
+                                    f.ButtonSavesettings.PerformClick()
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
+
+        texts = Dialogs.Run(Sub()
+                                f.NumericTorqueFw.Value = 3
+                                f.ComboBoxLighting.Text = f.LIST_ITEM_BRIGHT
+                                f.CheckBoxPrePhaseFw.Checked = False
+                                f.NumericWorkableLimitTimeRe.Value = 10
+                                OnDialog(Of ModelList)(Sub(m)
+                                                           Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = strName)
+                                                           m.DataGridViewML.CurrentCell = row.Cells(0)
+                                                           m.ButtonMLSelect.PerformClick()
+                                                       End Sub)
+                                f.ButtonViewdata.PerformClick()
+                            End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
+        Assert.Equal(11D, f.NumericTorqueFw.Value)
+        Assert.Equal(f.LIST_ITEM_DIM, f.ComboBoxLighting.Text)
+        Assert.True(f.CheckBoxPrePhaseFw.Checked)
+        Assert.Equal(20D, f.NumericWorkableLimitTimeRe.Value)
+        File.Delete(DataFile(f, strName))
+    End Sub
+
+    <Fact>
+    Public Sub ModelListShowsNewCalsaFenFilesByTheirModelNumber()
+        Dim rows As New List(Of String)
+        Dim f As RalsanexForm = Nothing
+        Dialogs.Run(Sub()
+                        f = MainForm()
+                        File.WriteAllText(DataFile(f, "SettingsFileTests_new"), "[PRODUCT]" & vbLf & RalsanexForm.KEY_MODEL_NO_STRING & "=RX-EC2500" & vbLf)
+                        ' A file that names its model under CalsaFen's key is not one of NewCalsaFen's.
+                        File.WriteAllText(DataFile(f, "SettingsFileTests_old"), "[PRODUCT]" & vbLf & "ModelNoF2=DFT045F" & vbLf)
+                        OnDialog(Of ModelList)(Sub(m)
+                                                   rows.AddRange(m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value) & "/" & CStr(r.Cells(1).Value)))
+                                                   m.Close()
+                                               End Sub)
+                        f.ButtonViewdata.PerformClick()
+                    End Sub)
+        Check()
+        File.Delete(DataFile(f, "SettingsFileTests_new"))
+        File.Delete(DataFile(f, "SettingsFileTests_old"))
+        Assert.Contains("RX-EC2500/SettingsFileTests_new", rows)
+        Assert.DoesNotContain(rows, Function(r) r.EndsWith("/SettingsFileTests_old"))
+    End Sub
+
+    <Fact>
+    Public Sub FileWithoutSettingsIsReportedUnreadable()
+        Dim f As RalsanexForm = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    f = MainForm()
+                                    File.WriteAllText(DataFile(f, "SettingsFileTests_empty"), "[PRODUCT]" & vbLf & RalsanexForm.KEY_MODEL_NO_STRING & "=" & f.TextBoxModel.Text & vbLf)
+                                    OnDialog(Of ModelList)(Sub(m)
+                                                               Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "SettingsFileTests_empty")
+                                                               m.DataGridViewML.CurrentCell = row.Cells(0)
+                                                               m.ButtonMLSelect.PerformClick()
+                                                           End Sub)
+                                    f.ButtonViewdata.PerformClick()
+                                End Sub)
+        Check()
+        File.Delete(DataFile(f, "SettingsFileTests_empty"))
+        Assert.Equal({Resources.MSG_ERR_INI_FILE_READ}, texts.Skip(1))
+    End Sub
+
+End Class

@@ -1,0 +1,123 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test bodies on one UI thread, where the program's default form instances live, and
+''' pumps its messages after each body.
+''' </summary>
+Public Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private UiThread As Thread
+
+    Public Sub Run(body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(AddressOf Loop_) With {.IsBackground = True}
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim finished As New ManualResetEventSlim(False)
+        Work.Add(Sub()
+                     Try
+                         body()
+                         Pump()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         finished.Set()
+                     End Try
+                 End Sub)
+        If Not finished.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("UI work did not finish")
+        If failure IsNot Nothing Then Throw New TargetInvocationException(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Lets queued messages (Shown, BeginInvoke, paint) run.</summary>
+    Public Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Sub Loop_()
+        Dialogs.StartWatching()
+        For Each a As Action In Work.GetConsumingEnumerable()
+            a()
+        Next
+    End Sub
+End Module
+
+''' <summary>
+''' Answers the modal dialogs and message boxes that the program opens, and records their texts.
+''' A queued handler gets the next dialog; without one a dialog is answered with OK.
+''' </summary>
+Public Module Dialogs
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly Handlers As New Queue(Of Func(Of Form, Boolean))
+    Private ReadOnly Handled As New HashSet(Of Form)
+    Private Watch As System.Windows.Forms.Timer
+
+    ''' <summary>Queues a handler for the next dialog; it returns False to leave that dialog to the default.</summary>
+    Public Sub Answer(handler As Func(Of Form, Boolean))
+        Handlers.Enqueue(handler)
+    End Sub
+
+    ''' <summary>Runs body on the UI thread and returns the texts of the dialogs shown meanwhile.</summary>
+    Public Function Run(body As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Ui.Run(Sub()
+                   Seen.Clear()
+                   body()
+                   Ui.Pump()
+                   texts.AddRange(Seen)
+               End Sub)
+        Return texts
+    End Function
+
+    Friend Sub StartWatching()
+        Watch = New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Watch.Tick, AddressOf Tick
+        Watch.Start()
+    End Sub
+
+    Public Function TextOf(f As Form) As String
+        Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If fi IsNot Nothing Then Return CStr(fi.GetValue(f))
+        Return f.Text
+    End Function
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse Handled.Contains(f) Then Continue For
+            Handled.Add(f)
+            Seen.Add(TextOf(f))
+            If Handlers.Count > 0 AndAlso Handlers.Peek()(f) Then
+                Handlers.Dequeue()
+            Else
+                f.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
+End Module
+
+''' <summary>Tells the tool stand-in (stubs/ToolStandIn) how to answer, through its control file.</summary>
+Public Module ToolStandIn
+    Public ReadOnly Property ControlFile As String
+        Get
+            Dim p As String = Environment.GetEnvironmentVariable("TOOL_STANDIN_CONTROL")
+            Return If(String.IsNullOrEmpty(p), "/tmp/tool-standin.control", p)
+        End Get
+    End Property
+
+    Public Sub Control(ParamArray lines() As String)
+        IO.File.WriteAllLines(ControlFile, lines)
+    End Sub
+
+    ''' <summary>Back to the factory memory of tool-memory.txt, answering normally.</summary>
+    Public Sub Reset()
+        Control("reset", "mode normal")
+    End Sub
+End Module
