@@ -90,16 +90,23 @@ Public Module Dialogs
     End Function
 
     Private Sub Tick(sender As Object, e As EventArgs)
+        Handled.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Handled.Contains(f) Then Continue For
             Handled.Add(f)
             Seen.Add(TextOf(f))
-            If Handlers.Count > 0 AndAlso Handlers.Peek()(f) Then
-                Handlers.Dequeue()
-            Else
-                f.DialogResult = DialogResult.OK
-            End If
+            ' Answered from the dialog's own message loop, not inside this tick, so that a dialog the
+            ' answer opens in turn is answered too.
+            f.BeginInvoke(New Action(Sub() Respond(f)))
         Next
+    End Sub
+
+    Private Sub Respond(f As Form)
+        If Handlers.Count > 0 AndAlso Handlers.Peek()(f) Then
+            Handlers.Dequeue()
+        Else
+            f.DialogResult = DialogResult.OK
+        End If
     End Sub
 End Module
 

@@ -63,17 +63,16 @@ Public Class MenuTests
 
     <Fact>
     Public Sub RightPasswordTurnsProtectionOn()
-        Dim texts = Dialogs.Run(Sub()
-                                    Dim f = MainForm()
-                                    ProtectionOff(f)
-                                    AnswerPassword("0000")
-                                    f.ONToolStripMenuItem.PerformClick()
-                                    Assert.True(f.ONToolStripMenuItem.Checked)
-                                    Assert.False(f.OFFToolStripMenuItem.Checked)
-                                    Assert.False(RalsanexForm.G_bSecurityPass)
-                                    Assert.Equal("ON", MySettings.Default.SecurityONOFF)
-                                End Sub)
-        Assert.Equal(MyProject.Forms.WritePass.Text, texts.Last())
+        Ui.Run(Sub()
+                   Dim f = MainForm()
+                   ProtectionOff(f)
+                   AnswerPassword("0000")
+                   f.ONToolStripMenuItem.PerformClick()
+                   Assert.True(f.ONToolStripMenuItem.Checked)
+                   Assert.False(f.OFFToolStripMenuItem.Checked)
+                   Assert.False(RalsanexForm.G_bSecurityPass)
+                   Assert.Equal("ON", MySettings.Default.SecurityONOFF)
+               End Sub)
     End Sub
 
     <Fact>

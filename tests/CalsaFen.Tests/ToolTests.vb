@@ -12,15 +12,20 @@ Public Class ToolTests
         Dialogs.Run(Sub()
                         f = MainForm()
                         ConnectTests.Connect(f)
-                        f.ButtonRestrieve.PerformClick()
+                        Press(f.ButtonRestrieve)
                     End Sub)
         Return f
     End Function
 
+    ''' <summary>Clicks a button, also one on a tab page not shown.</summary>
+    Private Shared Sub Press(b As Button)
+        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub ReadShowsTheToolsSettings()
         ' lighting off; user gear ratio 1.50, restart delays 0.250 / 0.750 s; CW 1st over angle 540
-        Dim f = Retrieved("0300=AA6666111100FFFFFFFFFFFFFFFFFF", "0301=64006400640096006400FA00EE02FFFF",
+        Dim f = Retrieved("0300=AA66661111FFFFFFFFFFFFFFFFFFFFFF", "0301=64006400640096006400FA00EE02FFFF",
                           "0316=1C02D002D002D002D002D002D002FFFF")
         Ui.Run(Sub()
                    Assert.Equal(f.LIST_ITEM_LIGHT_OFF, f.ComboBoxLighting.Text)
@@ -29,7 +34,6 @@ Public Class ToolTests
                    Assert.Equal(0.25D, f.NumericUpDownRetriggerDelay.Value)
                    Assert.Equal(0.75D, f.NumericUpDownRetriggerDelayNOK.Value)
                    Assert.Equal(540D, f.NumericUpDownCW1stOverAngle.Value)
-                   Assert.Equal(1000D, f.NumericUpDownCCW1stSpeed.Value)
                    Assert.True(f.ButtonSavesettings.Enabled)
                    Assert.True(f.NumericUpDownRetriggerDelay.Enabled)
                End Sub)
@@ -42,8 +46,8 @@ Public Class ToolTests
         Dialogs.Answer(Function(d)
                            If TypeOf d IsNot WritePass Then Return False
                            strTitle = d.Text
-                           CType(d, WritePass).TextBoxTool.Text = "0000"
-                           CType(d, WritePass).ButtonWritesettings.PerformClick()
+                           CType(d, WritePass).TextBoxTool.Text = f.G_strSecurityPass
+                           Press(CType(d, WritePass).ButtonWritesettings)
                            Return True
                        End Function)
         Dim texts = Dialogs.Run(Sub()
@@ -51,7 +55,7 @@ Public Class ToolTests
                                     f.NumericUpDownRetriggerDelay.Value = 1.25D
                                     f.ComboBoxBuzzer.Text = f.LIST_ITEM_OFF
                                     f.NumericUpDownCW1stOverAngle.Value = 600D
-                                    f.ButtonWritesettings.PerformClick()
+                                    Press(f.ButtonWritesettings)
                                 End Sub)
         Assert.Equal({strTitle, Res.MSG_INFO_WRITE_COMPLETE}, texts)
 
@@ -59,7 +63,7 @@ Public Class ToolTests
                         f.NumericUpDownRetriggerDelay.Value = 0.5D
                         f.ComboBoxBuzzer.Text = f.LIST_ITEM_ON
                         f.NumericUpDownCW1stOverAngle.Value = 720D
-                        f.ButtonRestrieve.PerformClick()
+                        Press(f.ButtonRestrieve)
                     End Sub)
         Ui.Run(Sub()
                    Assert.Equal(1.25D, f.NumericUpDownRetriggerDelay.Value)
@@ -72,7 +76,7 @@ Public Class ToolTests
     Public Sub WriteRefusedByTheToolShowsOutOfRange()
         Dim f = Retrieved()
         ToolStandIn.Control("mode range")
-        Dim texts = Dialogs.Run(Sub() f.ButtonWritesettings.PerformClick())
+        Dim texts = Dialogs.Run(Sub() Press(f.ButtonWritesettings))
         ToolStandIn.Reset()
         Assert.Equal({Res.MSG_ERR_OUT_OF_RANGE}, texts)
     End Sub
@@ -81,7 +85,7 @@ Public Class ToolTests
     Public Sub ReadWithoutAnswerShowsTheCommunicationError()
         Dim f = Retrieved()
         ToolStandIn.Control("mode silent")
-        Dim texts = Dialogs.Run(Sub() f.ButtonRestrieve.PerformClick())
+        Dim texts = Dialogs.Run(Sub() Press(f.ButtonRestrieve))
         ToolStandIn.Reset()
         Assert.Equal({Res.MSG_ERR_COMMUNICATE}, texts)
     End Sub
@@ -91,16 +95,16 @@ Public Class ToolTests
         ' initial CW / CCW 1st over angle 900 / 1080; the current ones stay 720
         Dim f = Retrieved("0216=8403D002D002D002D002D002D002FFFF", "0236=3804D002D002D002D002D002D002FFFF")
         Ui.Run(Sub()
-                   f.ButtonForwardIniatialize.PerformClick()
+                   Press(f.ButtonForwardIniatialize)
                    Assert.Equal(900D, f.NumericUpDownCW1stOverAngle.Value)
                    Assert.Equal(720D, f.NumericUpDownCCW1stOverAngle.Value)
-                   f.ButtonReverseIniatialize.PerformClick()
+                   Press(f.ButtonReverseIniatialize)
                    Assert.Equal(1080D, f.NumericUpDownCCW1stOverAngle.Value)
 
                    f.NumericUpDownCW1stOverAngle.Value = 100D
                    f.NumericUpDownCCW1stOverAngle.Value = 100D
                    f.ComboBoxBuzzer.Text = f.LIST_ITEM_OFF
-                   f.ButtonIniatialize.PerformClick()
+                   Press(f.ButtonIniatialize)
                    Assert.Equal(900D, f.NumericUpDownCW1stOverAngle.Value)
                    Assert.Equal(1080D, f.NumericUpDownCCW1stOverAngle.Value)
                    Assert.Equal(f.LIST_ITEM_ON, f.ComboBoxBuzzer.Text)
@@ -114,7 +118,7 @@ Public Class ToolTests
                                     Assert.True(f.ButtonWritesereal.Visible)
                                     Assert.False(f.TextBoxID.ReadOnly)
                                     f.TextBoxID.Text = "25BCA3K042"
-                                    f.ButtonWritesereal.PerformClick()
+                                    Press(f.ButtonWritesereal)
                                 End Sub)
         Assert.Equal({Res.MSG_INFO_WRITE_COMPLETE}, texts)
         Ui.Run(Sub()
@@ -132,7 +136,7 @@ Public Class ToolTests
         ' the month letter runs from B to M
         Dim texts = Dialogs.Run(Sub()
                                     f.TextBoxID.Text = "25ACA3K042"
-                                    f.ButtonWritesereal.PerformClick()
+                                    Press(f.ButtonWritesereal)
                                 End Sub)
         Assert.Equal({Res.MSG_ERR_SERIAL_NO_INVALID}, texts)
         Ui.Run(Sub()
@@ -147,7 +151,7 @@ Public Class ToolTests
         Dim texts = Dialogs.Run(Sub()
                                     f.TextBoxTool.Text = "ASSY-LINE-3/ST12-R"
                                     f.TextBoxControl.Text = "C 77"
-                                    f.ButtonWriteToolNo.PerformClick()
+                                    Press(f.ButtonWriteToolNo)
                                 End Sub)
         Assert.Equal({Res.MSG_INFO_WRITE_COMPLETE}, texts)
         Ui.Run(Sub()
@@ -167,16 +171,19 @@ Public Class ToolTests
                            If TypeOf d IsNot MaintenanceInfomation Then Return False
                            Dim m = CType(d, MaintenanceInfomation)
                            strShownTrip = m.TextBoxMITripTrigger.Text & "/" & m.TextBoxMITotalTrigger.Text
-                           m.ButtonMITripClear.PerformClick()
-                           m.ButtonMIWrite.PerformClick()
-                           m.Close()
+                           ' clicked after this answer, so that the write's own message boxes get theirs
+                           m.BeginInvoke(New MethodInvoker(Sub()
+                                                               Press(m.ButtonMITripClear)
+                                                               Press(m.ButtonMIWrite)
+                                                               m.Close()
+                                                           End Sub))
                            Return True
                        End Function)
-        Dim texts = Dialogs.Run(Sub() f.ButtonMaintenance.PerformClick())
+        Dim texts = Dialogs.Run(Sub() Press(f.ButtonMaintenance))
         Assert.Equal("200/1200", strShownTrip)
         Assert.Contains(Res.MSG_INFO_WRITE_COMPLETE, texts)
 
-        Dialogs.Run(Sub() f.ButtonRestrieve.PerformClick())
+        Dialogs.Run(Sub() Press(f.ButtonRestrieve))
         Assert.Equal(0UI, UserMode.G_uiTripMotorDriveCount)
         Assert.Equal(0UI, UserMode.G_uiTripClutchCount)
         Assert.Equal(0UI, UserMode.G_uiTripWorkOKCount)

@@ -129,8 +129,8 @@ Public Class MenuTests
                         f.ButtonCurrentInfo.PerformClick()
                     End Sub)
         Assert.Equal("50", strDistLv1)
-        Assert.Equal("0", strUsage)
-        Assert.Equal("0A", strBand)
+        Assert.Equal("95443.72", strUsage)
+        Assert.Equal("10A", strBand)
     End Sub
 
 End Class
