@@ -47,7 +47,7 @@ flock 9
 rm -f "$TOOL_STANDIN_CONTROL" "$TOOL_PORT"
 touch "$log"
 logsize=$(stat -c %s "$log")
-setsid socat pty,raw,echo=0,link="$TOOL_PORT" EXEC:"mono $exe $standin/tool-memory.txt" 2>>"$log" &
+setsid socat pty,raw,echo=0,link="$TOOL_PORT" EXEC:"mono $exe $standin/tool-memory.txt" 2>>"$log" 9>&- &
 socat_pid=$!
 trap 'kill -TERM -- -$socat_pid 2>/dev/null; wait $socat_pid 2>/dev/null; rm -f "$TOOL_PORT"' EXIT
 for _ in $(seq 200); do

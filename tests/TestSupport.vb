@@ -17,6 +17,7 @@ Public Module Ui
             UiThread = New Thread(AddressOf Loop_) With {.IsBackground = True}
             UiThread.SetApartmentState(ApartmentState.STA)
             UiThread.Start()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf DisposeForms
         End If
         Dim failure As Exception = Nothing
         Dim finished As New ManualResetEventSlim(False)
@@ -42,6 +43,25 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Disposes the forms on their own thread before the test domain unloads; Mono's finalizer
+    ''' cannot dispose a form that was shown.
+    ''' </summary>
+    Private Sub DisposeForms(sender As Object, e As EventArgs)
+        Dim finished As New ManualResetEventSlim(False)
+        Work.Add(Sub()
+                     Try
+                         For Each f As Form In Dialogs.Shown.Concat(Application.OpenForms.Cast(Of Form)()).ToList()
+                             If Not f.IsDisposed Then f.Dispose()
+                         Next
+                     Catch
+                     Finally
+                         finished.Set()
+                     End Try
+                 End Sub)
+        finished.Wait(TimeSpan.FromSeconds(20))
+    End Sub
+
     Private Sub Loop_()
         Dialogs.StartWatching()
         For Each a As Action In Work.GetConsumingEnumerable()
@@ -58,6 +78,7 @@ Public Module Dialogs
     Public ReadOnly Seen As New List(Of String)
     Private ReadOnly Handlers As New Queue(Of Func(Of Form, Boolean))
     Private ReadOnly Handled As New HashSet(Of Form)
+    Friend ReadOnly Shown As New HashSet(Of Form)
     Private Watch As System.Windows.Forms.Timer
 
     ''' <summary>Queues a handler for the next dialog; it returns False to leave that dialog to the default.</summary>
@@ -94,6 +115,7 @@ Public Module Dialogs
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Handled.Contains(f) Then Continue For
             Handled.Add(f)
+            Shown.Add(f)
             Seen.Add(TextOf(f))
             ' Answered from the dialog's own message loop, not inside this tick, so that a dialog the
             ' answer opens in turn is answered too.

@@ -367,14 +367,14 @@ Partial Public Class RalsanexForm
             '*******************************************************
             ' 再起動遅延時間
             '*******************************************************
-            NumericUpDownRetriggerDelay.Value = Convert.ToDecimal(G_dInitRestartDelayOK / 100)
+            NumericUpDownRetriggerDelay.Value = Convert.ToDecimal(G_dInitRestartDelayOK / 1000)
             ' 時々画面が未表示になることがあったので、Refresh実施
             NumericUpDownRetriggerDelay.Refresh()
 
             '*******************************************************
             ' 停止時エラーによる再起動遅延時間
             '*******************************************************
-            NumericUpDownRetriggerDelayNOK.Value = Convert.ToDecimal(G_dInitRestartDelayNOK / 100)
+            NumericUpDownRetriggerDelayNOK.Value = Convert.ToDecimal(G_dInitRestartDelayNOK / 1000)
             ' 時々画面が未表示になることがあったので、Refresh実施
             NumericUpDownRetriggerDelayNOK.Refresh()
 

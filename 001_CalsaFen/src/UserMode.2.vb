@@ -105,6 +105,32 @@ Partial Public Class UserMode
             End If
 
             '----------------------------------------------------------
+            ' Phase condition / error condition types (valid items)
+            '----------------------------------------------------------
+            strCommand = GetStrRequestPhaseConditionValid()
+            strResponse = String.Empty
+
+            iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+            If 0 <> iRC Then
+                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Phase Condition Valid error", iRC.ToString)
+                Return iRC
+            End If
+
+            CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
+                strResponse.Substring(26, 2), _
+                strResponse.Substring(28, 2), _
+                strResponse.Substring(30, 2))
+
+            strData1 = strResponse.Substring(32, 32)
+            strData2 = strResponse.Substring(64, 32)
+
+            iRC = SetPhaseConditionValid(MF, strData1, strData2)
+            If 0 <> iRC Then
+                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetPhaseConditionValid error", iRC.ToString)
+                iErrFlg = 1
+            End If
+
+            '----------------------------------------------------------
             ' 3-2.U146 and U147.RestartDelayMaxMin
             '----------------------------------------------------------
             'Send Command to Get Info

@@ -22,7 +22,7 @@ Public Class ConnectTests
                    Assert.Equal("LINE-A01", f.TextBoxControl.Text)
                    Assert.True(f.ButtonMaintenance.Enabled)
                    Assert.True(f.TextBoxID.ReadOnly)
-                   Assert.Equal(Drawing.Color.FromArgb(f.G_iNormalBackGroundColor), f.BackColor)
+                   Assert.Equal(Drawing.Color.FromArgb(RalsanexForm.G_iNormalBackGroundColor), f.BackColor)
                End Sub)
     End Sub
 
@@ -36,7 +36,7 @@ Public Class ConnectTests
                    Assert.Empty(texts)
                    Assert.False(RalsanexForm.G_bConnectFlag)
                    Assert.False(f.ButtonMaintenance.Enabled)
-                   Assert.Equal(Drawing.Color.FromArgb(f.G_iErrorBackGroundColor), f.BackColor)
+                   Assert.Equal(Drawing.Color.FromArgb(RalsanexForm.G_iErrorBackGroundColor), f.BackColor)
                End Sub)
     End Sub
 
@@ -49,7 +49,7 @@ Public Class ConnectTests
                    Dim f = MainForm()
                    Assert.Equal({Res.MSG_ERR_CATEGOLY_INCONNECT}, texts)
                    Assert.False(f.ButtonMaintenance.Enabled)
-                   Assert.Equal(Drawing.Color.FromArgb(f.G_iErrorBackGroundColor), f.BackColor)
+                   Assert.Equal(Drawing.Color.FromArgb(RalsanexForm.G_iErrorBackGroundColor), f.BackColor)
                End Sub)
     End Sub
 

@@ -20,6 +20,8 @@ Public Class MenuTests
                            If Not TypeOf d Is WritePass Then Return False
                            Dim w = CType(d, WritePass)
                            d.BeginInvoke(Sub()
+                                             ' Mono keeps a reused dialog's last result; .NET starts ShowDialog from None.
+                                             w.DialogResult = DialogResult.None
                                              w.TextBoxTool.Text = strPass
                                              w.ButtonWritesettings.PerformClick()
                                              If w.DialogResult = DialogResult.None Then w.Close()

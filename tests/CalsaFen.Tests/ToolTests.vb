@@ -76,7 +76,10 @@ Public Class ToolTests
     Public Sub WriteRefusedByTheToolShowsOutOfRange()
         Dim f = Retrieved()
         ToolStandIn.Control("mode range")
-        Dim texts = Dialogs.Run(Sub() Press(f.ButtonWritesettings))
+        Dim texts = Dialogs.Run(Sub()
+                                    RalsanexForm.G_bSecurityPass = True
+                                    Press(f.ButtonWritesettings)
+                                End Sub)
         ToolStandIn.Reset()
         Assert.Equal({Res.MSG_ERR_OUT_OF_RANGE}, texts)
     End Sub
@@ -104,10 +107,12 @@ Public Class ToolTests
                    f.NumericUpDownCW1stOverAngle.Value = 100D
                    f.NumericUpDownCCW1stOverAngle.Value = 100D
                    f.ComboBoxBuzzer.Text = f.LIST_ITEM_OFF
+                   f.NumericUpDownRetriggerDelay.Value = 1D
                    Press(f.ButtonIniatialize)
                    Assert.Equal(900D, f.NumericUpDownCW1stOverAngle.Value)
                    Assert.Equal(1080D, f.NumericUpDownCCW1stOverAngle.Value)
                    Assert.Equal(f.LIST_ITEM_ON, f.ComboBoxBuzzer.Text)
+                   Assert.Equal(0.5D, f.NumericUpDownRetriggerDelay.Value)
                End Sub)
     End Sub
 
@@ -171,12 +176,9 @@ Public Class ToolTests
                            If TypeOf d IsNot MaintenanceInfomation Then Return False
                            Dim m = CType(d, MaintenanceInfomation)
                            strShownTrip = m.TextBoxMITripTrigger.Text & "/" & m.TextBoxMITotalTrigger.Text
-                           ' clicked after this answer, so that the write's own message boxes get theirs
-                           m.BeginInvoke(New MethodInvoker(Sub()
-                                                               Press(m.ButtonMITripClear)
-                                                               Press(m.ButtonMIWrite)
-                                                               m.Close()
-                                                           End Sub))
+                           Press(m.ButtonMITripClear)
+                           Press(m.ButtonMIWrite)
+                           m.Close()
                            Return True
                        End Function)
         Dim texts = Dialogs.Run(Sub() Press(f.ButtonMaintenance))

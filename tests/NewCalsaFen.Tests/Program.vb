@@ -1,5 +1,7 @@
 ''' <summary>The program as it starts: its default main form, which the dialogs use too.</summary>
 Public Module Program
+    Private Started As Boolean
+
     ''' <summary>
     ''' Shows the default RalsanexForm once (Load connects to the tool stand-in, Shown follows) and
     ''' returns it. Call it inside Ui.Run or Dialogs.Run.
@@ -7,6 +9,9 @@ Public Module Program
     Public Function MainForm() As RalsanexForm
         Dim f As RalsanexForm = NewCalsaFen.My.MyProject.Forms.RalsanexForm
         If Not f.Visible Then
+            ' Each run starts from the default settings, whatever an earlier run kept.
+            If Not Started Then NewCalsaFen.My.MySettings.Default.Reset()
+            Started = True
             f.Show()
             Ui.Pump()
         End If

@@ -128,7 +128,7 @@ Public Class SettingsFileTests
         Dim f As RalsanexForm = Nothing
         Dim texts = Dialogs.Run(Sub()
                                     f = MainForm()
-                                    File.WriteAllText(DataFile(f, "SettingsFileTests_empty"), "[PRODUCT]" & vbLf & RalsanexForm.KEY_MODEL_NO_STRING & "=" & f.TextBoxModel.Text & vbLf)
+                                    File.WriteAllText(DataFile(f, "SettingsFileTests_empty"), "[PRODUCT]" & vbLf & RalsanexForm.KEY_MODEL_NO_STRING & "=" & "RX-EC2500" & vbLf)
                                     OnDialog(Of ModelList)(Sub(m)
                                                                Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "SettingsFileTests_empty")
                                                                m.DataGridViewML.CurrentCell = row.Cells(0)
