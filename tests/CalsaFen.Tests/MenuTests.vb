@@ -4,14 +4,20 @@ Imports CalsaFen.My.Resources
 
 ''' <summary>The Language, Password, Version and Change Software Version menus of the main form.</summary>
 Public Class MenuTests
+    Implements IDisposable
 
-    ''' <summary>Protection off with the factory password, as the password tests start.</summary>
+    ''' <summary>Protection off with the factory password, as the password tests start and the other tests expect.</summary>
     Private Shared Sub ProtectionOff(f As RalsanexForm)
         f.G_strSecurityPass = "0000"
+        MySettings.Default.SecurityPass = "0000"
         MySettings.Default.SecurityONOFF = "OFF"
         f.ONToolStripMenuItem.Checked = False
         f.OFFToolStripMenuItem.Checked = True
         RalsanexForm.G_bSecurityPass = True
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(Sub() ProtectionOff(MainForm()))
     End Sub
 
     ''' <summary>Types strPass into the next password prompt and presses OK; closes the prompt if it stays open.</summary>
