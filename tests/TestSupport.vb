@@ -127,6 +127,8 @@ Public Module Dialogs
         If Handlers.Count > 0 AndAlso Handlers.Peek()(f) Then
             Handlers.Dequeue()
         Else
+            ' Mono keeps the result of a dialog's earlier showing: only a change closes it.
+            f.DialogResult = DialogResult.None
             f.DialogResult = DialogResult.OK
         End If
     End Sub
