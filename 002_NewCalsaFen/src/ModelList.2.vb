@@ -56,56 +56,8 @@ Partial Public Class ModelList
                 RalsanexForm.ButtonSavesettings.Enabled = True
                 RalsanexForm.ButtonWritesettings.Enabled = True
 
-                ' As after a read from the tool (ButtonRestrieve_Click): the buffer of the selected
-                ' unit takes the value on screen, the other one -1, and the change flags clear.
-                If RalsanexForm.ComboBoxPreConditionFw.Text.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then
-                    RalsanexForm.G_iCWPhaseAngleBuf = CInt(RalsanexForm.NumericPrePhaseSFw.Value)
-                    RalsanexForm.G_dCWPhaseTimeBuf = -1.0
-                ElseIf RalsanexForm.ComboBoxPreConditionFw.Text.Equals(RalsanexForm.LIST_ITEM_TIME) Then
-                    RalsanexForm.G_dCWPhaseTimeBuf = CDbl(RalsanexForm.NumericPrePhaseSFw.Value)
-                    RalsanexForm.G_iCWPhaseAngleBuf = -1
-                End If
-                If RalsanexForm.ComboBoxPostConditionFw.Text.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then
-                    RalsanexForm.G_iCWPostAngleBuf = CInt(RalsanexForm.NumericPostPhaseSFw.Value)
-                    RalsanexForm.G_dCWPostTimeBuf = -1.0
-                ElseIf RalsanexForm.ComboBoxPostConditionFw.Text.Equals(RalsanexForm.LIST_ITEM_TIME) Then
-                    RalsanexForm.G_dCWPostTimeBuf = CDbl(RalsanexForm.NumericPostPhaseSFw.Value)
-                    RalsanexForm.G_iCWPostAngleBuf = -1
-                End If
-                If RalsanexForm.ComboBoxLooseConditionFw.Text.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then
-                    RalsanexForm.G_iCWLooseAngleBuf = CInt(RalsanexForm.NumericLooseSFw.Value)
-                    RalsanexForm.G_dCWLooseTimeBuf = -1.0
-                ElseIf RalsanexForm.ComboBoxLooseConditionFw.Text.Equals(RalsanexForm.LIST_ITEM_TIME) Then
-                    RalsanexForm.G_dCWLooseTimeBuf = CDbl(RalsanexForm.NumericLooseSFw.Value)
-                    RalsanexForm.G_iCWLooseAngleBuf = -1
-                End If
-                If RalsanexForm.ComboBoxPreConditionRe.Text.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then
-                    RalsanexForm.G_iCCWPhaseAngleBuf = CInt(RalsanexForm.NumericPrePhaseSRe.Value)
-                    RalsanexForm.G_dCCWPhaseTimeBuf = -1.0
-                ElseIf RalsanexForm.ComboBoxPreConditionRe.Text.Equals(RalsanexForm.LIST_ITEM_TIME) Then
-                    RalsanexForm.G_dCCWPhaseTimeBuf = CDbl(RalsanexForm.NumericPrePhaseSRe.Value)
-                    RalsanexForm.G_iCCWPhaseAngleBuf = -1
-                End If
-                If RalsanexForm.ComboBoxPostConditionRe.Text.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then
-                    RalsanexForm.G_iCCWPostAngleBuf = CInt(RalsanexForm.NumericPostPhaseSRe.Value)
-                    RalsanexForm.G_dCCWPostTimeBuf = -1.0
-                ElseIf RalsanexForm.ComboBoxPostConditionRe.Text.Equals(RalsanexForm.LIST_ITEM_TIME) Then
-                    RalsanexForm.G_dCCWPostTimeBuf = CDbl(RalsanexForm.NumericPostPhaseSRe.Value)
-                    RalsanexForm.G_iCCWPostAngleBuf = -1
-                End If
-                If RalsanexForm.ComboBoxLooseConditionRe.Text.Equals(RalsanexForm.LIST_ITEM_ANGLE) Then
-                    RalsanexForm.G_iCCWLooseAngleBuf = CInt(RalsanexForm.NumericLooseSRe.Value)
-                    RalsanexForm.G_dCCWLooseTimeBuf = -1.0
-                ElseIf RalsanexForm.ComboBoxLooseConditionRe.Text.Equals(RalsanexForm.LIST_ITEM_TIME) Then
-                    RalsanexForm.G_dCCWLooseTimeBuf = CDbl(RalsanexForm.NumericLooseSRe.Value)
-                    RalsanexForm.G_iCCWLooseAngleBuf = -1
-                End If
-                RalsanexForm.G_bCWPrePhaseChange = False
-                RalsanexForm.G_bCCWPrePhaseChange = False
-                RalsanexForm.G_bCWPostPhaseChange = False
-                RalsanexForm.G_bCCWPostPhaseChange = False
-                RalsanexForm.G_bCWAfterLooseChange = False
-                RalsanexForm.G_bCCWAfterLooseChange = False
+                ' As after a read from the tool (ButtonRestrieve_Click).
+                RalsanexForm.SetConditionBuffers()
 
                 MessageBox.Show(My.Resources.MSG_INFO_FILE_READ_COMPLETE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
                 '単品モデルテキストボックスが空の時、選択されたModel Noを保持
