@@ -463,6 +463,100 @@ Partial Public Class RalsanexForm
         NumericLooseMinFw.Enabled = False
     End Sub
 
+    Private Sub CheckBoxDetectCancelFw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxDetectCancelFw.CheckedChanged
+        If CheckBoxDetectCancelFw.Checked() Then
+            NumericDetectCancelFw.Enabled = True
+        Else
+            NumericDetectCancelFw.Enabled = False
+        End If
+    End Sub
+
+    Private Sub CheckBoxWorkableLoFw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxWorkableLoFw.CheckedChanged
+        If CheckBoxWorkableLoFw.Checked() Then
+            NumericWorkableMinFw.Enabled = True
+        Else
+            NumericWorkableMinFw.Enabled = False
+        End If
+    End Sub
+
+    Private Sub CheckBoxWorkableHiFw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxWorkableHiFw.CheckedChanged
+        If CheckBoxWorkableHiFw.Checked() Then
+            NumericWorkableLimitTimeFw.Enabled = True
+        Else
+            NumericWorkableLimitTimeFw.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' In loose mode the pre-phase controls stay as the refresh routine left them, whatever the box
+    ''' state.
+    ''' </summary>
+    Private Sub CheckBoxPrePhaseFw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPrePhaseFw.CheckedChanged
+        If ComboBoxControlModeFw.Text.Equals(LIST_ITEM_CW_MODE_LOOSE) Then
+            Exit Sub
+        End If
+
+        If CheckBoxPrePhaseFw.Checked() Then
+            ComboBoxPrePhaseFw.Enabled = True
+            ComboBoxPreConditionFw.Enabled = True
+            NumericPrePhaseMinFw.Enabled = True
+            NumericPrePhaseSFw.Enabled = True
+        Else
+            ComboBoxPrePhaseFw.Enabled = False
+            ComboBoxPreConditionFw.Enabled = False
+            NumericPrePhaseMinFw.Enabled = False
+            NumericPrePhaseSFw.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' In free mode the post-phase controls stay as the refresh routine left them.
+    ''' </summary>
+    Private Sub CheckBoxPostPhaseFw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPostPhaseFw.CheckedChanged
+        If ComboBoxControlModeFw.Text.Equals(LIST_ITEM_CW_MODE_FREE) Then
+            Exit Sub
+        End If
+
+        If CheckBoxPostPhaseFw.Checked() Then
+            ComboBoxPostPhaseFw.Enabled = True
+            ComboBoxPostConditionFw.Enabled = True
+            ' While the post condition is Trigger, the seconds numeric is not enabled.
+            If Not ComboBoxPostConditionFw.Text.Equals(LIST_ITEM_TRIGGER) Then
+                NumericPostPhaseSFw.Enabled = True
+            End If
+            NumericPostPhaseMinFw.Enabled = True
+        Else
+            ComboBoxPostPhaseFw.Enabled = False
+            ComboBoxPostConditionFw.Enabled = False
+            NumericPostPhaseMinFw.Enabled = False
+            NumericPostPhaseSFw.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A mode the user picks switches the fields of its tab as the read from the tool does
+    ''' (UserModeRestrieveMain).
+    ''' </summary>
+    Private Sub ComboBoxControlModeFw_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxControlModeFw.SelectionChangeCommitted
+        If ComboBoxControlModeFw.Text.Equals(LIST_ITEM_CW_MODE_LOOSE) Then
+            RadioButtonControlModeStopLooseFw_Checked()
+        ElseIf ComboBoxControlModeFw.Text.Equals(LIST_ITEM_CW_MODE_FREE) Then
+            RadioButtonTorqueLevelFreeFw_Checked()
+        Else
+            RadioButtonControlModeStopImpactFw_Checked()
+        End If
+    End Sub
+
+    Private Sub ComboBoxControlModeRe_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxControlModeRe.SelectionChangeCommitted
+        If ComboBoxControlModeRe.Text.Equals(LIST_ITEM_CCW_MODE_LOOSE) Then
+            RadioButtonControlModeStopLooseRe_Checked()
+        ElseIf ComboBoxControlModeRe.Text.Equals(LIST_ITEM_CCW_MODE_FREE) Then
+            RadioButtonTorqueLevelFreeRe_Checked()
+        Else
+            RadioButtonControlModeStopImpactRe_Checked()
+        End If
+    End Sub
+
 
     ''' <summary>
     ''' The value-update subs of the Leave and Click handlers, written as NumericTorqueFw_Update: the

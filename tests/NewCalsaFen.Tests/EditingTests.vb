@@ -126,4 +126,41 @@ Public Class EditingTests
         End Try
     End Sub
 
+    ''' <summary>Picks an item as the user does, which raises SelectionChangeCommitted.</summary>
+    Private Shared Sub Choose(cbo As ComboBox, item As String)
+        cbo.SelectedIndex = cbo.Items.IndexOf(item)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cbo, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub TickingTheForwardPrePhaseSwitchesItsFields()
+        ToolStandIn.Reset()
+        Ui.Run(Sub()
+                   Dim f = MainForm()
+                   f.ButtonRestrieve.PerformClick()
+                   f.CheckBoxPrePhaseFw.Checked = True
+                   Assert.True(f.ComboBoxPreConditionFw.Enabled)
+                   Assert.True(f.NumericPrePhaseSFw.Enabled)
+                   f.CheckBoxPrePhaseFw.Checked = False
+                   Assert.False(f.ComboBoxPreConditionFw.Enabled)
+                   Assert.False(f.NumericPrePhaseSFw.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChosenLooseningModeSwitchesTheFieldsOfItsTab()
+        ToolStandIn.Reset()
+        Ui.Run(Sub()
+                   Dim f = MainForm()
+                   f.ButtonRestrieve.PerformClick()
+                   Choose(f.ComboBoxControlModeFw, f.LIST_ITEM_CW_MODE_LOOSE)
+                   Assert.True(f.ComboBoxLooseConditionFw.Enabled)
+                   Assert.True(f.NumericLooseSFw.Enabled)
+                   Assert.False(f.NumericTorqueFw.Enabled)
+                   Choose(f.ComboBoxControlModeRe, f.LIST_ITEM_CCW_MODE_LOOSE)
+                   Assert.True(f.ComboBoxLooseConditionRe.Enabled)
+                   Assert.False(f.NumericTorqueRe.Enabled)
+               End Sub)
+    End Sub
+
 End Class
