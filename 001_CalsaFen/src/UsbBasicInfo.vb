@@ -27,7 +27,8 @@ Public Class UsbBasicInfo
 #Region "Brief Explanation"
     '''<summary>
     '''   USB基本情報取得： sends the commands of RalsanexForm.DicUsbBasicCommand in order and keeps
-    '''   what the tool answers in G_structProductInfo.
+    '''   what the tool answers in G_structProductInfo, then reads the maintenance information
+    '''   (UserMode.UserModeMaintenanceRead).
     '''</summary>
     '''<param name="MF">RalsanexFormクラスのインスタンス</param>
     '''<returns>0:接続 , -1:応答なし , 3/4/5:CommunicateDataの電池・基板判定</returns>
@@ -90,6 +91,13 @@ Public Class UsbBasicInfo
                         G_structProductInfo.strCtrlNo = GetStrAsciiCode(strData2) & GetStrAsciiCode(strData1)
                 End Select
             Next
+
+            ' Connecting also reads the maintenance information that the start check (Shown),
+            ' DeviceUpdate and the maintenance dialog use; display failures are not reported here.
+            intResultRtn = New UserMode().UserModeMaintenanceRead(MF, 0)
+            If intResultRtn <> 0 Then
+                Return intResultRtn
+            End If
         Catch ex As Exception
             objCommon.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, String.Empty)
             Return -1

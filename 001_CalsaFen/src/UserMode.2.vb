@@ -1269,150 +1269,9 @@ Partial Public Class UserMode
                 CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetCCWPhaseWaitTime error", iRC.ToString)
                 iErrFlg = 1
             End If
-            '----------------------------------------------------------
-            ' 2-2.Maintenance Info
-            '----------------------------------------------------------
-
-            'Send Command to Get Info
-            strCommand = GetStrRequestMaintenanceInfo()
-            ' The maintenance section runs five exchanges in a fixed order: info, total, trip,
-            ' date and count. Each reply uses the same layout, with characters 24 to 31 for
-            ' authentication and the fields at 32 and 64.
-            strResponse = String.Empty
-
-            'Get Maintenance Info from MCU
-            iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+            ' 2-2.Maintenance Info: info, total, trip, date and count, also read on connecting
+            iRC = UserModeMaintenanceRead(MF, iErrFlg)
             If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
-                strResponse.Substring(26, 2), _
-                strResponse.Substring(28, 2), _
-                strResponse.Substring(30, 2))
-
-            ' strData4 and strData5 hold the maintenance fields. The earlier steps used strData1
-            ' and strData2, and those are not touched here.
-            strData4 = strResponse.Substring(32, 32)
-            strData5 = strResponse.Substring(64, 32)
-
-            'SetMaintenanceInfo
-            iRC = SetMaintenanceInfo(MF, strData4, strData5)
-            ' From this point on, a display failure is fatal. The run stops and returns the
-            ' display step's code, iErrFlg is not set, and no later maintenance read takes place.
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            'Send Command to Get Info
-            strCommand = GetStrRequestTotalInfo()
-            strResponse = String.Empty
-
-            'Get Total Info from MCU
-            iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
-            ' Every exchange in the maintenance section logs "GetStrRequestMaintenanceInfo error".
-            ' Only the order of the entries shows which of the five reads failed.
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
-                strResponse.Substring(26, 2), _
-                strResponse.Substring(28, 2), _
-                strResponse.Substring(30, 2))
-
-            strData4 = strResponse.Substring(32, 32)
-            strData5 = strResponse.Substring(64, 32)
-
-            'SetTotalInfo
-            iRC = SetTotalInfo(MF, strData4, strData5)
-            ' Display failures in this section all log "SetMaintenanceInfo error", whichever
-            ' display step actually ran.
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            'Send Command to Get Info
-            strCommand = GetStrRequestTripInfo()
-            strResponse = String.Empty
-
-            'Get Trip Info from MCU
-            iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
-                strResponse.Substring(26, 2), _
-                strResponse.Substring(28, 2), _
-                strResponse.Substring(30, 2))
-
-            strData4 = strResponse.Substring(32, 32)
-            strData5 = strResponse.Substring(64, 32)
-
-            'SetTripInfo
-            iRC = SetTripInfo(MF, strData4, strData5)
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            'Send Command to Get Info
-            strCommand = GetStrRequestMaintenanceDate()
-            strResponse = String.Empty
-
-            'Get Maintenance Date from MCU
-            iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
-                strResponse.Substring(26, 2), _
-                strResponse.Substring(28, 2), _
-                strResponse.Substring(30, 2))
-
-            strData4 = strResponse.Substring(32, 32)
-            strData5 = strResponse.Substring(64, 32)
-
-            'SetMaintenanceDate
-            iRC = SetMaintenanceDate(MF, strData4, strData5)
-            ' The run stops here, so the maintenance count is never read when the date cannot be
-            ' shown.
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            'Send Command to Get Info
-            strCommand = GetStrRequestMaintenanceCount()
-            strResponse = String.Empty
-
-            'Get Maintenance Count from MCU
-            iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
-                Return iRC
-            End If
-
-            CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
-                strResponse.Substring(26, 2), _
-                strResponse.Substring(28, 2), _
-                strResponse.Substring(30, 2))
-
-            strData4 = strResponse.Substring(32, 32)
-            strData5 = strResponse.Substring(64, 32)
-
-            'SetMaintenanceCount
-            iRC = SetMaintenanceCount(MF, strData4, strData5)
-            If 0 <> iRC Then
-                CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
                 Return iRC
             End If
 
@@ -1428,6 +1287,172 @@ Partial Public Class UserMode
 
         ' This line is reached only after SetMaintenanceCount has returned 0, so iRC is always 0
         ' here. Any display failure in the settings section is reported only through iErrFlg.
+        Return iRC
+    End Function
+
+    ''' <summary>
+    ''' Reads the maintenance information into the UserMode counters that the start check (Shown)
+    ''' and the maintenance dialog use: UserModeRestrieveMain and, on connecting, UsbBasicInfoMain
+    ''' call it. Returns 0, or the code of the first failed exchange or display step; a reply too
+    ''' short for the offsets throws to the caller's Try. iErrFlg is for NewCalsaFen's twin: every
+    ''' failure here ends the read.
+    ''' </summary>
+    Public Function UserModeMaintenanceRead(ByVal MF As RalsanexForm, ByRef iErrFlg As Integer) As Integer
+        Dim CL As New CommonLib
+        Dim CMLib As New CommunicationLib
+        Dim strCommand As String = String.Empty
+        Dim iRC As Integer = 0
+        Dim strResponse As String = String.Empty
+        Dim strData4 As String = String.Empty
+        Dim strData5 As String = String.Empty
+
+        '----------------------------------------------------------
+        ' 2-2.Maintenance Info
+        '----------------------------------------------------------
+
+        'Send Command to Get Info
+        strCommand = GetStrRequestMaintenanceInfo()
+        ' The maintenance section runs five exchanges in a fixed order: info, total, trip,
+        ' date and count. Each reply uses the same layout, with characters 24 to 31 for
+        ' authentication and the fields at 32 and 64.
+        strResponse = String.Empty
+
+        'Get Maintenance Info from MCU
+        iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
+            strResponse.Substring(26, 2), _
+            strResponse.Substring(28, 2), _
+            strResponse.Substring(30, 2))
+
+        ' strData4 and strData5 hold the maintenance fields. The earlier steps used strData1
+        ' and strData2, and those are not touched here.
+        strData4 = strResponse.Substring(32, 32)
+        strData5 = strResponse.Substring(64, 32)
+
+        'SetMaintenanceInfo
+        iRC = SetMaintenanceInfo(MF, strData4, strData5)
+        ' From this point on, a display failure is fatal. The run stops and returns the
+        ' display step's code, iErrFlg is not set, and no later maintenance read takes place.
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        'Send Command to Get Info
+        strCommand = GetStrRequestTotalInfo()
+        strResponse = String.Empty
+
+        'Get Total Info from MCU
+        iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+        ' Every exchange in the maintenance section logs "GetStrRequestMaintenanceInfo error".
+        ' Only the order of the entries shows which of the five reads failed.
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
+            strResponse.Substring(26, 2), _
+            strResponse.Substring(28, 2), _
+            strResponse.Substring(30, 2))
+
+        strData4 = strResponse.Substring(32, 32)
+        strData5 = strResponse.Substring(64, 32)
+
+        'SetTotalInfo
+        iRC = SetTotalInfo(MF, strData4, strData5)
+        ' Display failures in this section all log "SetMaintenanceInfo error", whichever
+        ' display step actually ran.
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        'Send Command to Get Info
+        strCommand = GetStrRequestTripInfo()
+        strResponse = String.Empty
+
+        'Get Trip Info from MCU
+        iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
+            strResponse.Substring(26, 2), _
+            strResponse.Substring(28, 2), _
+            strResponse.Substring(30, 2))
+
+        strData4 = strResponse.Substring(32, 32)
+        strData5 = strResponse.Substring(64, 32)
+
+        'SetTripInfo
+        iRC = SetTripInfo(MF, strData4, strData5)
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        'Send Command to Get Info
+        strCommand = GetStrRequestMaintenanceDate()
+        strResponse = String.Empty
+
+        'Get Maintenance Date from MCU
+        iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
+            strResponse.Substring(26, 2), _
+            strResponse.Substring(28, 2), _
+            strResponse.Substring(30, 2))
+
+        strData4 = strResponse.Substring(32, 32)
+        strData5 = strResponse.Substring(64, 32)
+
+        'SetMaintenanceDate
+        iRC = SetMaintenanceDate(MF, strData4, strData5)
+        ' The run stops here, so the maintenance count is never read when the date cannot be
+        ' shown.
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        'Send Command to Get Info
+        strCommand = GetStrRequestMaintenanceCount()
+        strResponse = String.Empty
+
+        'Get Maintenance Count from MCU
+        iRC = CMLib.CommunicateData(MF, strCommand, strResponse)
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
+        CommunicationLib.G_strAuth = CL.authentication(strResponse.Substring(24, 2), _
+            strResponse.Substring(26, 2), _
+            strResponse.Substring(28, 2), _
+            strResponse.Substring(30, 2))
+
+        strData4 = strResponse.Substring(32, 32)
+        strData5 = strResponse.Substring(64, 32)
+
+        'SetMaintenanceCount
+        iRC = SetMaintenanceCount(MF, strData4, strData5)
+        If 0 <> iRC Then
+            CL.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMaintenanceInfo error", iRC.ToString)
+            Return iRC
+        End If
+
         Return iRC
     End Function
 

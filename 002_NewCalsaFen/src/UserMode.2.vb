@@ -220,195 +220,9 @@ Partial Public Class UserMode
                 iErrFlg = 1
             End If
 
-            '##########################################################################################
-            '■Tool_Basic_Infoの取得処理
-            '＊取得・設定のみで書き込みは行わない
-            '##########################################################################################
-            'Tool_Basic_Infoを取得する
-            strSendData = GetStrRequestToolBasicInfo()
-            strAns = String.Empty
-            '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
-            'この間でエラーコードが返ってきたら終了する。
-            iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+            ' Tool_Basic_Info to Alarm/Maintenance/Info, also read on connecting
+            iRes = UserModeMaintenanceRead(MF, iErrFlg)
             If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "ToolBasicInfo error", iRes.ToString)
-                Return iRes
-            End If
-
-            'Tool_Basic_Infoの値を設定する
-            strJoinValueLow = strAns.Substring(32, 32)
-            ' Tool_Basic_Info first block, in four-character fields: 0 sampling interval, 4 to 15
-            ' the three current thresholds, 16 the current conversion constant.
-            G_uiSamplingInterval = GetUInteger(strJoinValueLow.Substring(0, 4))
-            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiSamplingInterval", G_uiSamplingInterval.ToString)
-            G_uiElecThresholdLevel1to2 = GetUInteger(strJoinValueLow.Substring(4, 4))
-            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecThresholdLevel1to2", G_uiElecThresholdLevel1to2.ToString)
-            G_uiElecThresholdLevel2to3 = GetUInteger(strJoinValueLow.Substring(8, 4))
-            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecThresholdLevel2to3", G_uiElecThresholdLevel2to3.ToString)
-            G_uiElecThresholdLevel3to4 = GetUInteger(strJoinValueLow.Substring(12, 4))
-            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecThresholdLevel3to4", G_uiElecThresholdLevel3to4.ToString)
-            G_uiElecConversion = GetUInteger(strJoinValueLow.Substring(16, 4))
-            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecConversion", G_uiElecConversion.ToString)
-            If UInt64.MaxValue = G_uiSamplingInterval _
-                Or UInt64.MaxValue = G_uiElecThresholdLevel1to2 _
-                Or UInt64.MaxValue = G_uiElecThresholdLevel2to3 _
-                Or UInt64.MaxValue = G_uiElecThresholdLevel3to4 _
-                Or UInt64.MaxValue = G_uiElecConversion Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "ToolBasicInfo Decode error", String.Empty)
-                iErrFlg = 1
-            End If
-            strAscii_Left_Hi = strAns.Substring(64, 32)
-            ' The second block uses eight-character fields: 0 counter setting maximum, 8 time
-            ' setting maximum as a sample count.
-            G_uiCounterSettingMax = GetUInteger(strAscii_Left_Hi.Substring(0, 8))
-            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiCounterSettingMax", G_uiCounterSettingMax.ToString)
-            G_dTimeSettingMax = GetUInteger(strAscii_Left_Hi.Substring(8, 8))
-            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiTimeSettingMax", G_dTimeSettingMax.ToString)
-            If UInt64.MaxValue = G_uiCounterSettingMax _
-                Or G_dTimeSettingMax = -1 Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMotorDrive error", iRes.ToString)
-                iErrFlg = 1
-            End If
-            ' Converts the sample count to milliseconds using the sampling interval in
-            ' microseconds. For example, 1500 samples at 2000 us gives 1500 × 2000 × 0.001 = 3000
-            ' ms. It must run after G_uiSamplingInterval is set above.
-            G_dTimeSettingMax = G_dTimeSettingMax * G_uiSamplingInterval * 0.001
-
-            'MODEL_NOの設定
-            RalsanexForm.TextBoxModel.Text = UsbBasicInfo.G_structProductInfo.strModelNo
-            'SERIAL_NOの設定
-            RalsanexForm.TextBoxID.Text = UsbBasicInfo.G_structProductInfo.strSerialNo
-            'TOOL_NOの設定
-            RalsanexForm.TextBoxTool.Text = UsbBasicInfo.G_structProductInfo.strToolNo
-            'CTRL_NOの設定
-            RalsanexForm.TextBoxControl.Text = UsbBasicInfo.G_structProductInfo.strCtrlNo
-
-            '##########################################################################################
-            '■Motor_Drive_Infoの取得処理
-            '＊取得・設定のみで書き込みは行わない
-            '##########################################################################################
-            'Motor_Drive_Infoを取得する
-            strSendData = GetStrRequestMotorDriveInfo()
-            strAns = String.Empty
-            '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
-            'この間でエラーコードが返ってきたら終了する。
-            iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMotorDriveInfo error", iRes.ToString)
-                Return iRes
-            End If
-
-            'Motor_Drive_Infoの値を設定する
-            strJoinValueLow = strAns.Substring(32, 32)
-            strAscii_Left_Hi = strAns.Substring(64, 32)
-            ' Motor drive, time stamp, total distance and trip distance setter failures only flag
-            ' iErrFlg, so the rest of the read still runs.
-            iRes = SetMotorDrive(strJoinValueLow, strAscii_Left_Hi)
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMotorDrive error", iRes.ToString)
-                iErrFlg = 1
-            End If
-
-            '##########################################################################################
-            '■Time_Stamp_Infoの取得処理
-            '＊取得・設定のみで書き込みは行わない
-            '##########################################################################################
-            'Time_Stamp_Infoを取得する
-            strSendData = GetStrRequestTimeStampInfo()
-            strAns = String.Empty
-            '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
-            'この間でエラーコードが返ってきたら終了する。
-            iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestTimeStampInfo error", iRes.ToString)
-                Return iRes
-            End If
-
-            'Time_Stamp_Infoの値を設定する
-            strJoinValueLow = strAns.Substring(32, 32)
-            strAscii_Left_Hi = strAns.Substring(64, 32)
-            iRes = SetTimeStampInfo(strJoinValueLow)
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetTimeStampInfo error", iRes.ToString)
-                iErrFlg = 1
-            End If
-
-            '##########################################################################################
-            '■Total_Dist_Infoの取得処理
-            '＊取得・設定のみで書き込みは行わない
-            '##########################################################################################
-            'Total_Dist_Infoを取得する
-            strSendData = GetStrRequestTotalDistInfo()
-            strAns = String.Empty
-            '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
-            'この間でエラーコードが返ってきたら終了する。
-            iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestTotalDistInfo error", iRes.ToString)
-                Return iRes
-            End If
-
-            'Total_Dist_Infoの値を設定する
-            strJoinValueLow = strAns.Substring(32, 32)
-            strAscii_Left_Hi = strAns.Substring(64, 32)
-            iRes = SetStrRequestTotalDistInfo(strJoinValueLow, strAscii_Left_Hi)
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetStrRequestTotalDistInfo error", iRes.ToString)
-                iErrFlg = 1
-            End If
-
-            '##########################################################################################
-            '■Trip_Dist_Infoの取得処理
-            '＊取得・設定のみで書き込みは行わない
-            '##########################################################################################
-            'Trip_Dist_Infoを取得する
-            strSendData = GetStrRequestTripDistInfo()
-            strAns = String.Empty
-            '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
-            'この間でエラーコードが返ってきたら終了する。
-            iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestTripDistInfo error", iRes.ToString)
-                Return iRes
-            End If
-
-            'Trip_Dist_Infoの値を設定する
-            strJoinValueLow = strAns.Substring(32, 32)
-            strAscii_Left_Hi = strAns.Substring(64, 32)
-            iRes = SetStrRequestTripDistInfo(strJoinValueLow, strAscii_Left_Hi)
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetStrRequestTripDistInfo error", iRes.ToString)
-                iErrFlg = 1
-            End If
-
-            '##########################################################################################
-            '■Alarm/Maintenance/Infoの取得処理
-            '＊取得・設定のみで書き込みは行わない
-            '##########################################################################################
-            'Alarm/Maintenance/Infoを取得する
-            strSendData = GetStrRequestAlarmMaintenanceInfo()
-            strAns = String.Empty
-            '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
-            'この間でエラーコードが返ってきたら終了する。
-            iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestAlarmMaintenanceInfo error", iRes.ToString)
-                Return iRes
-            End If
-
-            'Alarm/Maintenance/Infoの値を設定する
-            strJoinValueLow = strAns.Substring(32, 32)
-            strAscii_Left_Hi = strAns.Substring(64, 32)
-            ' Unlike the counter blocks above, a setter failure here ends the read.
-            iRes = SetImpactMaintenanceInfo(strJoinValueLow, strAscii_Left_Hi)
-            If 0 <> iRes Then
-                Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetImpactMaintenanceInfo error", iRes.ToString)
                 Return iRes
             End If
 
@@ -785,6 +599,217 @@ Partial Public Class UserMode
         End Try
 
         '// Return
+        Return iRes
+    End Function
+
+    ''' <summary>
+    ''' Reads the tool basic information and the maintenance information into the UserMode
+    ''' counters that the start check (Shown) and the maintenance dialog use: UserModeRestrieveMain
+    ''' and, on connecting, UsbBasicInfoMain call it. Returns 0, or the code of the first failed
+    ''' exchange or of SetImpactMaintenanceInfo; a reply too short for the offsets throws to the
+    ''' caller's Try. The other setter failures only set iErrFlg to 1.
+    ''' </summary>
+    Public Function UserModeMaintenanceRead(ByVal MF As RalsanexForm, ByRef iErrFlg As Integer) As Integer
+        Dim Tmp As New CommonLib
+        Dim Tmp2 As New CommunicationLib
+        Dim iRes As Integer = 0
+        Dim strSendData As String = String.Empty
+        Dim strAns As String = String.Empty
+        Dim strJoinValueLow As String = String.Empty
+        Dim strAscii_Left_Hi As String = String.Empty
+
+        '##########################################################################################
+        '■Tool_Basic_Infoの取得処理
+        '＊取得・設定のみで書き込みは行わない
+        '##########################################################################################
+        'Tool_Basic_Infoを取得する
+        strSendData = GetStrRequestToolBasicInfo()
+        strAns = String.Empty
+        '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
+        'この間でエラーコードが返ってきたら終了する。
+        iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
+        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "ToolBasicInfo error", iRes.ToString)
+            Return iRes
+        End If
+
+        'Tool_Basic_Infoの値を設定する
+        strJoinValueLow = strAns.Substring(32, 32)
+        ' Tool_Basic_Info first block, in four-character fields: 0 sampling interval, 4 to 15
+        ' the three current thresholds, 16 the current conversion constant.
+        G_uiSamplingInterval = GetUInteger(strJoinValueLow.Substring(0, 4))
+        Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiSamplingInterval", G_uiSamplingInterval.ToString)
+        G_uiElecThresholdLevel1to2 = GetUInteger(strJoinValueLow.Substring(4, 4))
+        Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecThresholdLevel1to2", G_uiElecThresholdLevel1to2.ToString)
+        G_uiElecThresholdLevel2to3 = GetUInteger(strJoinValueLow.Substring(8, 4))
+        Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecThresholdLevel2to3", G_uiElecThresholdLevel2to3.ToString)
+        G_uiElecThresholdLevel3to4 = GetUInteger(strJoinValueLow.Substring(12, 4))
+        Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecThresholdLevel3to4", G_uiElecThresholdLevel3to4.ToString)
+        G_uiElecConversion = GetUInteger(strJoinValueLow.Substring(16, 4))
+        Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiElecConversion", G_uiElecConversion.ToString)
+        If UInt64.MaxValue = G_uiSamplingInterval _
+            Or UInt64.MaxValue = G_uiElecThresholdLevel1to2 _
+            Or UInt64.MaxValue = G_uiElecThresholdLevel2to3 _
+            Or UInt64.MaxValue = G_uiElecThresholdLevel3to4 _
+            Or UInt64.MaxValue = G_uiElecConversion Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "ToolBasicInfo Decode error", String.Empty)
+            iErrFlg = 1
+        End If
+        strAscii_Left_Hi = strAns.Substring(64, 32)
+        ' The second block uses eight-character fields: 0 counter setting maximum, 8 time
+        ' setting maximum as a sample count.
+        G_uiCounterSettingMax = GetUInteger(strAscii_Left_Hi.Substring(0, 8))
+        Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiCounterSettingMax", G_uiCounterSettingMax.ToString)
+        G_dTimeSettingMax = GetUInteger(strAscii_Left_Hi.Substring(8, 8))
+        Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "G_uiTimeSettingMax", G_dTimeSettingMax.ToString)
+        If UInt64.MaxValue = G_uiCounterSettingMax _
+            Or G_dTimeSettingMax = -1 Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMotorDrive error", iRes.ToString)
+            iErrFlg = 1
+        End If
+        ' Converts the sample count to milliseconds using the sampling interval in
+        ' microseconds. For example, 1500 samples at 2000 us gives 1500 × 2000 × 0.001 = 3000
+        ' ms. It must run after G_uiSamplingInterval is set above.
+        G_dTimeSettingMax = G_dTimeSettingMax * G_uiSamplingInterval * 0.001
+
+        'MODEL_NOの設定
+        RalsanexForm.TextBoxModel.Text = UsbBasicInfo.G_structProductInfo.strModelNo
+        'SERIAL_NOの設定
+        RalsanexForm.TextBoxID.Text = UsbBasicInfo.G_structProductInfo.strSerialNo
+        'TOOL_NOの設定
+        RalsanexForm.TextBoxTool.Text = UsbBasicInfo.G_structProductInfo.strToolNo
+        'CTRL_NOの設定
+        RalsanexForm.TextBoxControl.Text = UsbBasicInfo.G_structProductInfo.strCtrlNo
+
+        '##########################################################################################
+        '■Motor_Drive_Infoの取得処理
+        '＊取得・設定のみで書き込みは行わない
+        '##########################################################################################
+        'Motor_Drive_Infoを取得する
+        strSendData = GetStrRequestMotorDriveInfo()
+        strAns = String.Empty
+        '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
+        'この間でエラーコードが返ってきたら終了する。
+        iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
+        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestMotorDriveInfo error", iRes.ToString)
+            Return iRes
+        End If
+
+        'Motor_Drive_Infoの値を設定する
+        strJoinValueLow = strAns.Substring(32, 32)
+        strAscii_Left_Hi = strAns.Substring(64, 32)
+        ' Motor drive, time stamp, total distance and trip distance setter failures only flag
+        ' iErrFlg, so the rest of the read still runs.
+        iRes = SetMotorDrive(strJoinValueLow, strAscii_Left_Hi)
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMotorDrive error", iRes.ToString)
+            iErrFlg = 1
+        End If
+
+        '##########################################################################################
+        '■Time_Stamp_Infoの取得処理
+        '＊取得・設定のみで書き込みは行わない
+        '##########################################################################################
+        'Time_Stamp_Infoを取得する
+        strSendData = GetStrRequestTimeStampInfo()
+        strAns = String.Empty
+        '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
+        'この間でエラーコードが返ってきたら終了する。
+        iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
+        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestTimeStampInfo error", iRes.ToString)
+            Return iRes
+        End If
+
+        'Time_Stamp_Infoの値を設定する
+        strJoinValueLow = strAns.Substring(32, 32)
+        strAscii_Left_Hi = strAns.Substring(64, 32)
+        iRes = SetTimeStampInfo(strJoinValueLow)
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetTimeStampInfo error", iRes.ToString)
+            iErrFlg = 1
+        End If
+
+        '##########################################################################################
+        '■Total_Dist_Infoの取得処理
+        '＊取得・設定のみで書き込みは行わない
+        '##########################################################################################
+        'Total_Dist_Infoを取得する
+        strSendData = GetStrRequestTotalDistInfo()
+        strAns = String.Empty
+        '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
+        'この間でエラーコードが返ってきたら終了する。
+        iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
+        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestTotalDistInfo error", iRes.ToString)
+            Return iRes
+        End If
+
+        'Total_Dist_Infoの値を設定する
+        strJoinValueLow = strAns.Substring(32, 32)
+        strAscii_Left_Hi = strAns.Substring(64, 32)
+        iRes = SetStrRequestTotalDistInfo(strJoinValueLow, strAscii_Left_Hi)
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetStrRequestTotalDistInfo error", iRes.ToString)
+            iErrFlg = 1
+        End If
+
+        '##########################################################################################
+        '■Trip_Dist_Infoの取得処理
+        '＊取得・設定のみで書き込みは行わない
+        '##########################################################################################
+        'Trip_Dist_Infoを取得する
+        strSendData = GetStrRequestTripDistInfo()
+        strAns = String.Empty
+        '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
+        'この間でエラーコードが返ってきたら終了する。
+        iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
+        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestTripDistInfo error", iRes.ToString)
+            Return iRes
+        End If
+
+        'Trip_Dist_Infoの値を設定する
+        strJoinValueLow = strAns.Substring(32, 32)
+        strAscii_Left_Hi = strAns.Substring(64, 32)
+        iRes = SetStrRequestTripDistInfo(strJoinValueLow, strAscii_Left_Hi)
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetStrRequestTripDistInfo error", iRes.ToString)
+            iErrFlg = 1
+        End If
+
+        '##########################################################################################
+        '■Alarm/Maintenance/Infoの取得処理
+        '＊取得・設定のみで書き込みは行わない
+        '##########################################################################################
+        'Alarm/Maintenance/Infoを取得する
+        strSendData = GetStrRequestAlarmMaintenanceInfo()
+        strAns = String.Empty
+        '取得したい情報に対する送信コマンドの作成が終わったら下記のメソッドで送信コマンドを送り結果は変数ansで返ってくる
+        'この間でエラーコードが返ってきたら終了する。
+        iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
+        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "GetStrRequestAlarmMaintenanceInfo error", iRes.ToString)
+            Return iRes
+        End If
+
+        'Alarm/Maintenance/Infoの値を設定する
+        strJoinValueLow = strAns.Substring(32, 32)
+        strAscii_Left_Hi = strAns.Substring(64, 32)
+        ' Unlike the counter blocks above, a setter failure here ends the read.
+        iRes = SetImpactMaintenanceInfo(strJoinValueLow, strAscii_Left_Hi)
+        If 0 <> iRes Then
+            Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetImpactMaintenanceInfo error", iRes.ToString)
+            Return iRes
+        End If
+
         Return iRes
     End Function
 

@@ -54,6 +54,32 @@ Public Class ConnectTests
     End Sub
 
     <Fact>
+    Public Sub StartChecksTheMaintenanceCountersThatConnectingRead()
+        Dim start = Sub()
+                        Dim f = MainForm()
+                        Connect(f)
+                        GetType(Form).GetMethod("OnShown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+                    End Sub
+        ' factory tool: its maintenance count settings are off
+        ToolStandIn.Reset()
+        Assert.DoesNotContain(Res.MSG_INFO_MAINTENANCE, Dialogs.Run(start))
+        ' drive count alarm on (AA) at 200, which the trip count 200 has reached
+        ToolStandIn.Control("reset", "set 0407=AA1111FFFFFFFFFFFFFFFFFFFFFFFFFF", "set 0408=C8000000C0D40100A0860100C0D40100")
+        Assert.Equal({Res.MSG_INFO_MAINTENANCE}, Dialogs.Run(start))
+        Dim strShown As String = Nothing
+        Dialogs.Answer(Function(d)
+                           Dim m = TryCast(d, MaintenanceInfomation)
+                           If m Is Nothing Then Return False
+                           strShown = m.TextBoxMITripTrigger.Text & "/" & m.TextBoxMITriggerAlarmCounter.Text
+                           m.Close()
+                           Return True
+                       End Function)
+        Dialogs.Run(Sub() MainForm().ButtonMaintenance.PerformClick())
+        ToolStandIn.Reset()
+        Assert.Equal("200/200", strShown)
+    End Sub
+
+    <Fact>
     Public Sub NumbersReadBackAsTheirWritersSendThem()
         Dim objUsb As New UsbBasicInfo
         Dim objUserMode As New UserMode

@@ -38,4 +38,31 @@ Public Class StartTests
         Assert.Empty(texts)
     End Sub
 
+    <Fact>
+    Public Sub StartChecksTheMaintenanceCountersThatConnectingRead()
+        Dim startShown = Sub() GetType(Form).GetMethod("OnShown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Start(), {EventArgs.Empty})
+        Dim expected As String = Nothing
+        ' factory tool: its count and time alarms are off
+        Dim texts = Dialogs.Run(Sub()
+                                    ToolStandIn.Reset()
+                                    startShown()
+                                    expected = NewCalsaFen.My.Resources.MSG_INFO_MAINTENANCE
+                                End Sub)
+        Assert.DoesNotContain(expected, texts)
+        ' drive count alarm on (AAAA, AAAA) at 200, which the trip count 200 has reached
+        ToolStandIn.Control("reset", "set 002A=AAAAAAAAC8000000C0D40100FFFFFFFF")
+        Assert.Equal({expected}, Dialogs.Run(startShown))
+        Dim shown As String = Nothing
+        Dialogs.Answer(Function(d)
+                           Dim mi = TryCast(d, MaintenanceInfomation)
+                           If mi Is Nothing Then Return False
+                           shown = mi.TextBoxMITripTrigger.Text & "/" & mi.TextBoxMCAlarmCounter.Text
+                           mi.DialogResult = DialogResult.OK
+                           Return True
+                       End Function)
+        Dialogs.Run(Sub() MainForm().ButtonMaintenance.PerformClick())
+        ToolStandIn.Reset()
+        Assert.Equal("200/200", shown)
+    End Sub
+
 End Class
