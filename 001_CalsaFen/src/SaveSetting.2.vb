@@ -1201,43 +1201,43 @@ Partial Public Class SaveSetting
             SetKeyValue("COUNTERCLOCKWISE", "WaitCondition", strSend, configFile)
 
             'CCW 1stSpeed
-            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCW1stSpeed.Value)
+            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCCW1stSpeed.Value)
             ' Same truncation, gear scaling and half-to-even rounding as the clockwise speeds.
             ui1stValue = Math.Round(ui1stValue * dGearRation)
             SetKeyValue("COUNTERCLOCKWISE", "1stSpeed", ui1stValue.ToString(), configFile)
 
             'CCW 2ndSpeed
-            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCW2ndSpeed.Value)
+            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCCW2ndSpeed.Value)
             ' Same gear scaling and rounding as the first counter-clockwise speed.
             ui1stValue = Math.Round(ui1stValue * dGearRation)
             SetKeyValue("COUNTERCLOCKWISE", "2ndSpeed", ui1stValue.ToString(), configFile)
 
             'CCW 3rdSpeed
-            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCW3rdSpeed.Value)
+            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCCW3rdSpeed.Value)
             ' Truncate, scale by dGearRation, round half to even.
             ui1stValue = Math.Round(ui1stValue * dGearRation)
             SetKeyValue("COUNTERCLOCKWISE", "3rdSpeed", ui1stValue.ToString(), configFile)
 
             'CCW 4thSpeed
-            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCW4thSpeed.Value)
+            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCCW4thSpeed.Value)
             ' Same conversion. Out-of-range results throw into the Catch.
             ui1stValue = Math.Round(ui1stValue * dGearRation)
             SetKeyValue("COUNTERCLOCKWISE", "4thSpeed", ui1stValue.ToString(), configFile)
 
             'CCW 5thSpeed
-            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCW5thSpeed.Value)
+            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCCW5thSpeed.Value)
             ' Same conversion as the other counter-clockwise speeds.
             ui1stValue = Math.Round(ui1stValue * dGearRation)
             SetKeyValue("COUNTERCLOCKWISE", "5thSpeed", ui1stValue.ToString(), configFile)
 
             'CCW 6thSpeed
-            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCW6thSpeed.Value)
+            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCCW6thSpeed.Value)
             ' Same conversion as the other counter-clockwise speeds.
             ui1stValue = Math.Round(ui1stValue * dGearRation)
             SetKeyValue("COUNTERCLOCKWISE", "6thSpeed", ui1stValue.ToString(), configFile)
 
             'CCW 7thSpeed
-            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCW7thSpeed.Value)
+            ui1stValue = Decimal.ToUInt32(RalsanexForm.NumericUpDownCCW7thSpeed.Value)
             ' Same conversion as the other counter-clockwise speeds.
             ui1stValue = Math.Round(ui1stValue * dGearRation)
             SetKeyValue("COUNTERCLOCKWISE", "7thSpeed", ui1stValue.ToString(), configFile)

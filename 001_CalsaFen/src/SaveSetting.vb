@@ -72,7 +72,13 @@ Partial Public Class SaveSetting
                                 ' dialog's full path is written, not the text box values. On
                                 ' Cancel nothing is written and the form stays open.
                                 strFilename = objSaveFileDlg.FileName 'Of location and filename 
+                                ' The Valid keys follow the main form's combos' Enabled, and Mono
+                                ' disables the owner of this modal dialog (its controls then read
+                                ' Enabled = False): the main form is enabled for the save only.
+                                Dim bMainEnabled As Boolean = RalsanexForm.Enabled
+                                RalsanexForm.Enabled = True
                                 iStatus = SaveToolData(strFilename)   'Data Output 
+                                RalsanexForm.Enabled = bMainEnabled
                                 ' Success or failure is read from G_iErrorFlg, not from iStatus;
                                 ' any nonzero value counts as failure.
                                 If G_iErrorFlg Then      ' Error

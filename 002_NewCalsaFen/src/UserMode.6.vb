@@ -244,6 +244,12 @@ Partial Public Class UserMode
             SetConditionRange(MF.NumericPrePhaseSRe, MF.ComboBoxPreConditionRe.Text, G_uiPrePhaseangleMAX, G_dPrePhasetimeMAX)
             SetConditionRange(MF.NumericPostPhaseSFw, MF.ComboBoxPostConditionFw.Text, G_uiPostPhaseangleMAX, G_dPostPhasetimeMAX)
             SetConditionRange(MF.NumericPostPhaseSRe, MF.ComboBoxPostConditionRe.Text, G_uiPostPhaseangleMAX, G_dPostPhasetimeMAX)
+            ' A load from a file has the after-loose limits too; a read from the tool has them only
+            ' later, and SetRotationMaxMin3 sets these fields again.
+            SetSpeedRange(MF.NumericLooseMinFw, G_AfterLooseSpeedMax, G_AfterLooseSpeedMin)
+            SetSpeedRange(MF.NumericLooseMinRe, G_AfterLooseSpeedMax, G_AfterLooseSpeedMin)
+            SetConditionRange(MF.NumericLooseSFw, MF.ComboBoxLooseConditionFw.Text, G_uiAfterlooseangleMAX, G_dAfterloosetimeMAX)
+            SetConditionRange(MF.NumericLooseSRe, MF.ComboBoxLooseConditionRe.Text, G_uiAfterlooseangleMAX, G_dAfterloosetimeMAX)
         Catch ex As Exception
             CommonLibFunc.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, String.Empty)
             Return -1

@@ -162,4 +162,39 @@ Public Class SettingsFileTests
         Assert.Equal({True, True}, bOpen)
     End Sub
 
+    <Fact>
+    Public Sub SaveWritesTheValidFlagsAndTheReverseSpeedsOfTheForm()
+        Dim f As RalsanexForm = Nothing
+        Dim s As SaveSetting = Nothing
+        Dim strName As String = "SettingsFileTests_save"
+        Dim ccw As NumericUpDown() = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    ToolStandIn.Reset()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    ccw = {f.NumericUpDownCCW1stSpeed, f.NumericUpDownCCW2ndSpeed, f.NumericUpDownCCW3rdSpeed, f.NumericUpDownCCW4thSpeed,
+                                           f.NumericUpDownCCW5thSpeed, f.NumericUpDownCCW6thSpeed, f.NumericUpDownCCW7thSpeed}
+                                    ' Reverse speeds other than the forward ones.
+                                    For Each n In ccw
+                                        n.Value = n.Minimum
+                                    Next
+                                    OnDialog(Of SaveSetting)(Sub(d)
+                                                                 s = d
+                                                                 d.TextBoxSSFilename.Text = strName
+                                                                 d.CheckBoxSetDateTime.Checked = False
+                                                                 d.ButtonSSOK.PerformClick()
+                                                             End Sub)
+                                    AnswerFileDialog()
+                                    f.ButtonSavesettings.PerformClick()
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
+        Dim strFile As String = DataFile(f, strName)
+        ' The combos were enabled, so no valid flag says "66".
+        Assert.DoesNotContain("66", {"LightingValid", "BuzzerValid", "BrakeValid", "AllowedValid", "ScrewValid"}.Select(Function(k) s.GetKeyValue("COMMON", k, strFile)))
+        ' Gear ratio 1.00: the file holds the reverse speeds as shown.
+        Assert.Equal(ccw.Select(Function(n) CStr(n.Value)), {"1st", "2nd", "3rd", "4th", "5th", "6th", "7th"}.Select(Function(k) s.GetKeyValue("COUNTERCLOCKWISE", k & "Speed", strFile)))
+        File.Delete(strFile)
+    End Sub
+
 End Class

@@ -141,4 +141,78 @@ Public Class SettingsFileTests
         Assert.Equal({Resources.MSG_ERR_INI_FILE_READ}, texts.Skip(1))
     End Sub
 
+    ''' <summary>Saves the settings as strName through the Save button and its dialogs; returns the Save dialog.</summary>
+    Private Shared Function Save(f As RalsanexForm, strName As String) As SaveSetting
+        Dim s As SaveSetting = Nothing
+        File.Delete(DataFile(f, strName))
+        OnDialog(Of SaveSetting)(Sub(d)
+                                     s = d
+                                     d.TextBoxSSFilename.Text = strName
+                                     d.CheckBoxSetDateTime.Checked = False
+                                     d.ButtonSSOK.PerformClick()
+                                 End Sub)
+        Dialogs.Answer(Function(d)
+                           Dim b = AllControls(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save")
+                           d.BeginInvoke(Sub() b.PerformClick())
+                           Return True
+                       End Function)
+        f.ButtonSavesettings.PerformClick()
+        Return s
+    End Function
+
+    <Fact>
+    Public Sub SaveWritesTheValidFlagsOfTheEnabledCombos()
+        ToolStandIn.Control("reset", PECULIAR)
+        Dim f As RalsanexForm = Nothing
+        Dim s As SaveSetting = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    s = Save(f, "SettingsFileTests_valid")
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
+        ' The tool has every common setting valid, so no valid flag says "66".
+        Dim strFile As String = DataFile(f, "SettingsFileTests_valid")
+        Assert.DoesNotContain("66", {RalsanexForm.KEY_LIGHTING_VALID_STRING, RalsanexForm.KEY_BUZZER_VALID_STRING, RalsanexForm.KEY_VARIABLE_SPEED_VALID_STRING, RalsanexForm.KEY_ALLOWED_VALID_STRING,
+                                     RalsanexForm.KEY_SCREW_VALID_STRING, RalsanexForm.KEY_INDICATE_TIMING_VALID_STRING, RalsanexForm.KEY_ONLINE_VALID_STRING}.Select(Function(k) s.GetKeyValue(RalsanexForm.SECTION_COMMON_STRING, k, strFile)))
+        File.Delete(strFile)
+    End Sub
+
+    <Fact>
+    Public Sub LoadWithoutTheToolTakesTheLimitsOfTheFile()
+        ToolStandIn.Control("reset", PECULIAR)
+        Dim f As RalsanexForm = Nothing
+        Dim strName As String = "SettingsFileTests_offline"
+        Dim saved As Decimal() = Nothing
+        Dialogs.Run(Sub()
+                        f = MainForm()
+                        f.ButtonRestrieve.PerformClick()
+                        Save(f, strName)
+                        saved = {f.NumericLooseMinFw.Value, f.NumericTorqueRe.Value, f.NumericLooseMinRe.Value, f.NumericDetectCancelRe.Value}
+                    End Sub)
+        Check()
+        ' The program started again with no tool answering: its form has no limits from the tool.
+        ToolStandIn.Control("mode silent")
+        Dim loaded As Decimal() = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    f.Dispose()
+                                    f = MainForm()
+                                    OnDialog(Of ModelList)(Sub(m)
+                                                               Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = strName)
+                                                               m.DataGridViewML.CurrentCell = row.Cells(0)
+                                                               m.ButtonMLSelect.PerformClick()
+                                                           End Sub)
+                                    f.ButtonViewdata.PerformClick()
+                                    loaded = {f.NumericLooseMinFw.Value, f.NumericTorqueRe.Value, f.NumericLooseMinRe.Value, f.NumericDetectCancelRe.Value}
+                                    ' The next test starts the program again, with the tool.
+                                    f.Dispose()
+                                End Sub)
+        Check()
+        ToolStandIn.Reset()
+        Assert.Equal({Resources.MSG_INFO_FILE_READ_COMPLETE}, texts.Skip(1))
+        Assert.Equal(saved, loaded)
+        File.Delete(DataFile(f, strName))
+    End Sub
+
 End Class
