@@ -56,6 +56,12 @@ for _ in $(seq 200); do
 done
 [ -e "$TOOL_PORT" ] || { echo "$0: the tool stand-in did not start (see $log)" >&2; exit 1; }
 
+# Stands in for the installer, which creates CalsaFen's config folder (SaveApp.ini, Change Software
+# Version) under the application-data folder; the program only names it.
+if [ "${cmd[0]}" = mono ] && [ "$(basename "${cmd[1]:-}")" = CalsaFen.exe ]; then
+  mkdir -p "${XDG_CONFIG_HOME:-$HOME/.config}/Ralsanex Corporation/CalsaFen/config"
+fi
+
 export LD_PRELOAD=$native/libwinstubs.so${LD_PRELOAD:+:$LD_PRELOAD}
 export LD_LIBRARY_PATH=$native${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}
 export MONO_IOMAP=all

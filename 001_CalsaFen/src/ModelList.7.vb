@@ -257,6 +257,7 @@ Partial Public Class ModelList
             ' later Leave of the path box reloads once more.
             Call SetModelList(String.Empty)
         End If
+        objDialog.Dispose()
 
     End Sub
 

@@ -144,6 +144,7 @@ Partial Public Class RalsanexForm
                                 ' empty args. The form is still disabled at this point.
                                 Call ChangeAppToolStripMenuItem_Click(Me, EventArgs.Empty)
                             End If
+                            frmChangeApp.Dispose()
                         ElseIf (4 = iRet) Then
                             MessageBox.Show(My.Resources.MSG_ERR_VERSION_MISMATCH, _
                                             My.Resources.MSG_TITLE, MessageBoxButtons.OK)

@@ -36,6 +36,7 @@ Partial Public Class RalsanexForm
             If ChangeApp.ShowDialog = DialogResult.OK Then
                 Me.ChangeAppToolStripMenuItem_Click(Me, EventArgs.Empty)
             End If
+            ChangeApp.Dispose()
         End If
 
         ''メンテナンス要求チェック
@@ -408,6 +409,7 @@ Partial Public Class RalsanexForm
                         Else
                             Me.g_ChangeAppFlg = False
                         End If
+                        ChangeApp.Dispose()
 
 
                     ElseIf 4 = iRet Then
@@ -479,6 +481,7 @@ Partial Public Class RalsanexForm
                 If modelNoBox.ShowDialog = DialogResult.OK Then
                     ButtonRestrieve_Click(Me, EventArgs.Empty)
                 End If
+                modelNoBox.Dispose()
             End If
         End If
 
@@ -528,6 +531,7 @@ Partial Public Class RalsanexForm
         modelList.StartPosition = FormStartPosition.CenterParent
         ' ShowDialog blocks, so g_RestrieveFlg is True exactly while the list is open.
         modelList.ShowDialog()
+        modelList.Dispose()
 
         ''メンテナンス中でないよう
         Me.g_RestrieveFlg = False

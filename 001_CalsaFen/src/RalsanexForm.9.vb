@@ -116,6 +116,7 @@ Partial Public Class RalsanexForm
                         '確認ボタン押下時の処理を行う
                         ChangeAppToolStripMenuItem_Click(Me, EventArgs.Empty)
                     End If
+                    objChangeApp.Dispose()
                 ElseIf 4 = iRecvRslt Then
                     MessageBox.Show(My.Resources.MSG_ERR_VERSION_MISMATCH, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
                 ElseIf 5 = iRecvRslt Then
@@ -183,6 +184,7 @@ Partial Public Class RalsanexForm
         SaveSettingFm.StartPosition = FormStartPosition.CenterParent
 
         SaveSettingFm.ShowDialog()
+        SaveSettingFm.Dispose()
 
     End Sub
 
@@ -270,6 +272,7 @@ Partial Public Class RalsanexForm
                                 '確認ボタン押下時の処理を行う
                                 ChangeAppToolStripMenuItem_Click(Me, EventArgs.Empty)
                             End If
+                            objChangeApp.Dispose()
                         ElseIf 4 = iRecvRslt Then
                             MessageBox.Show(My.Resources.MSG_ERR_VERSION_MISMATCH, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
                         ElseIf 5 = iRecvRslt Then

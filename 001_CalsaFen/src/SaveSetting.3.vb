@@ -123,6 +123,7 @@ Partial Public Class SaveSetting
                 End If
             End If
         End If
+        fbd.Dispose()
     End Sub
 
     ''' <summary>

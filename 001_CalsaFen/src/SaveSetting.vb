@@ -109,6 +109,7 @@ Partial Public Class SaveSetting
             objCommCls.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "File Path Empty", String.Empty)
             Me.Close()
         End If
+        objSaveFileDlg.Dispose()
     End Sub
 
 End Class

@@ -398,6 +398,7 @@ Partial Public Class RalsanexForm
                     If (f.ShowDialog() = DialogResult.OK) Then
                         ButtonRestrieve_Click(Me, EventArgs.Empty)
                     End If
+                    f.Dispose()
                 End If
             End If
         End If
@@ -440,6 +441,7 @@ Partial Public Class RalsanexForm
         objModelList.StartPosition = FormStartPosition.CenterParent
         ' The list dialog opens whether or not any file matched.
         objModelList.ShowDialog()
+        objModelList.Dispose()
     End Sub
 
     ''' <summary>

@@ -165,6 +165,7 @@ Partial Public Class RalsanexForm
         Dim saveForm As New SaveSetting(Me)
         saveForm.StartPosition = FormStartPosition.CenterParent
         saveForm.ShowDialog()
+        saveForm.Dispose()
     End Sub
 
     ''' <summary>

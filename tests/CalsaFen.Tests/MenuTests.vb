@@ -136,4 +136,22 @@ Public Class MenuTests
         Assert.True(f.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub UnchangedSettingsKeepTheirDefaultsAfterExit()
+        Ui.Run(Sub()
+                   Dim f = MainForm()
+                   ' A first start: no user.config (its path is internal to Mono's settings provider) and
+                   ' no setting assigned.
+                   Dim tProvider = GetType(Configuration.SettingsProvider).Assembly.GetType("System.Configuration.CustomizableFileSettingsProvider")
+                   File.Delete(CStr(tProvider.GetProperty("UserLocalFullPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)))
+                   MySettings.Default.Reload()
+                   ' Start-up sets the language; exit saves the settings, the next start reads them.
+                   f.EToolStripMenuItem.PerformClick()
+                   MySettings.Default.Save()
+                   MySettings.Default.Reload()
+                   Assert.Equal("0000", MySettings.Default.SecurityPass)
+                   Assert.Equal("default", MySettings.Default.DataFilePath)
+               End Sub)
+    End Sub
+
 End Class

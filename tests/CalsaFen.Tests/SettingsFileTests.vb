@@ -5,7 +5,6 @@ Imports CalsaFen.My.Resources
 Public Class SettingsFileTests
 
     Private Shared Failure As Exception
-    Private Shared ReadOnly Opened As New List(Of Form)
 
     ''' <summary>
     ''' Runs act on the next dialog of type T from that dialog's own message loop. A failure closes
@@ -14,7 +13,6 @@ Public Class SettingsFileTests
     Private Shared Sub OnDialog(Of T As Form)(act As Action(Of T))
         Dialogs.Answer(Function(d)
                            If Not TypeOf d Is T Then Return False
-                           Opened.Add(d)
                            d.BeginInvoke(Sub()
                                              Try
                                                  act(CType(d, T))
@@ -27,15 +25,10 @@ Public Class SettingsFileTests
                        End Function)
     End Sub
 
-    ''' <summary>
-    ''' Disposes the dialogs the program leaves to the collector (under Mono a finalized form still
-    ''' detaches from its owner, off the UI thread), then throws a failure of OnDialog again.
-    ''' </summary>
+    ''' <summary>Throws a failure of OnDialog again.</summary>
     Private Shared Sub Check()
         Dim ex = Failure
         Failure = Nothing
-        Ui.Run(Sub() Opened.ForEach(Sub(d) d.Dispose()))
-        Opened.Clear()
         If ex IsNot Nothing Then Throw New Exception(ex.Message, ex)
     End Sub
 

@@ -8,7 +8,6 @@ Public Class SettingsFileTests
     Private Const PECULIAR As String = "set 0060=6801 0100 0A00 0100 6400 FFFFFFFFFFFF"
 
     Private Shared Failure As Exception
-    Private Shared ReadOnly Opened As New List(Of Form)
 
     ''' <summary>
     ''' Runs act on the next dialog of type T from that dialog's own message loop. A failure closes
@@ -17,7 +16,6 @@ Public Class SettingsFileTests
     Private Shared Sub OnDialog(Of T As Form)(act As Action(Of T))
         Dialogs.Answer(Function(d)
                            If Not TypeOf d Is T Then Return False
-                           Opened.Add(d)
                            d.BeginInvoke(Sub()
                                              Try
                                                  act(CType(d, T))
@@ -30,15 +28,10 @@ Public Class SettingsFileTests
                        End Function)
     End Sub
 
-    ''' <summary>
-    ''' Disposes the dialogs the program leaves to the collector (under Mono a finalized form still
-    ''' detaches from its owner, off the UI thread), then throws a failure of OnDialog again.
-    ''' </summary>
+    ''' <summary>Throws a failure of OnDialog again.</summary>
     Private Shared Sub Check()
         Dim ex = Failure
         Failure = Nothing
-        Ui.Run(Sub() Opened.ForEach(Sub(d) d.Dispose()))
-        Opened.Clear()
         If ex IsNot Nothing Then Throw New Exception(ex.Message, ex)
     End Sub
 
@@ -139,6 +132,25 @@ Public Class SettingsFileTests
         Check()
         File.Delete(DataFile(f, "SettingsFileTests_empty"))
         Assert.Equal({Resources.MSG_ERR_INI_FILE_READ}, texts.Skip(1))
+    End Sub
+
+    <Fact>
+    Public Sub ClosedSaveDialogIsDisposed()
+        Dim save As Form = Nothing
+        Dialogs.Run(Sub()
+                        Dim f = MainForm()
+                        f.ButtonSavesettings.Enabled = True
+                        Dialogs.Answer(Function(d)
+                                           save = d
+                                           d.BeginInvoke(Sub() d.Close())
+                                           Return True
+                                       End Function)
+                        f.ButtonSavesettings.PerformClick()
+                    End Sub)
+        ' Left to the collector, a dialog shown with an owner ends the program: Mono's finalizer
+        ' disposes it off the UI thread, and the layout that follows throws.
+        Assert.IsType(Of SaveSetting)(save)
+        Assert.True(save.IsDisposed)
     End Sub
 
 End Class
