@@ -152,3 +152,15 @@ Public Module ToolStandIn
         Control("reset", "mode normal")
     End Sub
 End Module
+
+Public Module StartSettings
+    ''' <summary>
+    ''' Gives each setting its default. Mono's Reset keeps a user.config into which an earlier run wrote
+    ''' empty values, so Reset alone does not start a run from the defaults.
+    ''' </summary>
+    Public Sub Defaults(s As Configuration.ApplicationSettingsBase)
+        For Each p As Configuration.SettingsProperty In s.Properties
+            s(p.Name) = Convert.ChangeType(p.DefaultValue, p.PropertyType)
+        Next
+    End Sub
+End Module

@@ -10,7 +10,7 @@ Public Module Program
         Dim f As RalsanexForm = CalsaFen.My.MyProject.Forms.RalsanexForm
         If Not f.Visible Then
             ' Each run starts from the default settings, whatever an earlier run kept.
-            If Not Started Then CalsaFen.My.MySettings.Default.Reset()
+            If Not Started Then StartSettings.Defaults(CalsaFen.My.MySettings.Default)
             Started = True
             f.Show()
             Ui.Pump()
