@@ -62,6 +62,21 @@ Public Class SettingsFileTests
         Return Path.Combine(f.G_strFilePath.Replace("\", "/"), strName)
     End Function
 
+    ''' <summary>Saves the settings as strName through the Save button and its dialogs; returns the Save dialog.</summary>
+    Private Shared Function Save(f As RalsanexForm, strName As String) As SaveSetting
+        Dim s As SaveSetting = Nothing
+        File.Delete(DataFile(f, strName))
+        OnDialog(Of SaveSetting)(Sub(d)
+                                     s = d
+                                     d.TextBoxSSFilename.Text = strName
+                                     d.CheckBoxSetDateTime.Checked = False
+                                     d.ButtonSSOK.PerformClick()
+                                 End Sub)
+        AnswerFileDialog()
+        f.ButtonSavesettings.PerformClick()
+        Return s
+    End Function
+
     <Fact>
     Public Sub SavedSettingsLoadBackIntoTheForm()
         Dim f As RalsanexForm = Nothing
@@ -69,18 +84,10 @@ Public Class SettingsFileTests
         Dim texts = Dialogs.Run(Sub()
                                     ToolStandIn.Reset()
                                     f = MainForm()
-                                    File.Delete(DataFile(f, strName))
                                     f.ButtonRestrieve.PerformClick()
                                     f.NumericUpDownRetriggerDelay.Value = f.NumericUpDownRetriggerDelay.Maximum
                                     f.ComboBoxBuzzer.Text = f.LIST_ITEM_OFF
-
-                                    OnDialog(Of SaveSetting)(Sub(s)
-                                                                 s.TextBoxSSFilename.Text = strName
-                                                                 s.CheckBoxSetDateTime.Checked = False
-                                                                 s.ButtonSSOK.PerformClick()
-                                                             End Sub)
-                                    AnswerFileDialog()
-                                    f.ButtonSavesettings.PerformClick()
+                                    Save(f, strName)
                                 End Sub)
         Check()
         Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
@@ -171,14 +178,7 @@ Public Class SettingsFileTests
                                     For Each n In ccw
                                         n.Value = n.Minimum
                                     Next
-                                    OnDialog(Of SaveSetting)(Sub(d)
-                                                                 s = d
-                                                                 d.TextBoxSSFilename.Text = strName
-                                                                 d.CheckBoxSetDateTime.Checked = False
-                                                                 d.ButtonSSOK.PerformClick()
-                                                             End Sub)
-                                    AnswerFileDialog()
-                                    f.ButtonSavesettings.PerformClick()
+                                    s = Save(f, strName)
                                 End Sub)
         Check()
         Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)

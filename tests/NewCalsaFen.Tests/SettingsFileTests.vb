@@ -43,6 +43,35 @@ Public Class SettingsFileTests
         Return Path.Combine(f.G_strFilePath.Replace("\", "/"), strName)
     End Function
 
+    ''' <summary>Saves the settings as strName through the Save button and its dialogs; returns the Save dialog.</summary>
+    Private Shared Function Save(f As RalsanexForm, strName As String) As SaveSetting
+        Dim s As SaveSetting = Nothing
+        File.Delete(DataFile(f, strName))
+        OnDialog(Of SaveSetting)(Sub(d)
+                                     s = d
+                                     d.TextBoxSSFilename.Text = strName
+                                     d.CheckBoxSetDateTime.Checked = False
+                                     d.ButtonSSOK.PerformClick()
+                                 End Sub)
+        Dialogs.Answer(Function(d)
+                           Dim b = AllControls(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save")
+                           d.BeginInvoke(Sub() b.PerformClick())
+                           Return True
+                       End Function)
+        f.ButtonSavesettings.PerformClick()
+        Return s
+    End Function
+
+    ''' <summary>Loads the settings file strName through the Load button and the model list.</summary>
+    Private Shared Sub Load(f As RalsanexForm, strName As String)
+        OnDialog(Of ModelList)(Sub(m)
+                                   Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = strName)
+                                   m.DataGridViewML.CurrentCell = row.Cells(0)
+                                   m.ButtonMLSelect.PerformClick()
+                               End Sub)
+        f.ButtonViewdata.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub SavedSettingsLoadBackIntoTheForm()
         ToolStandIn.Control("reset", PECULIAR)
@@ -50,25 +79,12 @@ Public Class SettingsFileTests
         Dim strName As String = "SettingsFileTests_roundtrip"
         Dim texts = Dialogs.Run(Sub()
                                     f = MainForm()
-                                    File.Delete(DataFile(f, strName))
                                     f.ButtonRestrieve.PerformClick()
                                     f.NumericTorqueFw.Value = 11
                                     f.ComboBoxLighting.Text = f.LIST_ITEM_DIM
                                     f.CheckBoxPrePhaseFw.Checked = True
                                     f.NumericWorkableLimitTimeRe.Value = 20
-
-                                    OnDialog(Of SaveSetting)(Sub(s)
-                                                                 s.TextBoxSSFilename.Text = strName
-                                                                 s.CheckBoxSetDateTime.Checked = False
-                                                                 s.ButtonSSOK.PerformClick()
-                                                             End Sub)
-                                    ' The file dialog saves into the folder it shows.
-                                    Dialogs.Answer(Function(d)
-                                                       Dim b = AllControls(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save")
-                                                       d.BeginInvoke(Sub() b.PerformClick())
-                                                       Return True
-                                                   End Function)
-                                    f.ButtonSavesettings.PerformClick()
+                                    Save(f, strName)
                                 End Sub)
         Check()
         Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
@@ -78,12 +94,7 @@ Public Class SettingsFileTests
                                 f.ComboBoxLighting.Text = f.LIST_ITEM_BRIGHT
                                 f.CheckBoxPrePhaseFw.Checked = False
                                 f.NumericWorkableLimitTimeRe.Value = 10
-                                OnDialog(Of ModelList)(Sub(m)
-                                                           Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = strName)
-                                                           m.DataGridViewML.CurrentCell = row.Cells(0)
-                                                           m.ButtonMLSelect.PerformClick()
-                                                       End Sub)
-                                f.ButtonViewdata.PerformClick()
+                                Load(f, strName)
                             End Sub)
         Check()
         Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
@@ -122,36 +133,12 @@ Public Class SettingsFileTests
         Dim texts = Dialogs.Run(Sub()
                                     f = MainForm()
                                     File.WriteAllText(DataFile(f, "SettingsFileTests_empty"), "[PRODUCT]" & vbLf & RalsanexForm.KEY_MODEL_NO_STRING & "=" & "RX-EC2500" & vbLf)
-                                    OnDialog(Of ModelList)(Sub(m)
-                                                               Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "SettingsFileTests_empty")
-                                                               m.DataGridViewML.CurrentCell = row.Cells(0)
-                                                               m.ButtonMLSelect.PerformClick()
-                                                           End Sub)
-                                    f.ButtonViewdata.PerformClick()
+                                    Load(f, "SettingsFileTests_empty")
                                 End Sub)
         Check()
         File.Delete(DataFile(f, "SettingsFileTests_empty"))
         Assert.Equal({Resources.MSG_ERR_INI_FILE_READ}, texts.Skip(1))
     End Sub
-
-    ''' <summary>Saves the settings as strName through the Save button and its dialogs; returns the Save dialog.</summary>
-    Private Shared Function Save(f As RalsanexForm, strName As String) As SaveSetting
-        Dim s As SaveSetting = Nothing
-        File.Delete(DataFile(f, strName))
-        OnDialog(Of SaveSetting)(Sub(d)
-                                     s = d
-                                     d.TextBoxSSFilename.Text = strName
-                                     d.CheckBoxSetDateTime.Checked = False
-                                     d.ButtonSSOK.PerformClick()
-                                 End Sub)
-        Dialogs.Answer(Function(d)
-                           Dim b = AllControls(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Save")
-                           d.BeginInvoke(Sub() b.PerformClick())
-                           Return True
-                       End Function)
-        f.ButtonSavesettings.PerformClick()
-        Return s
-    End Function
 
     <Fact>
     Public Sub SaveWritesTheValidFlagsOfTheEnabledCombos()
@@ -191,12 +178,7 @@ Public Class SettingsFileTests
         Dim texts = Dialogs.Run(Sub()
                                     f.Dispose()
                                     f = MainForm()
-                                    OnDialog(Of ModelList)(Sub(m)
-                                                               Dim row = m.DataGridViewML.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = strName)
-                                                               m.DataGridViewML.CurrentCell = row.Cells(0)
-                                                               m.ButtonMLSelect.PerformClick()
-                                                           End Sub)
-                                    f.ButtonViewdata.PerformClick()
+                                    Load(f, strName)
                                     loaded = {f.NumericLooseMinFw.Value, f.NumericTorqueRe.Value, f.NumericLooseMinRe.Value, f.NumericDetectCancelRe.Value}
                                     ' The next test starts the program again, with the tool.
                                     f.Dispose()
