@@ -21,9 +21,9 @@ Partial Public Class ModelList
         objRelplace = New Regex("[^0-9a-zA-Z]")
         Try
 
-            ' Step sizes, counters and maintenance data are read from the file only while offline;
-            ' when connected the values already held are kept.
-            If G_bConnectFlag = False Then
+            ' Step sizes come from the file until a Read takes them from the tool; counters and
+            ' maintenance data only while offline, since connecting reads them from the tool.
+            If G_bRecievFlag = False Then
                 UserMode.G_uiRotationStep = GetKeyValueUIntger("TOOL", "RotationStep", filePath, 0UI)
                 UserMode.G_uiRotationCount = GetKeyValueUIntger("TOOL", "RotationCount", filePath, 0UI)
                 UserMode.G_dBasicGearRationBase = GetKeyValueUIntger("TOOL", "GearStep", filePath, 0UI)
@@ -53,7 +53,9 @@ Partial Public Class ModelList
                 dTemp = UserMode.G_uiCurrentBase * 0.01
                 dTemp = CommonLib.ToHalfAdjust(dTemp, 2)
                 UserMode.G_dCurrentIncrement = dTemp
+            End If
 
+            If G_bConnectFlag = False Then
                 UserMode.G_uiTotalMotorDriveCount = GetKeyValueUIntger("TOTAL", "TotalTriggerCount", filePath, 0UI)
                 UserMode.G_uiTripMotorDriveCount = GetKeyValueUIntger("TOTAL", "TripTriggerCount", filePath, 0UI)
                 UserMode.G_uiTotalClutchCount = GetKeyValueUIntger("TOTAL", "TotalClutchCount", filePath, 0UI)

@@ -389,50 +389,45 @@ Partial Public Class ModelList
             'Speed　MAX/MIN
             If RalsanexForm.G_bRecievFlag = False Then
 
-                ' This branch runs only when G_bRecievFlag is False, and the limits are read from
-                ' the file only if G_bConnectFlag is also False. In every other case
-                ' G_SpeedMinData and G_SpeedMaxData keep whatever they already hold, and the
-                ' rounding below still runs on those values.
+                ' As for the forward speeds, the limits are read from the file only while
+                ' G_bRecievFlag is False. Otherwise G_SpeedMinData and G_SpeedMaxData keep what a
+                ' Read put there, and the rounding below still runs on those values.
                 dFileGearRatio = G_dGearRationFile
 
-                If RalsanexForm.G_bConnectFlag = False Then
+                '1st
+                G_SpeedMinData.ui1stSpeed = GetKeyValueUIntger("MAXMIN", "1stSpeedMIN", filePath, 40UI)
+                ' Speed minimum and maximum reads pass 40 and 100 as the last argument. Every
+                ' other read in this method passes 0 there.
+                G_SpeedMaxData.ui1stSpeed = GetKeyValueUIntger("MAXMIN", "1stSpeedMAX", filePath, 100UI)
 
-                    '1st
-                    G_SpeedMinData.ui1stSpeed = GetKeyValueUIntger("MAXMIN", "1stSpeedMIN", filePath, 40UI)
-                    ' Speed minimum and maximum reads pass 40 and 100 as the last argument. Every
-                    ' other read in this method passes 0 there.
-                    G_SpeedMaxData.ui1stSpeed = GetKeyValueUIntger("MAXMIN", "1stSpeedMAX", filePath, 100UI)
+                '2nd
+                G_SpeedMinData.ui2ndSpeed = GetKeyValueUIntger("MAXMIN", "2ndSpeedMIN", filePath, 40UI)
+                G_SpeedMaxData.ui2ndSpeed = GetKeyValueUIntger("MAXMIN", "2ndSpeedMAX", filePath, 100UI)
 
-                    '2nd
-                    G_SpeedMinData.ui2ndSpeed = GetKeyValueUIntger("MAXMIN", "2ndSpeedMIN", filePath, 40UI)
-                    G_SpeedMaxData.ui2ndSpeed = GetKeyValueUIntger("MAXMIN", "2ndSpeedMAX", filePath, 100UI)
+                '3rd
+                G_SpeedMinData.ui3rdSpeed = GetKeyValueUIntger("MAXMIN", "3rdSpeedMIN", filePath, 40UI)
+                G_SpeedMaxData.ui3rdSpeed = GetKeyValueUIntger("MAXMIN", "3rdSpeedMAX", filePath, 100UI)
 
-                    '3rd
-                    G_SpeedMinData.ui3rdSpeed = GetKeyValueUIntger("MAXMIN", "3rdSpeedMIN", filePath, 40UI)
-                    G_SpeedMaxData.ui3rdSpeed = GetKeyValueUIntger("MAXMIN", "3rdSpeedMAX", filePath, 100UI)
+                '4th
+                G_SpeedMinData.ui4thSpeed = GetKeyValueUIntger("MAXMIN", "4thSpeedMIN", filePath, 40UI)
+                G_SpeedMaxData.ui4thSpeed = GetKeyValueUIntger("MAXMIN", "4thSpeedMAX", filePath, 100UI)
 
-                    '4th
-                    G_SpeedMinData.ui4thSpeed = GetKeyValueUIntger("MAXMIN", "4thSpeedMIN", filePath, 40UI)
-                    G_SpeedMaxData.ui4thSpeed = GetKeyValueUIntger("MAXMIN", "4thSpeedMAX", filePath, 100UI)
+                '5th
+                G_SpeedMinData.ui5thSpeed = GetKeyValueUIntger("MAXMIN", "5thSpeedMIN", filePath, 40UI)
+                G_SpeedMaxData.ui5thSpeed = GetKeyValueUIntger("MAXMIN", "5thSpeedMAX", filePath, 100UI)
 
-                    '5th
-                    G_SpeedMinData.ui5thSpeed = GetKeyValueUIntger("MAXMIN", "5thSpeedMIN", filePath, 40UI)
-                    G_SpeedMaxData.ui5thSpeed = GetKeyValueUIntger("MAXMIN", "5thSpeedMAX", filePath, 100UI)
+                sTempData01 = GetKeyValueUIntger("MAXMIN", "5thAngleMAX", filePath, 0)
+                G_AngleMax.ui5thAngle = sTempData01
+                sTempData01 = GetKeyValueUIntger("MAXMIN", "5thTimeMAX", filePath, 0)
+                G_TimeMax.d5thTime = objUserMode.GetTimeValue(sTempData01, 0)
 
-                    sTempData01 = GetKeyValueUIntger("MAXMIN", "5thAngleMAX", filePath, 0)
-                    G_AngleMax.ui5thAngle = sTempData01
-                    sTempData01 = GetKeyValueUIntger("MAXMIN", "5thTimeMAX", filePath, 0)
-                    G_TimeMax.d5thTime = objUserMode.GetTimeValue(sTempData01, 0)
+                '6th
+                G_SpeedMinData.ui6thSpeed = GetKeyValueUIntger("MAXMIN", "6thSpeedMIN", filePath, 40UI)
+                G_SpeedMaxData.ui6thSpeed = GetKeyValueUIntger("MAXMIN", "6thSpeedMAX", filePath, 100UI)
 
-                    '6th
-                    G_SpeedMinData.ui6thSpeed = GetKeyValueUIntger("MAXMIN", "6thSpeedMIN", filePath, 40UI)
-                    G_SpeedMaxData.ui6thSpeed = GetKeyValueUIntger("MAXMIN", "6thSpeedMAX", filePath, 100UI)
-
-                    '7th
-                    G_SpeedMinData.ui7thSpeed = GetKeyValueUIntger("MAXMIN", "7thSpeedMIN", filePath, 40UI)
-                    G_SpeedMaxData.ui7thSpeed = GetKeyValueUIntger("MAXMIN", "7thSpeedMAX", filePath, 100UI)
-
-                End If
+                '7th
+                G_SpeedMinData.ui7thSpeed = GetKeyValueUIntger("MAXMIN", "7thSpeedMIN", filePath, 40UI)
+                G_SpeedMaxData.ui7thSpeed = GetKeyValueUIntger("MAXMIN", "7thSpeedMAX", filePath, 100UI)
 
             End If
 

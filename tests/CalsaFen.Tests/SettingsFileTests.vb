@@ -110,6 +110,43 @@ Public Class SettingsFileTests
     End Sub
 
     <Fact>
+    Public Sub LoadBeforeAnyReadShowsTheFileAndWritesItToTheTool()
+        Dim f As RalsanexForm = Nothing
+        Dim strName As String = "SettingsFileTests_noread"
+        Dim texts = Dialogs.Run(Sub()
+                                    ToolStandIn.Reset()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    ' speeds other than the tool's 1000
+                                    f.NumericUpDownCW1stSpeed.Value = 1500D
+                                    f.NumericUpDownCCW1stSpeed.Value = 800D
+                                    Save(f, strName)
+                                    ' The form shows the tool's settings again; then as just after start with the
+                                    ' tool connected: no Read has set the flag or the step sizes.
+                                    f.ButtonRestrieve.PerformClick()
+                                    RalsanexForm.G_bRecievFlag = False
+                                    UserMode.G_uiRotationCount = 0UI
+                                    OnDialog(Of ModelList)(Sub(m)
+                                                               SelectFile(m.DataGridViewML, strName)
+                                                               m.ButtonMLSelect.PerformClick()
+                                                           End Sub)
+                                    f.ButtonViewdata.PerformClick()
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
+        Assert.Equal({1500D, 800D}, {f.NumericUpDownCW1stSpeed.Value, f.NumericUpDownCCW1stSpeed.Value})
+
+        texts = Dialogs.Run(Sub()
+                                RalsanexForm.G_bSecurityPass = True
+                                f.ButtonWritesettings.PerformClick()
+                                f.ButtonRestrieve.PerformClick()
+                            End Sub)
+        Assert.Contains(Resources.MSG_INFO_WRITE_COMPLETE, texts)
+        Assert.Equal({1500D, 800D}, {f.NumericUpDownCW1stSpeed.Value, f.NumericUpDownCCW1stSpeed.Value})
+        File.Delete(DataFile(f, strName))
+    End Sub
+
+    <Fact>
     Public Sub ModelListShowsTheSavedFilesAndDeletesOne()
         Dim rows As New List(Of String)
         Dim f As RalsanexForm = Nothing
