@@ -78,8 +78,8 @@ Partial Public Class ModelList
 
     ''' <summary>
     ''' 工具設定読込 (NewCalsaFen): SaveSetting.SaveToolData が書いたキーを画面へ戻す。
-    ''' The tool's steps, limits and valid codes are taken from the file only while offline;
-    ''' when connected those of the tool are kept.
+    ''' The tool's steps, limits and valid codes are taken from the file while nothing has been
+    ''' read from the tool; after a Read those of the tool are kept.
     ''' </summary>
     Public Sub SetToolData(ByVal filePath As String)
         Dim strValue As String = String.Empty
@@ -88,7 +88,7 @@ Partial Public Class ModelList
         Dim oUserMode As New UserMode
 
         Try
-            If RalsanexForm.G_bConnectFlag = False Then
+            If RalsanexForm.G_bRecievFlag = False Then
                 'TOOL (as UserModeRestrieveMain derives the increments)
                 UserMode.G_uiRotationAngleBase = GetKeyValueUIntger(SECTION_TOOL_STRING, KEY_ROTATION_ANGLE_BASE_STRING, filePath, 0UI)
                 UserMode.G_uiRotationAngle = GetKeyValueUIntger(SECTION_TOOL_STRING, KEY_ROTATION_ANGLE_STRING, filePath, 0UI)

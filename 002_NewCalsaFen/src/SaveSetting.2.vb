@@ -25,7 +25,7 @@ Partial Public Class SaveSetting
             SetKeyValue(SECTION_PRODUCT_STRING, KEY_INVENTORY_NO_STRING, RalsanexForm.TextBoxControl.Text, configFile)
 
             '####################################################################
-            '■TOOL (steps of the tool, read back only while offline)
+            '■TOOL (steps of the tool, read back only before a Read from the tool)
             '####################################################################
             SetKeyValue(SECTION_TOOL_STRING, KEY_ROTATION_ANGLE_BASE_STRING, UserMode.G_uiRotationAngleBase.ToString(), configFile)
             SetKeyValue(SECTION_TOOL_STRING, KEY_ROTATION_ANGLE_STRING, UserMode.G_uiRotationAngle.ToString(), configFile)
@@ -91,7 +91,7 @@ Partial Public Class SaveSetting
                               RalsanexForm.ComboBoxLooseConditionRe, RalsanexForm.NumericLooseMinRe, RalsanexForm.NumericLooseSRe, RalsanexForm.LIST_ITEM_CW)
 
             '####################################################################
-            '■MAXMIN (limits of the tool, read back only while offline)
+            '■MAXMIN (limits of the tool, read back only before a Read from the tool)
             '####################################################################
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, Math.Floor(UserMode.G_dWorkabletimeMAX * 100).ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, Math.Floor(UserMode.G_dWorkabletimeMIN * 100).ToString(), configFile)

@@ -11,6 +11,8 @@ Public Module Program
         If Not f.Visible Then
             ' Each run starts from the default settings, whatever an earlier run kept.
             If Not Started Then StartSettings.Defaults(NewCalsaFen.My.MySettings.Default)
+            ' A form shown anew starts as the program does: nothing read from the tool yet.
+            RalsanexForm.G_bRecievFlag = False
             Started = True
             f.Show()
             Ui.Pump()

@@ -191,6 +191,37 @@ Public Class SettingsFileTests
     End Sub
 
     <Fact>
+    Public Sub LoadBeforeAnyReadTakesTheFileAndWriteSendsItToTheTool()
+        ToolStandIn.Control("reset", PECULIAR)
+        Dim f As RalsanexForm = Nothing
+        Dim strName As String = "SettingsFileTests_noread"
+        Dialogs.Run(Sub()
+                        f = MainForm()
+                        f.ButtonRestrieve.PerformClick()
+                        f.NumericTorqueFw.Value = 11
+                        f.ComboBoxLighting.Text = f.LIST_ITEM_DIM
+                        f.NumericWorkableLimitTimeRe.Value = 20
+                        Save(f, strName)
+                    End Sub)
+        Check()
+        ' The program started again with the tool connected, nothing read from it yet.
+        Dim loaded As Object() = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    f.Dispose()
+                                    f = MainForm()
+                                    Load(f, strName)
+                                    loaded = {f.NumericTorqueFw.Value, f.ComboBoxLighting.Text, f.NumericWorkableLimitTimeRe.Value}
+                                    f.ButtonWritesettings.PerformClick()
+                                    f.ButtonRestrieve.PerformClick()
+                                End Sub)
+        Check()
+        File.Delete(DataFile(f, strName))
+        Assert.Equal({Resources.MSG_INFO_FILE_READ_COMPLETE, Resources.MSG_INFO_WRITE_COMPLETE}, texts.Skip(1))
+        Assert.Equal(New Object() {11D, f.LIST_ITEM_DIM, 20D}, loaded)
+        Assert.Equal(loaded, {f.NumericTorqueFw.Value, f.ComboBoxLighting.Text, f.NumericWorkableLimitTimeRe.Value})
+    End Sub
+
+    <Fact>
     Public Sub ClosedSaveDialogIsDisposed()
         Dim save As Form = Nothing
         Dialogs.Run(Sub()
