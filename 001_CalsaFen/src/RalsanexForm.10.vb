@@ -52,8 +52,10 @@ Partial Public Class RalsanexForm
         If G_strSecurityRequest.Equals("ON") And G_bSecurityPass = False Then
             My.Forms.WritePass.StartPosition = FormStartPosition.CenterParent
             If My.Forms.WritePass.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                My.Forms.WritePass.Dispose()
                 Exit Sub
             Else
+                My.Forms.WritePass.Dispose()
                 G_bSecurityPass = True
             End If
         End If

@@ -122,8 +122,10 @@ Partial Public Class RalsanexForm
             ' returns before the setting, the menu checks and G_bSecurityPass are touched, so the
             ' previous state stays fully in effect.
             If WritePass.ShowDialog() <> DialogResult.OK Then
+                WritePass.Dispose()
                 Return
             End If
+            WritePass.Dispose()
 
             ' This is saved only after the password dialog returns OK.
             My.Settings.SecurityONOFF = "ON"
@@ -152,8 +154,10 @@ Partial Public Class RalsanexForm
             ' This mirrors the ON handler. Turning protection off needs the password, and
             ' cancelling leaves everything as it was.
             If WritePass.ShowDialog() <> DialogResult.OK Then
+                WritePass.Dispose()
                 Return
             End If
+            WritePass.Dispose()
 
             ' OFF_STRING is the only off value this form writes to the setting.
             My.Settings.SecurityONOFF = OFF_STRING
@@ -178,6 +182,7 @@ Partial Public Class RalsanexForm
         ' whatever the outcome.
         ChangePass.StartPosition = FormStartPosition.CenterParent
         ChangePass.ShowDialog()
+        ChangePass.Dispose()
     End Sub
 
     ' @brief Input when Japan click
