@@ -208,6 +208,8 @@ Public Class SettingsFileTests
         Dim loaded As Object() = Nothing
         Dim texts = Dialogs.Run(Sub()
                                     f.Dispose()
+                                    ' Security OFF, whatever an earlier test left: the Write asks no password.
+                                    NewCalsaFen.My.Settings.SecurityONOFF = "OFF"
                                     f = MainForm()
                                     Load(f, strName)
                                     loaded = {f.NumericTorqueFw.Value, f.ComboBoxLighting.Text, f.NumericWorkableLimitTimeRe.Value}
