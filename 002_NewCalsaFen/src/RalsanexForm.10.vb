@@ -689,7 +689,9 @@ Partial Public Class RalsanexForm
                 ' The setting is stored only after the dialog returns OK. Any other result leaves
                 ' the menu checks, the setting and G_bSecurityPass as they were.
                 My.Settings.SecurityONOFF = "ON"
+                WritePass.Dispose()
             Else
+                WritePass.Dispose()
                 Exit Sub
             End If
         End If
@@ -708,7 +710,9 @@ Partial Public Class RalsanexForm
                 ' OFF_STRING is the stored value for this state, and ON is stored as the literal
                 ' "ON".
                 My.Settings.SecurityONOFF = OFF_STRING
+                WritePass.Dispose()
             Else
+                WritePass.Dispose()
                 Exit Sub
             End If
 
@@ -724,6 +728,7 @@ Partial Public Class RalsanexForm
     Private Sub PassChangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PassChangeToolStripMenuItem.Click
         ChangePass.StartPosition = FormStartPosition.CenterParent
         ChangePass.ShowDialog()
+        ChangePass.Dispose()
     End Sub
 
     '******************************************************************************************************************

@@ -346,7 +346,9 @@ Partial Public Class RalsanexForm
                 ' The pass is kept in a Shared flag, so later writes skip the dialog while it
                 ' stays True.
                 G_bSecurityPass = True
+                My.Forms.WritePass.Dispose()
             Else
+                My.Forms.WritePass.Dispose()
                 Exit Sub
             End If
         End If
