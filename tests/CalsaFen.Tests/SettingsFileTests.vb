@@ -77,6 +77,15 @@ Public Class SettingsFileTests
         Return s
     End Function
 
+    ''' <summary>Loads the settings file strName through the Load button and the model list.</summary>
+    Private Shared Sub Load(f As RalsanexForm, strName As String)
+        OnDialog(Of ModelList)(Sub(m)
+                                   SelectFile(m.DataGridViewML, strName)
+                                   m.ButtonMLSelect.PerformClick()
+                               End Sub)
+        f.ButtonViewdata.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub SavedSettingsLoadBackIntoTheForm()
         Dim f As RalsanexForm = Nothing
@@ -96,11 +105,7 @@ Public Class SettingsFileTests
         texts = Dialogs.Run(Sub()
                                 f.NumericUpDownRetriggerDelay.Value = f.NumericUpDownRetriggerDelay.Minimum
                                 f.ComboBoxBuzzer.Text = f.LIST_ITEM_ON
-                                OnDialog(Of ModelList)(Sub(m)
-                                                           SelectFile(m.DataGridViewML, strName)
-                                                           m.ButtonMLSelect.PerformClick()
-                                                       End Sub)
-                                f.ButtonViewdata.PerformClick()
+                                Load(f, strName)
                             End Sub)
         Check()
         Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
@@ -126,11 +131,7 @@ Public Class SettingsFileTests
                                     f.ButtonRestrieve.PerformClick()
                                     RalsanexForm.G_bRecievFlag = False
                                     UserMode.G_uiRotationCount = 0UI
-                                    OnDialog(Of ModelList)(Sub(m)
-                                                               SelectFile(m.DataGridViewML, strName)
-                                                               m.ButtonMLSelect.PerformClick()
-                                                           End Sub)
-                                    f.ButtonViewdata.PerformClick()
+                                    Load(f, strName)
                                 End Sub)
         Check()
         Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
