@@ -91,7 +91,8 @@ Partial Public Class SaveSetting
                               RalsanexForm.ComboBoxLooseConditionRe, RalsanexForm.NumericLooseMinRe, RalsanexForm.NumericLooseSRe, RalsanexForm.LIST_ITEM_CW)
 
             '####################################################################
-            '■MAXMIN (limits of the tool, read back only before a Read from the tool)
+            '■MAXMIN (limits of the tool, read back only before a Read from the tool; speeds in the
+            '  tool's units, as the tool sends them)
             '####################################################################
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, Math.Floor(UserMode.G_dWorkabletimeMAX * 100).ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, Math.Floor(UserMode.G_dWorkabletimeMIN * 100).ToString(), configFile)
@@ -102,16 +103,16 @@ Partial Public Class SaveSetting
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_FORCE_SOFT_SPEED_MAX_STRING, UserMode.G_uiImpactForceSoftSpeedMax.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_TORQUE_LEVEL_MAX_STRING, UserMode.G_uiTorqueLevelMAX.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_RUNDOWN_LEVEL_MAX_STRING, UserMode.G_uiRundownLevelMAX.ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_SPEED_MAX_STRING, UserMode.G_PrePhaseSpeedMax.ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_SPEED_MIN_STRING, UserMode.G_PrePhaseSpeedMin.ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_SPEED_MAX_STRING, UserMode.G_uiPrePhaseSpeedMAXData.ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_SPEED_MIN_STRING, UserMode.G_uiPrePhaseSpeedMINData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_ANGLE_MAX_STRING, UserMode.G_uiPrePhaseangleMAX.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_TIME_MAX_STRING, Math.Floor(UserMode.G_dPrePhasetimeMAX * 100).ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MAX_STRING, UserMode.G_PostPhaseSpeedMax.ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MIN_STRING, UserMode.G_PostPhaseSpeedMin.ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MAX_STRING, UserMode.G_uiPostPhaseSpeedMAXData.ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MIN_STRING, UserMode.G_uiPostPhaseSpeedMINData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_ANGLE_MAX_STRING, UserMode.G_uiPostPhaseangleMAX.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_TIME_MAX_STRING, Math.Floor(UserMode.G_dPostPhasetimeMAX * 100).ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MAX_STRING, UserMode.G_AfterLooseSpeedMax.ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MIN_STRING, UserMode.G_AfterLooseSpeedMin.ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MAX_STRING, UserMode.G_uiAfterLooseSpeedMAXData.ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MIN_STRING, UserMode.G_uiAfterLooseSpeedMINData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_ANGLE_STRING, UserMode.G_uiAfterlooseangleMAX.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_TIME_STRING, Math.Floor(UserMode.G_dAfterloosetimeMAX * 100).ToString(), configFile)
 
