@@ -201,6 +201,7 @@ Public Class SettingsFileTests
                         f.NumericTorqueFw.Value = 11
                         f.ComboBoxLighting.Text = f.LIST_ITEM_DIM
                         f.NumericWorkableLimitTimeRe.Value = 20
+                        f.NumericPrePhaseMinFw.Value = 80
                         Save(f, strName)
                     End Sub)
         Check()
@@ -208,19 +209,21 @@ Public Class SettingsFileTests
         Dim loaded As Object() = Nothing
         Dim texts = Dialogs.Run(Sub()
                                     f.Dispose()
+                                    ' The tool's limits as a program start has them, not as the Read above left them.
+                                    Call New UserMode().InitializeGlobalVar()
                                     ' Security OFF, whatever an earlier test left: the Write asks no password.
                                     NewCalsaFen.My.Settings.SecurityONOFF = "OFF"
                                     f = MainForm()
                                     Load(f, strName)
-                                    loaded = {f.NumericTorqueFw.Value, f.ComboBoxLighting.Text, f.NumericWorkableLimitTimeRe.Value}
+                                    loaded = {f.NumericTorqueFw.Value, f.ComboBoxLighting.Text, f.NumericWorkableLimitTimeRe.Value, f.NumericPrePhaseMinFw.Value}
                                     f.ButtonWritesettings.PerformClick()
                                     f.ButtonRestrieve.PerformClick()
                                 End Sub)
         Check()
         File.Delete(DataFile(f, strName))
         Assert.Equal({Resources.MSG_INFO_FILE_READ_COMPLETE, Resources.MSG_INFO_WRITE_COMPLETE}, texts.Skip(1))
-        Assert.Equal(New Object() {11D, f.LIST_ITEM_DIM, 20D}, loaded)
-        Assert.Equal(loaded, {f.NumericTorqueFw.Value, f.ComboBoxLighting.Text, f.NumericWorkableLimitTimeRe.Value})
+        Assert.Equal(New Object() {11D, f.LIST_ITEM_DIM, 20D, 80D}, loaded)
+        Assert.Equal(loaded, {f.NumericTorqueFw.Value, f.ComboBoxLighting.Text, f.NumericWorkableLimitTimeRe.Value, f.NumericPrePhaseMinFw.Value})
     End Sub
 
     <Fact>
