@@ -99,7 +99,7 @@ Partial Public Class ModelList
                 UserMode.G_uiAngleIncrement = UserMode.G_uiRotationAngle
                 UserMode.G_dTimeIncrement = CommonLib.ToHalfAdjust(UserMode.G_uiRotationTimeBase * 0.001, 2)
 
-                'MAXMIN (speeds as SetRotationMaxMin2/3 work them out from the tool's units)
+                'MAXMIN (phase and loosening speeds as SetRotationMaxMin2/3 work them out from the tool's units)
                 UserMode.G_dWorkabletimeMAX = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, filePath, 0UI) / 100)
                 UserMode.G_dWorkabletimeMIN = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, filePath, 0UI) / 100)
                 UserMode.G_dDetectCancelMAX = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MAX_STRING, filePath, 0UI) / 100)

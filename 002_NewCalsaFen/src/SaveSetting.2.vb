@@ -91,8 +91,8 @@ Partial Public Class SaveSetting
                               RalsanexForm.ComboBoxLooseConditionRe, RalsanexForm.NumericLooseMinRe, RalsanexForm.NumericLooseSRe, RalsanexForm.LIST_ITEM_CW)
 
             '####################################################################
-            '■MAXMIN (limits of the tool, read back only before a Read from the tool; speeds in the
-            '  tool's units, as the tool sends them)
+            '■MAXMIN (limits of the tool, read back only before a Read from the tool; the phase and
+            '  loosening speeds in the tool's units, as the tool sends them)
             '####################################################################
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, Math.Floor(UserMode.G_dWorkabletimeMAX * 100).ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, Math.Floor(UserMode.G_dWorkabletimeMIN * 100).ToString(), configFile)
