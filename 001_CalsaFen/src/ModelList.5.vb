@@ -549,7 +549,7 @@ Partial Public Class ModelList
             UserMode.G_TimeMax.d7thTime = usrMode.GetTimeValue(ui1stErrorConditionTypeCW, 0)
 
             '7thCurrentMAX
-            ui1stErrorConditionTypeCW = GetKeyValueUIntger("MAXMIN", "6thCurrentMAX", filePath, 0)
+            ui1stErrorConditionTypeCW = GetKeyValueUIntger("MAXMIN", "7thCurrentMAX", filePath, 0)
             UserMode.G_CurrentMax.d7thCurrent = usrMode.GetCurrentValue(ui1stErrorConditionTypeCW, 0)
 
             '7thSlowStartMAX
