@@ -148,6 +148,26 @@ Public Class SettingsFileTests
     End Sub
 
     <Fact>
+    Public Sub LoadLimitsTheSeventhPhaseCurrentByItsOwnMaximum()
+        Dim f As RalsanexForm = Nothing
+        Dim strName As String = "SettingsFileTests_7thmax"
+        Dim texts = Dialogs.Run(Sub()
+                                    ToolStandIn.Reset()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    Dim s = Save(f, strName)
+                                    ' Current limits in hundredths of an ampere: 20 A for the 6th phase, 30 A for the 7th.
+                                    s.SetKeyValue("MAXMIN", "6thCurrentMAX", "2000", DataFile(f, strName))
+                                    s.SetKeyValue("MAXMIN", "7thCurrentMAX", "3000", DataFile(f, strName))
+                                    Load(f, strName)
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
+        Assert.Equal(30D, f.NumericUpDownCW7thOverCurrent.Maximum)
+        File.Delete(DataFile(f, strName))
+    End Sub
+
+    <Fact>
     Public Sub ModelListShowsTheSavedFilesAndDeletesOne()
         Dim rows As New List(Of String)
         Dim f As RalsanexForm = Nothing
