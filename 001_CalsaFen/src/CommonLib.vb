@@ -234,10 +234,17 @@ Public Class CommonLib
         strTemp = strAU2 & strAU1
         strTemp2 = strTs & strTm
 
-        'ステータス"A0--"
-        Dim ui1 As UInt32 = Convert.ToUInt32(strTemp, 16)
-        'ステータス"0A0-"
-        Dim ui2 As UInt32 = Convert.ToUInt32(strTemp2, 16)
+        Dim ui1 As UInt32
+        Dim ui2 As UInt32
+        Try
+            'ステータス"A0--"
+            ui1 = Convert.ToUInt32(strTemp, 16)
+            'ステータス"0A0-"
+            ui2 = Convert.ToUInt32(strTemp2, 16)
+        Catch ex As Exception
+            OutputLog(Reflection.MethodBase.GetCurrentMethod.Name, ex.Message, strTemp)
+            Return String.Empty
+        End Try
 
         uiResult = ui1
         '認証オフフラグがONの場合認証を行わない
