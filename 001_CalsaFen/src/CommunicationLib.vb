@@ -170,6 +170,9 @@ Public Class CommunicationLib
                         ' into the inner handler.
                         If objBatteryInfo.CompareTo(strRecieveData.Substring(4, 4)) <> 0 Then
                             objCommonLib.OutputLog(System.Reflection.MethodBase.GetCurrentMethod.Name, "C1 No Mutch " & objBatteryInfo, strRecieveData)
+                            objCommonLib.SerialPortMFDispose()
+                            strRecieveData = String.Empty
+                            sbRecieveStrings = New StringBuilder
                             Continue For
                         End If
                         '获取电池电量信息，主板信息判断电池信息正常才继续其它信息的获取
@@ -180,18 +183,21 @@ Public Class CommunicationLib
                                 ' chars 44-47 means no battery data, and the next port is tried.
                                 strCommandProcess = strRecieveData.Substring(44, 4)
                                 '判断电池信息不返回 结束数据获取
-                                If strCommandProcess.CompareTo("FFFF") = 0 Then Continue For
+                                If strCommandProcess.CompareTo("FFFF") = 0 Then
+                                    objCommonLib.SerialPortMFDispose()
+                                    strRecieveData = String.Empty
+                                    sbRecieveStrings = New StringBuilder
+                                    Continue For
+                                End If
                                 ' The four hex chars are swapped byte-wise and then parsed as
-                                ' decimal, e.g. "0200" becomes "0002" and gives 2. A field holding
-                                ' hex letters throws FormatException, and the inner handler moves
-                                ' to the next port.
+                                ' hex, e.g. "0200" becomes "0002" and gives 2.
                                 strDataAtHead = strCommandProcess.Substring(2, 2)
                                 strDataAtHead &= strCommandProcess.Substring(0, 2)
-                                iByteDataAtHead = Convert.ToUInt32(strDataAtHead)
+                                iByteDataAtHead = Convert.ToUInt32(strDataAtHead, 16)
                                 strCommandProcess = strRecieveData.Substring(40, 4)
                                 strDataAtHead2 = strCommandProcess.Substring(2, 2)
                                 strDataAtHead2 &= strCommandProcess.Substring(0, 2)
-                                iByteDataAtHead2 = Convert.ToUInt32(strDataAtHead2)
+                                iByteDataAtHead2 = Convert.ToUInt32(strDataAtHead2, 16)
                                 '判断电池信息是否异常
                                 If iByteDataAtHead2 <> 2 Then
                                     iReturn = 5
