@@ -1597,8 +1597,8 @@ Public Class Language
         Public Const LABEL_TOTAL_PROCESS_COUNT As String = "Conteggio totale" & vbCrLf & "operazioni OK:"
         Public Const LABEL_TRIP_INFORMATION As String = "Informazioni attività"
         Public Const LABEL_TRIP_TRIGGER_COUNT As String = "Conteggio parziale" & vbCrLf & "attivazioni pulsante:"
-        Public Const LABEL_TRIP_CLUTCH_COUNT As String = "Percorso attivazione della" & vbCrLf & "operazioni OK:"
-        Public Const LABEL_TRIP_PROCESS_COUNT As String = "Percorso conteggio" & vbCrLf & "frizione conteggio:"
+        Public Const LABEL_TRIP_CLUTCH_COUNT As String = "Percorso attivazione della" & vbCrLf & "frizione conteggio:"
+        Public Const LABEL_TRIP_PROCESS_COUNT As String = "Percorso conteggio" & vbCrLf & "operazioni OK:"
         Public Const LABEL_MAINTENANCE_DATE As String = "Data ultima manutenzione:"
         Public Const BUTTON_TRIP_COUNT_CLEAR As String = "Cancella informazioni attività"
 
