@@ -426,15 +426,15 @@ Public Class MaintenanceInfomation
             'メンテ回数と時間の書込み
             uiReturn = cUserMode.UserModeWriteMaintenanceMain(RalsanexForm)
             ' A result of 1 leads to one call of UsbBasicInfoMain, which reloads the product info
-            ' shown on the main form. After that call uiReturn holds UsbBasicInfoMain's result,
-            ' not the write result, and every check below reads that value.
+            ' shown on the main form. If that call fails, uiReturn holds its result; otherwise the
+            ' write is issued once more and uiReturn holds that result, which every check below reads.
             If uiReturn = 1 Then
                 uiRetryCnt += 1
                 If uiRetryCnt < 2 Then
                     'USB基本情報初期処理起動
                     uiReturn = cUsbInfo.UsbBasicInfoMain(RalsanexForm)
                     ' A non-zero result from UsbBasicInfoMain is only logged. A zero result
-                    ' refreshes the four product fields on the main form.
+                    ' refreshes the four product fields on the main form and repeats the write.
                     If Not uiReturn = 0 Then
                         'USB基本情報初期処理異常終了
                         cCommonLib.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "UsbBasicInfoMain error", uiReturn.ToString())
@@ -446,6 +446,8 @@ Public Class MaintenanceInfomation
                         RalsanexForm.TextBoxID.Text = UsbBasicInfo.G_structProductInfo.strSerialNo
                         RalsanexForm.TextBoxTool.Text = UsbBasicInfo.G_structProductInfo.strToolNo
                         RalsanexForm.TextBoxControl.Text = UsbBasicInfo.G_structProductInfo.strCtrlNo
+                        'メンテ回数と時間の再書込み
+                        uiReturn = cUserMode.UserModeWriteMaintenanceMain(RalsanexForm)
                     End If
                 Else
                     'UserModeMaintenanceWrite失敗
@@ -482,17 +484,19 @@ Public Class MaintenanceInfomation
             cUserMode.ExecDischargeRelease(RalsanexForm)
 
         Catch ex As Exception
-            ' An exception is only logged, with no message box. Setting -1 keeps the completion
-            ' message from showing. ExecDischargeRelease is skipped on this path, because it sits
-            ' inside the Try after the failing call.
+            ' An exception is logged and shown as a communication error. Setting -1 keeps the
+            ' completion message from showing. ExecDischargeRelease is issued here as well.
             cCommonLib.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, String.Empty)
             uiReturn = -1
+            MessageBox.Show(My.Resources.Resources.MSG_ERR_COMMUNICATE, My.Resources.Resources.MSG_TITLE, MessageBoxButtons.OK)
+            'データ解放命令
+            cUserMode.ExecDischargeRelease(RalsanexForm)
         End Try
 
         '書き込み完了
         If uiReturn = 0 Then
             ' The completion message appears only when the final uiReturn is 0. On the retry path
-            ' that is the UsbBasicInfoMain result.
+            ' that is the repeated write's result, or the UsbBasicInfoMain result if it failed.
             MessageBox.Show(My.Resources.Resources.MSG_INFO_WRITE_COMPLETE, My.Resources.Resources.MSG_TITLE, MessageBoxButtons.OK)
         End If
 
@@ -500,7 +504,9 @@ Public Class MaintenanceInfomation
         Me.Enabled = True
 
         ' 正常時
-        If Language.G_iLanguage = 0 Then
+        If Not uiReturn = 0 Then
+            ' 異常時は成功表示しない
+        ElseIf Language.G_iLanguage = 0 Then
             ' 日本語の場合
             RalsanexForm.OutputErrMsg("Success!", slCommand)
         ElseIf Language.G_iLanguage = 1 Then
@@ -1552,9 +1558,9 @@ Public Class MaintenanceInfomation
         ' トリガー回数 :
         LabelMITripTrigger.Text = "Conteggio parziale" & vbNewLine & "attivazioni pulsante:"
         ' トリガー回数 :
-        LabelMITripClutch.Text = "Percorso attivazione della" & vbNewLine & "operazioni OK:"
+        LabelMITripClutch.Text = "Percorso attivazione della" & vbNewLine & "frizione conteggio:"
         ' トリガー回数 :
-        LabelMITripProcess.Text = "Percorso conteggio" & vbNewLine & "frizione conteggio:"
+        LabelMITripProcess.Text = "Percorso conteggio" & vbNewLine & "operazioni OK:"
 
         ' 最終メンテナンスクリア日時 :
         LabelMILastDate.Text = "Data ultima manutenzione:"
