@@ -207,8 +207,9 @@ Partial Public Class ModelList
 
             ' A nonzero Double converts to True, so each division is skipped when its ratio is
             ' zero. Example: max 50.00, planetary 5.00, head 2.00 gives a user maximum of 5.000.
+            dTemp = UserMode.G_dGearRationMax
             If UserMode.G_dGearRationPlanetaryOld Then
-                dTemp = UserMode.G_dGearRationMax / UserMode.G_dGearRationPlanetaryOld
+                dTemp = dTemp / UserMode.G_dGearRationPlanetaryOld
             End If
 
             If UserMode.G_dGearRationHeadOld Then
