@@ -173,8 +173,7 @@ Partial Public Class RalsanexForm
             Return False
         End If
 
-        ' Only whether parsing succeeds matters. The parsed value in iRcvConvertVal is discarded.
-        If Not Integer.TryParse(strID.Substring(0, 2), iRcvConvertVal) Then
+        If Not Regex.IsMatch(strID.Substring(0, 2), "^[0-9]{2}$") Then
             comm.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Serial No Year err", strID)
             Return False
         End If
@@ -206,7 +205,7 @@ Partial Public Class RalsanexForm
             Return False
         End If
 
-        If Not Integer.TryParse(strID.Substring(7, 3), iRcvConvertVal) Then
+        If Not Regex.IsMatch(strID.Substring(7, 3), "^[0-9]{3}$") Then
             comm.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Serial No Number err", strID)
             Return False
         End If
@@ -392,11 +391,11 @@ Partial Public Class RalsanexForm
         Dim comm As CommonLib = New CommonLib()
 
         Try
-            Dim sw As New StreamWriter(G_strIDFile, False, System.Text.Encoding.GetEncoding("shift_jis"))
+            Using sw As New StreamWriter(G_strIDFile, False, System.Text.Encoding.GetEncoding("shift_jis"))
             For Me_COMM_Cnt As Integer = 0 To strIDList.Count - 1
                 sw.WriteLine(strIDList(Me_COMM_Cnt))
             Next
-            sw.Close()
+            End Using
         Catch ex As Exception
             comm.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, String.Empty)
         End Try
