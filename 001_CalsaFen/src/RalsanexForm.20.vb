@@ -392,9 +392,9 @@ Partial Public Class RalsanexForm
                     If (2 = iDecimalCurrent) Then
                         iDecimalCurrent = 2
                     End If
-                    ' Condition2 always shows whole numbers, whatever the scale of the current
+                    ' Condition2 shows as many decimal places as the scale of the current
                     ' increment.
-                    Me.NumericUpDownCW1stCondition2.DecimalPlaces = 0
+                    Me.NumericUpDownCW1stCondition2.DecimalPlaces = iDecimalCurrent
                     Me.NumericUpDownCW1stCondition2.Maximum = 9999999
                     Me.NumericUpDownCW1stCondition2.Increment = UserMode.G_dCurrentIncrement
                     ' The current value is always reloaded from G_CurrentCW, which was written
