@@ -281,7 +281,7 @@ Partial Public Class RalsanexForm
                     NumericUpDownCW2ndCondition.Increment = New Decimal(UserMode.G_dTimeIncrement)
 
                     'エラーコンデｨション表示
-                    If (G_CWTimeBuf.d1stTime <> -1) Then
+                    If (G_CWTimeBuf.d2ndTime <> -1) Then
                         'ビューのテーブルの最終工程に記録されている角度をUserModeに表示するために角度を時間に変換。
                         dTime = ConvertAngleToTime(UserMode.G_AngleCW.ui2ndAngle, Convert.ToUInt32(NumericUpDownCW2ndSpeed.Value), UserMode.G_TimeMax.d2ndTime)
                     Else
@@ -329,7 +329,7 @@ Partial Public Class RalsanexForm
                         NumericUpDownCW2ndCondition.Increment = New Decimal(UserMode.G_uiAngleIncrement)
 
                         'エラーコンデｨション表示
-                        If (G_CWAngleBuf.i1stAngle <> -1) Then
+                        If (G_CWAngleBuf.i2ndAngle <> -1) Then
                             'ビューのテーブルの最終工程に記録されている時間に対する角度を求める。
                             uiAngle = ConvertTimeToAngle(UserMode.G_TimeCW.d2ndTime, Convert.ToUInt32(NumericUpDownCW2ndSpeed.Value), UserMode.G_AngleMax.ui2ndAngle)
                         Else
@@ -361,7 +361,7 @@ Partial Public Class RalsanexForm
                         If (precisionCur = 2) Then
                             decimalPlacesCur = precisionCur
                         End If
-                        NumericUpDownCW2ndCondition2.DecimalPlaces = 0
+                        NumericUpDownCW2ndCondition2.DecimalPlaces = decimalPlacesCur
                         NumericUpDownCW2ndCondition2.Maximum = 9999999
                         NumericUpDownCW2ndCondition2.Increment = New Decimal(UserMode.G_dCurrentIncrement)
 
