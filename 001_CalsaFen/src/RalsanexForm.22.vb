@@ -248,7 +248,7 @@ NO_REPAINT:
                     NumericUpDownCW3rdCondition.Maximum = 9999999
                     NumericUpDownCW3rdCondition.Increment = UserMode.G_dTimeIncrement
                     '2013.05.08 移行データにTime単位実数型秒(小数点第2位)がある時は、そのデータを表示する
-                    If (False = (-1 = G_CWTimeBuf.d1stTime)) Then
+                    If (False = (-1 = G_CWTimeBuf.d3rdTime)) Then
                         'この条件に入る時、製品のデータは秒(小数点第2位)である
                         dTime = ConvertAngleToTime(UserMode.G_AngleCW.ui3rdAngle, Convert.ToUInt32(NumericUpDownCW3rdSpeed.Value), UserMode.G_TimeMax.d3rdTime)
                     Else
@@ -296,7 +296,7 @@ NO_REPAINT:
                         '秒からAngleへの変更の時
                         NumericUpDownCW3rdCondition.Maximum = 9999999
                         NumericUpDownCW3rdCondition.Increment = UserMode.G_uiAngleIncrement
-                        If (-1 <> G_CWAngleBuf.i1stAngle) Then
+                        If (-1 <> G_CWAngleBuf.i3rdAngle) Then
                             'この条件に入る時、モデルは秒(小数点第2位)であり、画面のギア比は変わっているため値を再計算する
                             uiAngle = ConvertTimeToAngle(UserMode.G_TimeCW.d3rdTime, Convert.ToUInt32(NumericUpDownCW3rdSpeed.Value), UserMode.G_AngleMax.ui3rdAngle)
                         Else
@@ -329,8 +329,8 @@ NO_REPAINT:
                             'G_dCurrentIncrement の decimal点が2桁
                             iDecimalPlaces = 2
                         End If
-                        '2012.08.13 変数の桁が0であるのに、なぜか0.00が表示され、0にする処理を追加
-                        NumericUpDownCW3rdCondition2.DecimalPlaces = 0
+                        ' Condition2 shows the decimals computed from G_dCurrentIncrement above.
+                        NumericUpDownCW3rdCondition2.DecimalPlaces = iDecimalPlaces
                         ' Maximum is raised before Value is set, for the same reason as in the
                         ' Time branch.
                         NumericUpDownCW3rdCondition2.Maximum = 9999999
