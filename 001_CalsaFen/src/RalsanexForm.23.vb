@@ -289,9 +289,9 @@ Partial Public Class RalsanexForm
 					NumericUpDownCW4thCondition.Maximum = 9999999
 					NumericUpDownCW4thCondition.Increment = CDec(UserMode.G_dTimeIncrement)
 
-					' -1 in G_CWTimeBuf.d1stTime selects the stored time; otherwise time is
+					' -1 in G_CWTimeBuf.d4thTime selects the stored time; otherwise time is
 					' converted from the stored 4th angle and the 4th speed.
-					If Not G_CWTimeBuf.d1stTime = -1 Then
+					If Not G_CWTimeBuf.d4thTime = -1 Then
 						dTime = ConvertAngleToTime(UserMode.G_AngleCW.ui4thAngle, _
 										Convert.ToUInt32(NumericUpDownCW4thSpeed.Value), _
 										UserMode.G_TimeMax.d4thTime)
@@ -337,7 +337,7 @@ Partial Public Class RalsanexForm
 						NumericUpDownCW4thCondition.Maximum = 9999999
 						NumericUpDownCW4thCondition.Increment = UserMode.G_uiAngleIncrement
 
-						If Not G_CWAngleBuf.i1stAngle = -1 Then
+						If Not G_CWAngleBuf.i4thAngle = -1 Then
 							uiAngle = (ConvertTimeToAngle(UserMode.G_TimeCW.d4thTime, _
 											Convert.ToUInt32(NumericUpDownCW4thSpeed.Value), _
 											UserMode.G_AngleMax.ui4thAngle))
@@ -377,7 +377,7 @@ Partial Public Class RalsanexForm
 							n += 1
 						End If
 
-						NumericUpDownCW4thCondition2.DecimalPlaces = 0
+						NumericUpDownCW4thCondition2.DecimalPlaces = n
 						NumericUpDownCW4thCondition2.Maximum = 9999999
 						NumericUpDownCW4thCondition2.Increment = CDec(UserMode.G_dCurrentIncrement)
 
