@@ -285,7 +285,7 @@ Partial Public Class RalsanexForm
                     NumericUpDownCW5thCondition.Increment = UserMode.G_dTimeIncrement
 
                     'Time
-                    If (G_CWTimeBuf.d1stTime <> -1) Then
+                    If (G_CWTimeBuf.d5thTime <> -1) Then
                         dTime = ConvertAngleToTime(UserMode.G_AngleCW.ui5thAngle, NumericUpDownCW5thSpeed.Value, UserMode.G_TimeMax.d5thTime)
                     Else
                         dTime = UserMode.G_TimeCW.d5thTime
@@ -335,7 +335,7 @@ Partial Public Class RalsanexForm
                         NumericUpDownCW5thCondition.Maximum = 9999999
                         NumericUpDownCW5thCondition.Increment = UserMode.G_uiAngleIncrement
 
-                        If G_CWAngleBuf.i1stAngle <> -1 Then
+                        If G_CWAngleBuf.i5thAngle <> -1 Then
                             uiAngle = ConvertTimeToAngle(UserMode.G_TimeCW.d5thTime, NumericUpDownCW5thSpeed.Value, UserMode.G_AngleMax.ui5thAngle)
                         Else
                             uiAngle = UserMode.G_AngleCW.ui5thAngle
@@ -364,7 +364,7 @@ Partial Public Class RalsanexForm
                         If 2 = uiRes Then
                             uiDecimal = 2
                         End If
-                        NumericUpDownCW5thCondition2.DecimalPlaces = 0
+                        NumericUpDownCW5thCondition2.DecimalPlaces = uiDecimal
                         NumericUpDownCW5thCondition2.Maximum = 9999999
                         NumericUpDownCW5thCondition2.Increment = UserMode.G_dCurrentIncrement
 
