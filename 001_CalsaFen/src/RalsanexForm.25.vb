@@ -221,7 +221,7 @@ Partial Public Class RalsanexForm
                     NumericUpDownCW6thCondition.Maximum = 9999999
                     NumericUpDownCW6thCondition.Increment = CDec(UserMode.G_dTimeIncrement)
 
-                    If -1 <> G_CWTimeBuf.d1stTime Then
+                    If -1 <> G_CWTimeBuf.d6thTime Then
                         ' This converts the stored sixth angle to time at the speed currently
                         ' shown, capped by the phase time limit.
                         CalcTime = ConvertAngleToTime(UserMode.G_AngleCW.ui6thAngle, CUInt(NumericUpDownCW6thSpeed.Value), UserMode.G_TimeMax.d6thTime)
@@ -263,7 +263,7 @@ Partial Public Class RalsanexForm
                         NumericUpDownCW6thCondition.Maximum = 9999999
                         NumericUpDownCW6thCondition.Increment = CDec(UserMode.G_uiAngleIncrement)
 
-                        If G_CWAngleBuf.i1stAngle <> -1 Then
+                        If G_CWAngleBuf.i6thAngle <> -1 Then
                             uiCalcAngle = ConvertTimeToAngle(UserMode.G_TimeCW.d6thTime, CUInt(NumericUpDownCW6thSpeed.Value), UserMode.G_AngleMax.ui6thAngle)
                         Else
                             uiCalcAngle = UserMode.G_AngleCW.ui6thAngle
@@ -293,7 +293,7 @@ Partial Public Class RalsanexForm
                         If 2 = decimalCurrentPlacesValue Then
                             Currentincrement = 2
                         End If
-                        NumericUpDownCW6thCondition2.DecimalPlaces = 0
+                        NumericUpDownCW6thCondition2.DecimalPlaces = Currentincrement
                         NumericUpDownCW6thCondition2.Maximum = 9999999
                         NumericUpDownCW6thCondition2.Increment = CDec(UserMode.G_dCurrentIncrement)
                         CalcTime = UserMode.G_CurrentCW.d6thCurrent
