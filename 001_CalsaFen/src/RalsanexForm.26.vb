@@ -228,7 +228,7 @@ Partial Public Class RalsanexForm
                     NumericUpDownCW7thCondition.Maximum = System.Convert.ToDecimal("9999999")
                     NumericUpDownCW7thCondition.Increment = System.Convert.ToDecimal(UserMode.G_dTimeIncrement)
 
-                    If G_CWTimeBuf.d1stTime <> -1 Then
+                    If G_CWTimeBuf.d7thTime <> -1 Then
                         ' The time is recomputed from the stored angle and the current speed, then
                         ' rounded to the time increment.
                         iCwTime = ConvertAngleToTime(UserMode.G_AngleCW.ui7thAngle, Convert.ToUInt32(NumericUpDownCW7thSpeed.Value), UserMode.G_TimeMax.d7thTime)
@@ -273,7 +273,7 @@ Partial Public Class RalsanexForm
                         NumericUpDownCW7thCondition.Maximum = System.Convert.ToDecimal("9999999")
                         NumericUpDownCW7thCondition.Increment = System.Convert.ToDecimal(UserMode.G_uiAngleIncrement)
 
-                        If G_CWAngleBuf.i1stAngle <> -1 Then
+                        If G_CWAngleBuf.i7thAngle <> -1 Then
                             iCwAngle = ConvertTimeToAngle(UserMode.G_TimeCW.d7thTime, Convert.ToUInt32(NumericUpDownCW7thSpeed.Value), UserMode.G_AngleMax.ui7thAngle)
                         Else
                             iCwAngle = UserMode.G_AngleCW.ui7thAngle
@@ -307,8 +307,8 @@ Partial Public Class RalsanexForm
                     If 2 = j Then
                         iDecimalPlace = 2
                     End If
-                    ' Condition2 shows no decimals, whatever scale was found above.
-                    NumericUpDownCW7thCondition2.DecimalPlaces = 0
+                    ' Condition2 shows the number of decimals found above.
+                    NumericUpDownCW7thCondition2.DecimalPlaces = iDecimalPlace
                     NumericUpDownCW7thCondition2.Maximum = System.Convert.ToDecimal("9999999")
                     NumericUpDownCW7thCondition2.Increment = System.Convert.ToDecimal(UserMode.G_dCurrentIncrement)
 
