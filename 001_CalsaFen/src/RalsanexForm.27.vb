@@ -286,9 +286,9 @@ Partial Public Class RalsanexForm
                     If iDot = 2 Then
                         iDecimal = 2
                     End If
-                    ' Increment comes from G_dCurrentIncrement, but the control always shows zero
-                    ' decimal places.
-                    NumericUpDownCCW1stCondition2.DecimalPlaces = 0
+                    ' Increment comes from G_dCurrentIncrement, and the decimal places follow its
+                    ' scale.
+                    NumericUpDownCCW1stCondition2.DecimalPlaces = iDecimal
                     NumericUpDownCCW1stCondition2.Maximum = 9999999
                     NumericUpDownCCW1stCondition2.Increment = CDec(UserMode.G_dCurrentIncrement)
                     WorkTime = UserMode.G_CurrentCCW.d1stCurrent
