@@ -352,12 +352,12 @@ Partial Public Class RalsanexForm
                         Dim uiDecimalPlace As Integer
                         Dim uiDecimalPlace2 As Integer = 1
 
-                        NumericUpDownCCW2ndCondition2.DecimalPlaces = 0
                         'Set round of Increment value.
                         uiDecimalPlace = (Decimal.GetBits(UserMode.G_dCurrentIncrement)(3) And &HFF0000) >> &H10
                         If uiDecimalPlace = 2 Then
                             uiDecimalPlace2 = 2
                         End If
+                        NumericUpDownCCW2ndCondition2.DecimalPlaces = uiDecimalPlace2
                         NumericUpDownCCW2ndCondition2.Maximum = 9999999
                         NumericUpDownCCW2ndCondition2.Increment = UserMode.G_dCurrentIncrement
                         dTime = UserMode.G_CurrentCCW.d2ndCurrent
