@@ -358,7 +358,7 @@ Partial Public Class RalsanexForm
                     If (hexvalue = 2) Then
                         j = 2
                     End If
-                    NumericUpDownCCW6thCondition2.DecimalPlaces = 0
+                    NumericUpDownCCW6thCondition2.DecimalPlaces = j
                     NumericUpDownCCW6thCondition2.Maximum = 9999999          '桁数の再設定
                     NumericUpDownCCW6thCondition2.Increment = UserMode.G_dCurrentIncrement        'パラメータ情報INIから読込(2015.7.30 追加)
 
