@@ -289,7 +289,7 @@ Partial Public Class RalsanexForm
                         If (&H2 = intDec) Then
                             intDecPlace = 2
                         End If
-                        NumericUpDownCCW7thCondition2.DecimalPlaces = 0
+                        NumericUpDownCCW7thCondition2.DecimalPlaces = intDecPlace
                         ' The maximum is raised before the stored current is written back, then
                         ' tightened below.
                         NumericUpDownCCW7thCondition2.Maximum = New Decimal(9999999)
