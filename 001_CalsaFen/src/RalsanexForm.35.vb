@@ -672,7 +672,7 @@ Partial Public Class RalsanexForm
         mySF.LineAlignment = StringAlignment.Center
 
         '現在のタブが選択されていれば、白とする
-        myBackBrush = New SolidBrush(SystemColors.Control)
+        myBackBrush = SystemBrushes.Control
         ' The selected tab gets a white background and the others use the system control colour.
         ' This is how the active phase is shown once the tabs are owner drawn.
         If e.Index = TabControlCWPhase.SelectedIndex Then
@@ -688,6 +688,7 @@ Partial Public Class RalsanexForm
 
         e.Graphics.DrawString(myTabName, e.Font, _
                              myForeBrush, e.Bounds, mySF)
+        mySF.Dispose()
     End Sub
 
     ''' <summary>
@@ -760,7 +761,7 @@ Partial Public Class RalsanexForm
         mySF.LineAlignment = StringAlignment.Center
 
         ' The selected CCW tab is drawn white and the others in the system control colour.
-        myBackBrush = New SolidBrush(SystemColors.Control)
+        myBackBrush = SystemBrushes.Control
         If e.Index = TabControlCCWPhase.SelectedIndex Then
             myBackBrush = Brushes.White
         End If
@@ -773,6 +774,7 @@ Partial Public Class RalsanexForm
 
         e.Graphics.DrawString(myTabName, e.Font, _
                              myForeBrush, e.Bounds, mySF)
+        mySF.Dispose()
     End Sub
 
 #Region "Reset Control"
