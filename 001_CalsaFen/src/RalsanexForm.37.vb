@@ -41,10 +41,12 @@ Partial Public Class RalsanexForm
             ComboBoxLighting.Items.Add(LIST_ITEM_BRIGHT)
             ComboBoxLighting.Items.Add(LIST_ITEM_LIGHT_OFF)
         End If
-        ' The index is restored by position, not by item. In the three-item list 1 is dim and 2 is
-        ' light off. In the two-item list 1 is light off and there is no index 2. Setting
-        ' SelectedIndex outside -1 to Items.Count - 1 throws ArgumentOutOfRangeException.
-        ComboBoxLighting.SelectedIndex = selectedIndex  '選択対象のインデックスNo設定
+        ' The index is restored by position, as a language change renames the items. In the
+        ' three-item list 1 is dim and 2 is light off. In the two-item list 1 is light off, and an
+        ' index past the list is not written back.
+        If selectedIndex < ComboBoxLighting.Items.Count Then
+            ComboBoxLighting.SelectedIndex = selectedIndex  '選択対象のインデックスNo設定
+        End If
 
         'ブザー
         selectedIndex = ComboBoxBuzzer.SelectedIndex  '選択対象のインデックスNo取得
