@@ -137,7 +137,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCW1stOverTime.Text = ">Tempo [s]:"
 		CheckBoxCW1stUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCW1stOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCW1stUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCW1stUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelFwParameter2nd.Text = "Parametro di fase"
 		LabelFwParameter2nd.Location = New Point(260, 0)
@@ -166,7 +166,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCW2ndOverTime.Text = ">Tempo [s]:"
 		CheckBoxCW2ndUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCW2ndOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCW2ndUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCW2ndUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelFwParameter3rd.Text = "Parametro di fase"
 		LabelFwParameter3rd.Location = New Point(260, 0)
@@ -195,7 +195,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCW3rdOverTime.Text = ">Tempo [s]:"
 		CheckBoxCW3rdUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCW3rdOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCW3rdUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCW3rdUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelFwParameter4th.Text = "Parametro di fase"
 		LabelFwParameter4th.Location = New Point(260, 0)
@@ -224,7 +224,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCW4thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCW4thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCW4thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCW4thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCW4thUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelFwParameter5th.Text = "Parametro di fase"
 		LabelFwParameter5th.Location = New Point(260, 0)
@@ -253,7 +253,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCW5thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCW5thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCW5thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCW5thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCW5thUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelFwParameter6th.Text = "Parametro di fase"
 		LabelFwParameter6th.Location = New Point(260, 0)
@@ -282,7 +282,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCW6thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCW6thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCW6thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCW6thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCW6thUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelFwParameter7th.Text = "Parametro di fase"
 		LabelFwParameter7th.Location = New Point(260, 0)
@@ -311,7 +311,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCW7thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCW7thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCW7thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCW7thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCW7thUnderCurrent.Text = "<Coppia [%]:"
 
 		' The seven CCW phase blocks repeat the CW blocks caption for caption. Keep both sets in
 		' step when editing.
@@ -343,7 +343,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCCW1stOverTime.Text = ">Tempo [s]:"
 		CheckBoxCCW1stUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCCW1stOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCCW1stUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCCW1stUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelReParameter2nd.Text = "Parametro di fase"
 		LabelReParameter2nd.Location = New Point(260, 0)
@@ -373,7 +373,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCCW2ndOverTime.Text = ">Tempo [s]:"
 		CheckBoxCCW2ndUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCCW2ndOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCCW2ndUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCCW2ndUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelReParameter3rd.Text = "Parametro di fase"
 		LabelReParameter3rd.Location = New Point(260, 0)
@@ -403,7 +403,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCCW3rdOverTime.Text = ">Tempo [s]:"
 		CheckBoxCCW3rdUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCCW3rdOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCCW3rdUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCCW3rdUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelReParameter4th.Text = "Parametro di fase"
 		LabelReParameter4th.Location = New Point(260, 0)
@@ -433,7 +433,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCCW4thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCCW4thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCCW4thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCCW4thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCCW4thUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelReParameter5th.Text = "Parametro di fase"
 		LabelReParameter5th.Location = New Point(260, 0)
@@ -463,7 +463,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCCW5thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCCW5thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCCW5thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCCW5thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCCW5thUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelReParameter6th.Text = "Parametro di fase"
 		LabelReParameter6th.Location = New Point(260, 0)
@@ -493,7 +493,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCCW6thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCCW6thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCCW6thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCCW6thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCCW6thUnderCurrent.Text = "<Coppia [%]:"
 
 		LabelReParameter7th.Text = "Parametro di fase"
 		LabelReParameter7th.Location = New Point(260, 0)
@@ -523,7 +523,7 @@ Partial Public Class RalsanexForm
 		CheckBoxCCW7thOverTime.Text = ">Tempo [s]:"
 		CheckBoxCCW7thUnderTime.Text = "<Tempo [s]:"
 		CheckBoxCCW7thOverCurrent.Text = ">Coppia [%]:"
-		CheckBoxCCW7thUnderCurrent.Text = ">Coppia [%]:"
+		CheckBoxCCW7thUnderCurrent.Text = "<Coppia [%]:"
 
 		' Each Radical label is placed from the Speed label's current position and width, so these
 		' lines must stay after the Speed captions are set. The spot is 26 px left of the Speed
