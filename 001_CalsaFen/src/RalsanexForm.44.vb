@@ -84,7 +84,9 @@ Partial Public Class RalsanexForm
         '-----------------------------------------------------------------------
         'Group Box
         '-----------------------------------------------------------------------
-        RichTextBoxLog.Text = "Weergave (communicatie log)"
+        If RichTextBoxLog.TextLength = 0 Then
+            RichTextBoxLog.Text = "Weergave (communicatie log)"
+        End If
         ' Both tabs' initialize buttons get the same text. The tab they sit on is what shows which
         ' direction they reset.
         ButtonForwardIniatialize.Text = "Initialiseren"
