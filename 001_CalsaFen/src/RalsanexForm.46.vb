@@ -5,6 +5,9 @@ Imports System.Management
 Partial Public Class RalsanexForm
     Inherits System.Windows.Forms.Form
 
+    ' Button font for the captions from French on, created once and shared by the seven buttons.
+    Private languageButtonFont As New Font("MS UI Gothic", 11.25)
+
     ''' <summary>
     ''' Switches every visible caption on the form to Czech, moves the group header labels to fixed
     ''' positions for these texts, and sets the LIST_ITEM_ texts. It only assigns values and reads
@@ -624,13 +627,13 @@ Partial Public Class RalsanexForm
         '-------------------------------------------------------------------------------
         '読込・保存・読出し・書込・設定・イニシャライズ・メンテ情報読出し
         '-------------------------------------------------------------------------------
-        ButtonViewdata.Font = New Font("MS UI Gothic", 11.25)
-        ButtonSavesettings.Font = New Font("MS UI Gothic", 11.25)
-        ButtonRestrieve.Font = New Font("MS UI Gothic", 11.25)
-        ButtonWritesettings.Font = New Font("MS UI Gothic", 11.25)
-        ButtonSettingGraph.Font = New Font("MS UI Gothic", 11.25)
-        ButtonIniatialize.Font = New Font("MS UI Gothic", 11.25)
-        ButtonMaintenance.Font = New Font("MS UI Gothic", 11.25)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
 
         ButtonViewdata.Text = "Načíst"                                         '読込
         ButtonSavesettings.Text = "Uložit"                                      '保存
