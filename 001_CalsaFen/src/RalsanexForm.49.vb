@@ -126,7 +126,7 @@ Partial Public Class RalsanexForm
         LabelFwNextPhase1st.Text = "Zmiana do następnej fazy"
         LabelFwNextPhase1st.Location = New Point(70, 0)
         LabelCW1stLastPhase.Text = "Ostatnia faza:"
-        LabelCW1stPhaseBrake.Text = "Fázis fék:"
+        LabelCW1stPhaseBrake.Text = "Hamulec fazy:"
         LabelCW1stJudgement.Text = "Ocena OK:"
         LabelCW1stWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -157,7 +157,7 @@ Partial Public Class RalsanexForm
         LabelFwNextPhase2nd.Text = "Zmiana do następnej fazy"
         LabelFwNextPhase2nd.Location = New Point(70, 0)
         LabelCW2ndLastPhase.Text = "Ostatnia faza:"
-        LabelCW2ndPhaseBrake.Text = "Fázis fék:"
+        LabelCW2ndPhaseBrake.Text = "Hamulec fazy:"
         LabelCW2ndJudgement.Text = "Ocena OK:"
         LabelCW2ndWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -186,7 +186,7 @@ Partial Public Class RalsanexForm
         LabelFwNextPhase3rd.Text = "Zmiana do następnej fazy"
         LabelFwNextPhase3rd.Location = New Point(70, 0)
         LabelCW3rdLastPhase.Text = "Ostatnia faza:"
-        LabelCW3rdPhaseBrake.Text = "Fázis fék:"
+        LabelCW3rdPhaseBrake.Text = "Hamulec fazy:"
         LabelCW3rdJudgement.Text = "Ocena OK:"
         LabelCW3rdWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -215,7 +215,7 @@ Partial Public Class RalsanexForm
         LabelFwNextPhase4th.Text = "Zmiana do następnej fazy"
         LabelFwNextPhase4th.Location = New Point(70, 0)
         LabelCW4thLastPhase.Text = "Ostatnia faza:"
-        LabelCW4thPhaseBrake.Text = "Fázis fék:"
+        LabelCW4thPhaseBrake.Text = "Hamulec fazy:"
         LabelCW4thJudgement.Text = "Ocena OK:"
         LabelCW4thWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -244,7 +244,7 @@ Partial Public Class RalsanexForm
         LabelFwNextPhase5th.Text = "Zmiana do następnej fazy"
         LabelFwNextPhase5th.Location = New Point(70, 0)
         LabelCW5thLastPhase.Text = "Ostatnia faza:"
-        LabelCW5thPhaseBrake.Text = "Fázis fék:"
+        LabelCW5thPhaseBrake.Text = "Hamulec fazy:"
         LabelCW5thJudgement.Text = "Ocena OK:"
         LabelCW5thWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -273,7 +273,7 @@ Partial Public Class RalsanexForm
         LabelFwNextPhase6th.Text = "Zmiana do następnej fazy"
         LabelFwNextPhase6th.Location = New Point(70, 0)
         LabelCW6thLastPhase.Text = "Ostatnia faza:"
-        LabelCW6thPhaseBrake.Text = "Fázis fék:"
+        LabelCW6thPhaseBrake.Text = "Hamulec fazy:"
         LabelCW6thJudgement.Text = "Ocena OK:"
         LabelCW6thWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -302,7 +302,7 @@ Partial Public Class RalsanexForm
         LabelFwNextPhase7th.Text = "Zmiana do następnej fazy"
         LabelFwNextPhase7th.Location = New Point(70, 0)
         LabelCW7thLastPhase.Text = "Ostatnia faza:"
-        LabelCW7thPhaseBrake.Text = "Fázis fék:"
+        LabelCW7thPhaseBrake.Text = "Hamulec fazy:"
         LabelCW7thJudgement.Text = "Ocena OK:"
         LabelCW7thWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -332,7 +332,7 @@ Partial Public Class RalsanexForm
         LabelReNextPhase1st.Text = "Zmiana do następnej fazy"
         LabelReNextPhase1st.Location = New Point(70, 0)
         LabelCCW1stLastPhase.Text = "Ostatnia faza:"
-        LabelCCW1stPhaseBrake.Text = "Fázis fék:"
+        LabelCCW1stPhaseBrake.Text = "Hamulec fazy:"
         LabelCCW1stJudgement.Text = "Ocena OK:"
         LabelCCW1stWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -361,7 +361,7 @@ Partial Public Class RalsanexForm
         LabelReNextPhase2nd.Text = "Zmiana do następnej fazy"
         LabelReNextPhase2nd.Location = New Point(70, 0)
         LabelCCW2ndLastPhase.Text = "Ostatnia faza:"
-        LabelCCW2ndPhaseBrake.Text = "Fázis fék:"
+        LabelCCW2ndPhaseBrake.Text = "Hamulec fazy:"
         LabelCCW2ndJudgement.Text = "Ocena OK:"
         LabelCCW2ndWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -390,7 +390,7 @@ Partial Public Class RalsanexForm
         LabelReNextPhase3rd.Text = "Zmiana do następnej fazy"
         LabelReNextPhase3rd.Location = New Point(70, 0)
         LabelCCW3rdLastPhase.Text = "Ostatnia faza:"
-        LabelCCW3rdPhaseBrake.Text = "Fázis fék:"
+        LabelCCW3rdPhaseBrake.Text = "Hamulec fazy:"
         LabelCCW3rdJudgement.Text = "Ocena OK:"
         LabelCCW3rdWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -419,7 +419,7 @@ Partial Public Class RalsanexForm
         LabelReNextPhase4th.Text = "Zmiana do następnej fazy"
         LabelReNextPhase4th.Location = New Point(70, 0)
         LabelCCW4thLastPhase.Text = "Ostatnia faza:"
-        LabelCCW4thPhaseBrake.Text = "Fázis fék:"
+        LabelCCW4thPhaseBrake.Text = "Hamulec fazy:"
         LabelCCW4thJudgement.Text = "Ocena OK:"
         LabelCCW4thWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -448,7 +448,7 @@ Partial Public Class RalsanexForm
         LabelReNextPhase5th.Text = "Zmiana do następnej fazy"
         LabelReNextPhase5th.Location = New Point(70, 0)
         LabelCCW5thLastPhase.Text = "Ostatnia faza:"
-        LabelCCW5thPhaseBrake.Text = "Fázis fék:"
+        LabelCCW5thPhaseBrake.Text = "Hamulec fazy:"
         LabelCCW5thJudgement.Text = "Ocena OK:"
         LabelCCW5thWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -477,7 +477,7 @@ Partial Public Class RalsanexForm
         LabelReNextPhase6th.Text = "Zmiana do następnej fazy"
         LabelReNextPhase6th.Location = New Point(70, 0)
         LabelCCW6thLastPhase.Text = "Ostatnia faza:"
-        LabelCCW6thPhaseBrake.Text = "Fázis fék:"
+        LabelCCW6thPhaseBrake.Text = "Hamulec fazy:"
         LabelCCW6thJudgement.Text = "Ocena OK:"
         LabelCCW6thWaitCondition.Text = "Warunki oczekiwania:"
 
@@ -506,7 +506,7 @@ Partial Public Class RalsanexForm
         LabelReNextPhase7th.Text = "Zmiana do następnej fazy"
         LabelReNextPhase7th.Location = New Point(70, 0)
         LabelCCW7thLastPhase.Text = "Ostatnia faza:"
-        LabelCCW7thPhaseBrake.Text = "Fázis fék:"
+        LabelCCW7thPhaseBrake.Text = "Hamulec fazy:"
         LabelCCW7thJudgement.Text = "Ocena OK:"
         LabelCCW7thWaitCondition.Text = "Warunki oczekiwania:"
 
