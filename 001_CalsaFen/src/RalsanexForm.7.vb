@@ -447,9 +447,9 @@ Partial Public Class RalsanexForm
 
                 Dim strMSG As New List(Of String)
 
-                ' This goes by the saved DefaultLanguage, not by Language.G_iLanguage. When the
-                ' setting is 100, no branch matches and no connect message is shown. Settings 0
-                ' and 1 share the same text.
+                ' This goes by the saved DefaultLanguage, which SetLanguage above has already set
+                ' to the resolved Language.G_iLanguage, so a follow-OS 100 is no longer stored here.
+                ' Settings 0 and 1 share the same text.
                 If My.Settings.DefaultLanguage = 0 Then
                     Call OutputErrMsg("Connect!", strMSG)
                 ElseIf My.Settings.DefaultLanguage = 1 Then
