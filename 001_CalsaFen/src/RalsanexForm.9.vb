@@ -85,9 +85,9 @@ Partial Public Class RalsanexForm
                         Exit Do
                     End If
 
-                    ' The boxes, including TextBoxID, are overwritten with the values just read
-                    ' from the device before the write is attempted again.
-                    Me.TextBoxID.Text = UsbBasicInfo.G_structProductInfo.strSerialNo
+                    ' The boxes other than TextBoxID, which keeps the entered serial, are
+                    ' overwritten with the values just read from the device before the write is
+                    ' attempted again.
                     Me.TextBoxModel.Text = UsbBasicInfo.G_structProductInfo.strModelNo
                     Me.TextBoxTool.Text = UsbBasicInfo.G_structProductInfo.strToolNo
                     Me.TextBoxControl.Text = UsbBasicInfo.G_structProductInfo.strCtrlNo
@@ -322,6 +322,7 @@ Partial Public Class RalsanexForm
             ' Error
             MessageBox.Show(My.Resources.MSG_ERR_COMMUNICATE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
             objCmn.OutputLog(MethodBase.GetCurrentMethod.Name, ex.Message, String.Empty)
+            iRecvRslt = -1
         End Try
 
         ' This runs after the Try, so the flags and the update state are reset even after an
