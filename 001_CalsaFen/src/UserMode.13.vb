@@ -225,12 +225,12 @@ Partial Public Class UserMode
         Dim CommLib As New CommunicationLib
 
         sbData1.Append(CommLib.GetStrSCHex(0, 0, 0, 0, 0, 0))
-        ' The common settings command passes 16 and the unique setting command below passes 0; in
-        ' the CW write both pass 16.
+        ' The common settings command and the unique setting command below both pass 16, as in
+        ' the CW write.
         sbData1.Append(CommLib.GetStrCSHex(16)) ''# common settings command
         sbData1.Append(ComLib.ConvertLsbFirst(COMMAND_COMMON_SETTING_WRITE_STRING))
         sbData1.Append(CommLib.GetStrSCHex(0, 0, 0, 0, 0, 0))
-        sbData1.Append(CommLib.GetStrCSHex(0)) ''# unique setting command
+        sbData1.Append(CommLib.GetStrCSHex(16)) ''# unique setting command
         sbData1.Append(ComLib.ConvertLsbFirst(COMMAND_UNIQUE_SETTING_WRITE_STRING))
         sbData1.Append(ComLib.ConvertLsbFirst(USER_MODE_ADDRESS))
 
