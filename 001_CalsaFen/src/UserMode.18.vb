@@ -564,7 +564,7 @@ Partial Public Class UserMode
     ''' <returns>0:success, -1:error</returns>
     Public Function PhaseDirectionSetting_Update(ByVal uiData As UInteger _
                                                  , ByVal pDirectionComboBox As System.Windows.Forms.ComboBox _
-                                                 , ByVal PhaseBefore As UInteger _
+                                                 , ByRef PhaseBefore As UInteger _
                                                  , ByVal CWFlag As Boolean _
                                                  ) As Integer
         ' When CWFlag is set, bit 1 shows CW and bit 2 shows CCW. When it is cleared, the mapping
