@@ -159,6 +159,13 @@ Partial Public Class UserMode
 
             ' Each value is rounded to its control's own Increment before display. An exception
             ' partway through leaves the controls assigned before it already changed.
+            RalsanexForm.NumericUpDownCW1stMaskTime.Maximum = G_CurrentMaskTimeMax.d1stTime
+            RalsanexForm.NumericUpDownCW2ndMaskTime.Maximum = G_CurrentMaskTimeMax.d2ndTime
+            RalsanexForm.NumericUpDownCW3rdMaskTime.Maximum = G_CurrentMaskTimeMax.d3rdTime
+            RalsanexForm.NumericUpDownCW4thMaskTime.Maximum = G_CurrentMaskTimeMax.d4thTime
+            RalsanexForm.NumericUpDownCW5thMaskTime.Maximum = G_CurrentMaskTimeMax.d5thTime
+            RalsanexForm.NumericUpDownCW6thMaskTime.Maximum = G_CurrentMaskTimeMax.d6thTime
+            RalsanexForm.NumericUpDownCW7thMaskTime.Maximum = G_CurrentMaskTimeMax.d7thTime
             RalsanexForm.NumericUpDownCW1stMaskTime.Value = CommonLib.ToRoundIncrement(dCW1stMaskTime, _
                                             RalsanexForm.NumericUpDownCW1stMaskTime.Increment)
             RalsanexForm.NumericUpDownCW2ndMaskTime.Value = CommonLib.ToRoundIncrement(dCW2ndMaskTime, _
@@ -245,7 +252,7 @@ Partial Public Class UserMode
             Return outStr
         End Try
 
-        outStr = sbTemp.ToString
+        outStr = sbTemp2.ToString
         Return outStr
 
     End Function
