@@ -31,7 +31,7 @@ Partial Public Class UserMode
         'ComboBoxの選択位置を退避
         intListIndex = MF.ComboBoxLighting.SelectedIndex
         'ComboBoxをクリア
-        RalsanexForm.ComboBoxLighting.Items.Clear()
+        MF.ComboBoxLighting.Items.Clear()
 
         ' The raw lighting flag is kept in a shared field, so the last data read decides it for
         ' every user of UserMode. "66" disables the combo, "AA" offers bright, dim and off, and
@@ -39,8 +39,9 @@ Partial Public Class UserMode
         G_strLightingDimValid = strValue
 
         ' The selection saved above is written back after the items are rebuilt. With "AA" the
-        ' list has three entries and otherwise two, so a saved index of 2 no longer fits a
-        ' two-entry list and setting it throws. An index of -1 simply leaves nothing selected.
+        ' list has three entries and otherwise two, so a saved index that no longer fits the
+        ' rebuilt list is not written back and nothing stays selected. An index of -1 simply
+        ' leaves nothing selected.
         If "66".Equals(strValue) Then
             '有効無効フラグが無効の場合
             MF.ComboBoxLighting.Enabled = False
@@ -59,7 +60,9 @@ Partial Public Class UserMode
             End If
         End If
         'ComboBoxを戻す
-        MF.ComboBoxLighting.SelectedIndex = intListIndex
+        If intListIndex < MF.ComboBoxLighting.Items.Count Then
+            MF.ComboBoxLighting.SelectedIndex = intListIndex
+        End If
 
         ' ブザー
         strValue = strData1.Substring(2, 2)
