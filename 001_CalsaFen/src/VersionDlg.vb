@@ -107,7 +107,7 @@ Public Class VersionDlg
         Me.Text = "Verze"
         Label1.Text = "Nastavení Ralsanex Industry Tool" & vbCrLf & "pro stroje řady DFT/DFL"
         Label2.Text = "Ver. 2.0.0"
-        Label3.Text = "CCopyright, Ralsanex Corp."
+        Label3.Text = "Copyright, Ralsanex Corp."
         OK_Button.Text = "OK"
     End Sub
     Private Sub SetLanguage_Slovak()
