@@ -53,10 +53,10 @@ Public Class CurrentInformation
         lHi = CLng(UserMode.G_dTotalElecSumLevelHi * &H100000000)
         dLow = UserMode.G_dTotalElecSumLevelLow / 10000
 
-        ' Only the low part is scaled by G_uiElecConversion; the high part, already multiplied by
-        ' 2^32, is added as is. Example: Hi 1, Low 20000, conversion 5 gives 4294967296 + 10 =
-        ' 4294967306, which over INTAMP rounds to 1193.05.
-        dLow = lHi + dLow * UserMode.G_uiElecConversion
+        ' The high part, already multiplied by 2^32, is divided by 10000 and scaled by
+        ' G_uiElecConversion like the low part. Example: Hi 1, Low 20000, conversion 5 gives
+        ' (429496.7296 + 2) * 5 = 2147493.648, which over INTAMP rounds to 0.6.
+        dLow = (lHi / 10000 + dLow) * UserMode.G_uiElecConversion
         dLow = dLow / INTAMP
         dLow = CommonLib.ToHalfAdjust(dLow, 2)
 
@@ -66,7 +66,7 @@ Public Class CurrentInformation
         lHiTrip = CLng(UserMode.G_dTripElecSumLevelHi * &H100000000)
         dLowTrip = UserMode.G_dTripElecSumLevelLow / 10000
 
-        dLowTrip = lHiTrip + dLowTrip * UserMode.G_uiElecConversion
+        dLowTrip = (lHiTrip / 10000 + dLowTrip) * UserMode.G_uiElecConversion
         dLowTrip = dLowTrip / INTAMP
         dLowTrip = CommonLib.ToHalfAdjust(dLowTrip, 2)
         TextBoxCITripCurrentUsage.Text = dLowTrip.ToString
