@@ -2903,7 +2903,7 @@ Public Class Language
 
         Public Const COMBO_CONTROL_CCW_MODE_AUTOSTOP As String = "โหมดหยุดอัตโนมัติขันสกรูถอยหลัง"
 
-        Public Const COMBO_CONTROL_CCW_MODE_LOOSE As String = "โหมดหยุดอัตโนมัติxxถอยหลัง"
+        Public Const COMBO_CONTROL_CCW_MODE_LOOSE As String = "โหมดหยุดอัตโนมัติคลายสกรูถอยหลัง"
 
         Public Const LABEL_FUNCTION As String = "โหมดหยุดอัตโนมัติอิสระ/ขันสกรู"
 
