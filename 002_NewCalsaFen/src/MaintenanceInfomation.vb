@@ -222,7 +222,11 @@ Public Class MaintenanceInfomation
         TextBoxMIStopTime.Text = strTotalImpactTime
 
         ' 比較用として現在設定値を設定
-        UserMode.G_dSetStopTimeSettingValue = UserMode.G_dStopTimeSetting
+        If UserMode.G_dStopTimeSetting = "4294967295" Then
+            UserMode.G_dSetStopTimeSettingValue = UserMode.G_dAlarmTimeSetting
+        Else
+            UserMode.G_dSetStopTimeSettingValue = UserMode.G_dStopTimeSetting
+        End If
 
         ' メンテナンスグループを無効状態にする
         GroupBoxMIMaintenance.Enabled = False
@@ -840,6 +844,7 @@ Public Class MaintenanceInfomation
         If "" = strTextBoxMIAlarmTimeValue Then
             ' 入力なしの場合
             TextBoxMIAlarmTime.Text = "00:00:00"
+            UserMode.G_dSetAlarmTimeSettingValue = 0
             Exit Sub
         End If
         strTextBoxMIStopTimeValue = TextBoxMIStopTime.Text
@@ -912,6 +917,7 @@ Public Class MaintenanceInfomation
 
             ullCreMax = ullCreMax - 1
         End If
+        Try
         If ullCreMax = 0 Then
             strAlarmTime(2) = strTextBoxMIAlarmTimeValue
             ullTimeS = Convert.ToUInt32(strAlarmTime(2), 10)
@@ -934,6 +940,10 @@ Public Class MaintenanceInfomation
         ' Fields over 59 are carried over by TimeSpan. For example, "1:75:00" becomes 02:15:00,
         ' and "90" on its own becomes 00:01:30.
         strTextBoxMIAlarmTimeSpan = New TimeSpan(ullTimeH, ullTimeM, ullTimeS)
+        Catch ex As OverflowException
+            ' A value too large to convert is above the maximum, so the maximum is used.
+            strTextBoxMIAlarmTimeSpan = New TimeSpan(0, 0, CInt(UserMode.G_dTimeSettingMax))
+        End Try
 
         ' The total in seconds is the unit used for the maximum check and the alarm/stop
         ' comparison.
@@ -1085,6 +1095,8 @@ Public Class MaintenanceInfomation
             TextBoxMIStopTime.Text = "00:00:00"
             ' An empty stop time also zeroes the alarm time, so alarm ≤ stop still holds.
             TextBoxMIAlarmTime.Text = "00:00:00"
+            UserMode.G_dSetStopTimeSettingValue = 0
+            UserMode.G_dSetAlarmTimeSettingValue = 0
             Exit Sub
         End If
 
@@ -1149,6 +1161,7 @@ Public Class MaintenanceInfomation
 
             ullCreMax = ullCreMax - 1
         End If
+        Try
         If ullCreMax = 0 Then
             strAlarmTime(2) = strTextBoxMIStopTimeValue
             ullTimeS = Convert.ToUInt32(strAlarmTime(2), 10)
@@ -1169,6 +1182,10 @@ Public Class MaintenanceInfomation
         End If
 
         strTextBoxMIStopTimeSpan = New TimeSpan(ullTimeH, ullTimeM, ullTimeS)
+        Catch ex As OverflowException
+            ' A value too large to convert is above the maximum, so the maximum is used.
+            strTextBoxMIStopTimeSpan = New TimeSpan(0, 0, CInt(UserMode.G_dTimeSettingMax))
+        End Try
 
         ullTextBoxMIStopTimeVal = Convert.ToUInt64(strTextBoxMIStopTimeSpan.TotalSeconds)
 
