@@ -281,7 +281,7 @@ Partial Public Class RalsanexForm
 
         LIST_ITEM_CCW_MODE_FREE = "โหมดปรับหมุนถอยหลังอิสระ"              '0x00
         LIST_ITEM_CCW_MODE_IMPACT = "โหมดหยุดอัตโนมัติขันสกรูถอยหลัง"                '0x01
-        LIST_ITEM_CCW_MODE_LOOSE = "โหมดหยุดอัตโนมัติxxถอยหลัง"  '0x05
+        LIST_ITEM_CCW_MODE_LOOSE = "โหมดหยุดอัตโนมัติคลายสกรูถอยหลัง"  '0x05
         '***************************************************************************************
 
         LIST_ITEM_ANGLE = "องศาหมุน"  '0x01
