@@ -80,13 +80,10 @@ Partial Public Class RalsanexForm
                     End If
                     result = objUsbInfo.UsbBasicInfoMain(Me)
                     If 0 <> result Then
-                        MessageBox.Show(My.Resources.MSG_ERR_COMMUNICATE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
-                        objCommon.OutputLog(MethodBase.GetCurrentMethod().Name, "UsbBasicInfoMain error", result.ToString())
                         Exit Do
                     End If
-                    ' The text boxes are refreshed from the newly read product info before the
-                    ' write is tried again.
-                    TextBoxID.Text = UsbBasicInfo.G_structProductInfo.strSerialNo
+                    ' The text boxes other than TextBoxID are refreshed from the newly read
+                    ' product info before the write is tried again.
                     TextBoxModel.Text = UsbBasicInfo.G_structProductInfo.strModelNo
                     TextBoxTool.Text = UsbBasicInfo.G_structProductInfo.strToolNo
                     TextBoxControl.Text = UsbBasicInfo.G_structProductInfo.strCtrlNo
@@ -98,9 +95,9 @@ Partial Public Class RalsanexForm
                 End If
             Loop
 
-            ' Codes from the write are handled here: -1 is a communication failure, 3 a version
-            ' mismatch and 4 a category mismatch. Anything else, including a retry that ran out at
-            ' 1, shows MSG_ERR_INVALID_COMMAND.
+            ' Codes from the write or the refresh are handled here: -1 is a communication failure,
+            ' 3 a version mismatch and 4 a category mismatch. Anything else, including a retry
+            ' that ran out at 1, shows MSG_ERR_INVALID_COMMAND.
             If 0 <> result Then
                 If -1 = result Then
                     MessageBox.Show(My.Resources.MSG_ERR_COMMUNICATE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
@@ -272,6 +269,7 @@ Partial Public Class RalsanexForm
         Catch ex As Exception
             MessageBox.Show(My.Resources.MSG_ERR_COMMUNICATE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
             objCommon.OutputLog(MethodBase.GetCurrentMethod().Name, ex.Message, String.Empty)
+            result = -1
         End Try
 
         ' Reset after every read attempt, whether it succeeded or not.
