@@ -154,6 +154,13 @@ Partial Public Class RalsanexForm
                 uiTotalSpeed = UserMode.G_SpeedCCWBefore.uiAfterSpeed
                 listSpeed.Add(uiTotalSpeed)
 
+                '--- Time or Angle
+                If G_iPhaseCondition = 1 Then
+                    dTotalAngle = UserMode.G_TimeCCWBefore.dAfterTime
+                Else
+                    dTotalAngle = UserMode.G_AngleCCWBefore.uiAfterAngle
+                End If
+
             End If
 
             ' The sum of the lengths of the active phases 1 to 5 is saved here. It is the second
@@ -192,8 +199,8 @@ Partial Public Class RalsanexForm
             End If
 
 
-            ' This x comes from 740 rather than from the cursor. It takes dTotalAngle, which stays
-            ' 0 in this method.
+            ' This x comes from 740 rather than from the cursor. It takes dTotalAngle, which holds
+            ' the after phase's own length.
             If ((0 <> UserMode.G_PhaseCCWBefore.uiAfterPhase) AndAlso ((0 <> UserMode.G_AngleCCWBefore.uiAfterAngle) Or (0 <> UserMode.G_TimeCCWBefore.dAfterTime))) Then
                 '__ Set horizontal position
                 dHorizontalPosition1st = 740 - GethorizontalPosition(dTotalAngle, dHorizontalPosition6th)
