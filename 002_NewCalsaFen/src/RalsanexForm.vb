@@ -559,7 +559,7 @@ Partial Public Class RalsanexForm
     ''' outside that page are not kept. Passing Nothing as lpString deletes the key. Passing Nothing
     ''' as lpKeyName deletes the whole section.
     ''' </summary>
-    Public Declare Ansi Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Long
+    Public Declare Ansi Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     '--- Device Notification ---
     <DllImport("user32.dll", EntryPoint:="RegisterDeviceNotification", SetLastError:=True)> _
