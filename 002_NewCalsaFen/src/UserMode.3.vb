@@ -38,11 +38,13 @@ Partial Public Class UserMode
         ' authentication value, so it needs no earlier reply. After every exchange, reply
         ' characters 24 to 31 (four two-character fields) become the new G_strAuth. The next
         ' frame's stamp embeds that value, so it must be refreshed before the next request is
-        ' built. The reply must therefore be at least 32 characters long, or Substring throws.
+        ' built. A successful reply must therefore be at least 32 characters long, or Substring throws.
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
 
         '<CD00081>  modify start
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
         '<CD00081>  modify end
 
         If 0 <> iRes Then
@@ -60,7 +62,9 @@ Partial Public Class UserMode
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
 
         '<CD00081>  modify start
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
         '<CD00081>  modify end
 
         If 0 <> iRes Then
@@ -75,7 +79,9 @@ Partial Public Class UserMode
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
 
         '<CD00081>  modify start
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
         '<CD00081>  modify end
         If 0 <> iRes Then
             Return iRes
@@ -89,7 +95,9 @@ Partial Public Class UserMode
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
 
         '<CD00081>  modify start
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
         '<CD00081>  modify end
 
         If 0 <> iRes Then
@@ -209,7 +217,9 @@ Partial Public Class UserMode
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
 
         '<CD00081>  modify start
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
         '<CD00081>  modify end
         If 0 <> iRes Then
             clsCmn.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name,
@@ -226,7 +236,9 @@ Partial Public Class UserMode
         ' The authentication value is taken from every reply before the result is checked. The
         ' next request's stamp embeds it, so this must run before that request is built. The reply
         ' needs at least 32 characters for these four fields.
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
         If 0 <> iRes Then
             clsCmn.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name,
                                   "Common settings error",
@@ -237,7 +249,9 @@ Partial Public Class UserMode
         strRequest = GetStrRequestCWSettingWrite(MF)
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
 
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
         If 0 <> iRes Then
             clsCmn.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name,
                                  "CWSetting error",
@@ -275,7 +289,9 @@ Partial Public Class UserMode
         strRequest = GetStrRequestCWCCWSettingWrite(MF)
         'Response valid
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
 
         If 0 <> iRes Then
             clsCmn.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name,
@@ -310,7 +326,9 @@ Partial Public Class UserMode
 
         'Response valid
         iRes = clsComm.CommunicateData(MF, strRequest, strResponse)
-        CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        If 0 = iRes OrElse Len(strResponse) >= 32 Then
+            CommunicationLib.G_strAuth = clsCmn.authentication(strResponse.Substring(24, 2), strResponse.Substring(26, 2), strResponse.Substring(28, 2), strResponse.Substring(30, 2))
+        End If
 
         If 0 <> iRes Then
             clsCmn.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name,
@@ -395,7 +413,7 @@ Partial Public Class UserMode
         ' it. Always returns 0.
         Dim iRes As Integer = 0
         Dim strTarget As String = String.Empty
-        Dim iCurrent As Integer = 0
+        Dim objCurrent As Object = Nothing
 
 
         'lighting
@@ -409,12 +427,11 @@ Partial Public Class UserMode
         ' The second lighting field (offset 2) decides whether Dim is offered. "66" or "FF" leave
         ' only Bright and Light Off.
         strTarget = strData.Substring(2, 2)
-        ' The index is saved before the list is cleared, because clearing drops the selection. It
-        ' is restored by position, not by item. For example, Dim (index 1 of three) becomes Light
-        ' Off once the list shrinks to two, and a saved index 2 is out of range there, so the
-        ' assignment throws ArgumentOutOfRangeException.
-        iCurrent = MF.ComboBoxLighting.SelectedIndex
-        RalsanexForm.ComboBoxLighting.Items.Clear()
+        ' The selection is saved before the list is cleared, because clearing drops the selection.
+        ' It is restored by item, not by position, so an item missing from the new list leaves
+        ' nothing selected.
+        objCurrent = MF.ComboBoxLighting.SelectedItem
+        MF.ComboBoxLighting.Items.Clear()
         G_strLightingDimValid = strTarget
 
         If "66".Equals(strTarget) Or "FF".Equals(strTarget) Then
@@ -425,7 +442,7 @@ Partial Public Class UserMode
             MF.ComboBoxLighting.Items.Add(RalsanexForm.LIST_ITEM_DIM)
             MF.ComboBoxLighting.Items.Add(RalsanexForm.LIST_ITEM_LIGHT_OFF)
         End If
-        MF.ComboBoxLighting.SelectedIndex = iCurrent
+        MF.ComboBoxLighting.SelectedItem = objCurrent
 
 
         'Buzzer
@@ -471,9 +488,9 @@ Partial Public Class UserMode
         'Impact Drop warning (Value)
         strTarget = strData.Substring(14, 2)
         ' For "66" the list is kept as it was and only disabled. "55" offers Alarm and Off, "33"
-        ' offers Auto Stop and Off, and any other code offers all three. The index is restored by
-        ' position as with lighting, so Alarm (index 1 of three) becomes Off in a two-item list.
-        iCurrent = MF.ComboBoxImpactSpeed.SelectedIndex 'CD00002                
+        ' offers Auto Stop and Off, and any other code offers all three. The selection is restored
+        ' by item as with lighting.
+        objCurrent = MF.ComboBoxImpactSpeed.SelectedItem 'CD00002                
         G_strIMpactDropWarningValid = strTarget
 
         If "66".Equals(strTarget) Then
@@ -493,7 +510,7 @@ Partial Public Class UserMode
             MF.ComboBoxImpactSpeed.Items.Add(RalsanexForm.LIST_ITEM_OFF)
         End If
 
-        MF.ComboBoxImpactSpeed.SelectedIndex = iCurrent
+        MF.ComboBoxImpactSpeed.SelectedItem = objCurrent
 
         Return iRes
 
