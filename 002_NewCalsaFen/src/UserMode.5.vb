@@ -444,15 +444,12 @@ Partial Public Class UserMode
             strBuilder_Common_HEX.Append("5555")
         End If
         strBuilder_Common_HEX.Append("FFFF")
-        ' Going through ToString and Convert.ToUInt32 requires a whole, non-negative value. Text
-        ' such as "1.5" or "-1" throws, and this method has no catch.
-        uintSetValue = Convert.ToUInt32(G_dSetAlarmTimeSettingValue.ToString)
+        ' The setting is used directly as a Double, so fractional seconds such as 1.5 are kept.
         ' This turns seconds into sampling counts. For example, 3 s with a 10 ms interval gives 3
         ' * 1000 / 10 = 300. SetMotorDrive applies the inverse, count * interval * 0.001.
-        dSetValue = uintSetValue * 1000 / G_uiSamplingInterval
+        dSetValue = G_dSetAlarmTimeSettingValue * 1000 / G_uiSamplingInterval
         strBuilder_Common_HEX.Append(CC.ConvertIntToSendData(dSetValue, 4))
-        uintSetValue = Convert.ToUInt32(G_dSetStopTimeSettingValue.ToString)
-        dSetValue = uintSetValue * 1000 / G_uiSamplingInterval
+        dSetValue = G_dSetStopTimeSettingValue * 1000 / G_uiSamplingInterval
         strBuilder_Common_HEX.Append(CC.ConvertIntToSendData(dSetValue, 4))
 
         strBuilder_2.Append(strBuilder_Common_HEX.ToString.PadRight(32, "F"))
