@@ -471,13 +471,13 @@ Partial Public Class RalsanexForm
         LabelCCW6thRadical.Location = New Point(LabelCCW6thSpeed.Location.X + LabelCCW6thSpeed.Size.Width - 26, LabelCCW6thSpeed.Location.Y - 2)
         LabelCCW7thRadical.Location = New Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
         ' Tab 5
-        ButtonViewdata.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonSavesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonRestrieve.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonWritesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonSettingGraph.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonIniatialize.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonMaintenance.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
         ButtonViewdata.Text = "Charger"
         ButtonSavesettings.Text = "Enregistrer"
         ButtonRestrieve.Text = "Lire"

@@ -555,15 +555,15 @@ Partial Public Class RalsanexForm
         LabelCCW6thRadical.Location = New Point(LabelCCW6thSpeed.Location.X + LabelCCW6thSpeed.Size.Width - 26, LabelCCW6thSpeed.Location.Y - 2)
         LabelCCW7thRadical.Location = New Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
-        ' Each button gets a new Font object, MS UI Gothic at 11.25 pt, replacing the font it had
+        ' Each button gets the shared font, MS UI Gothic at 11.25 pt, replacing the font it had
         ' before this call.
-        ButtonViewdata.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSavesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonRestrieve.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonWritesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSettingGraph.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonIniatialize.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonMaintenance.Font = New Font("MS UI Gothic", 11.25F)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
 
         ' ButtonRestrieve and ButtonMaintenance both read "Lesen" below.
         ButtonViewdata.Text = "Laden"

@@ -548,15 +548,15 @@ Partial Public Class RalsanexForm
 		LabelCCW7thRadical.Location = New Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
 		'Bottom Button Text
-		ButtonViewdata.Font = New Font("MS UI Gothic", 11.25!)
-		' Like the line above, each bottom button gets a new 11.25-point MS UI Gothic font on
+		ButtonViewdata.Font = languageButtonFont
+		' Like the line above, each bottom button gets the shared 11.25-point MS UI Gothic font on
 		' every call. A font set elsewhere does not survive a switch to Italian.
-		ButtonSavesettings.Font = New Font("MS UI Gothic", 11.25!)
-		ButtonRestrieve.Font = New Font("MS UI Gothic", 11.25!)
-		ButtonWritesettings.Font = New Font("MS UI Gothic", 11.25!)
-		ButtonSettingGraph.Font = New Font("MS UI Gothic", 11.25!)
-		ButtonIniatialize.Font = New Font("MS UI Gothic", 11.25!)
-		ButtonMaintenance.Font = New Font("MS UI Gothic", 11.25!)
+		ButtonSavesettings.Font = languageButtonFont
+		ButtonRestrieve.Font = languageButtonFont
+		ButtonWritesettings.Font = languageButtonFont
+		ButtonSettingGraph.Font = languageButtonFont
+		ButtonIniatialize.Font = languageButtonFont
+		ButtonMaintenance.Font = languageButtonFont
 
 		' ButtonRestrieve and ButtonMaintenance both read "Lettura". Only the group box labels
 		' below tell them apart on screen.

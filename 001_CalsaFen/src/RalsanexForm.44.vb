@@ -515,13 +515,13 @@ Partial Public Class RalsanexForm
         '-----------------------------------------------------------------------
         'Main Knob
         '-----------------------------------------------------------------------
-        ButtonViewdata.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSavesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonRestrieve.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonWritesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSettingGraph.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonIniatialize.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonMaintenance.Font = New Font("MS UI Gothic", 11.25F)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
         '------------
         ButtonViewdata.Text = "Laden"
         ButtonSavesettings.Text = "Opslaan"

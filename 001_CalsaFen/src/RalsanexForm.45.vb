@@ -544,16 +544,16 @@ Partial Public Class RalsanexForm
         LabelCCW7thRadical.Location = New System.Drawing.Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
         '' status - buttons
-        ButtonViewdata.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ' Every status button gets its own new Font at 11.25 pt. If the named family is not
+        ButtonViewdata.Font = languageButtonFont
+        ' Every status button gets the shared font at 11.25 pt. If the named family is not
         ' installed, the framework falls back to a default face, which can change how much caption
         ' text fits.
-        ButtonSavesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonRestrieve.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonWritesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonSettingGraph.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonIniatialize.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonMaintenance.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
 
 
         ' Three buttons read "Leer". The group box each one sits in is the only thing that tells

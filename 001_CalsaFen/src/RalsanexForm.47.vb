@@ -548,13 +548,13 @@ Partial Public Class RalsanexForm
         LabelCCW7thRadical.Location = New Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
         'TEXT for buttons on the tool control panel (TableLayoutPanelToolControl)
-        ButtonViewdata.Font = New Font("MS UI Gothic", 11.25!)
-        ButtonSavesettings.Font = New Font("MS UI Gothic", 11.25!)
-        ButtonRestrieve.Font = New Font("MS UI Gothic", 11.25!)
-        ButtonWritesettings.Font = New Font("MS UI Gothic", 11.25!)
-        ButtonSettingGraph.Font = New Font("MS UI Gothic", 11.25!)
-        ButtonIniatialize.Font = New Font("MS UI Gothic", 11.25!)
-        ButtonMaintenance.Font = New Font("MS UI Gothic", 11.25!)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
         ButtonViewdata.Text = "Načítať"
         ButtonSavesettings.Text = "Uložiť"
         ' Retrieve and Maintenance share the caption "Načítanie", and the view button uses the

@@ -607,13 +607,13 @@ Partial Public Class RalsanexForm
         LabelCCW7thRadical.Location = New Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
         ' メンテナンス系ボタン
-        ButtonViewdata.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSavesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonRestrieve.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonWritesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSettingGraph.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonIniatialize.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonMaintenance.Font = New Font("MS UI Gothic", 11.25F)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
         ButtonViewdata.Text = "Betöltés"
         ButtonSavesettings.Text = "Mentés"
         ButtonRestrieve.Text = "Olvasás"

@@ -539,13 +539,13 @@ Partial Public Class RalsanexForm
         LabelCCW7thRadical.Location = New Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
         'Menu
-        ButtonViewdata.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonSavesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonRestrieve.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonWritesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonSettingGraph.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonIniatialize.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonMaintenance.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
 
         ' These captions are short single words so they fit the fixed button size at the font set
         ' just above.
