@@ -76,9 +76,9 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayOK.Text = "OK [s]:"
         LabelRetriggerDelayNOK.Text = "NOK [s]:"
 
-        ' Setting Text replaces the box's whole contents, so changing the language clears any log
+        ' The caption is set only while the box is empty, so changing the language keeps any log
         ' lines already shown.
-        RichTextBoxLog.Text = "Display(通信ログ)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Display(通信ログ)"
         ' Both initialize buttons get the same caption. Each one sits on its own direction's tab.
         ButtonForwardIniatialize.Text = "初期化"
         ButtonReverseIniatialize.Text = "初期化"

@@ -75,7 +75,7 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayOK.Text = "OK [s]:"      ' A300
         LabelRetriggerDelayNOK.Text = "NOK [s]:"    '  A300
         ' Log
-        RichTextBoxLog.Text = "Display(Communication Log)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Display(Communication Log)"
         ' TabPageD
         ButtonForwardIniatialize.Text = "Initialize"
         ButtonReverseIniatialize.Text = "Initialize"

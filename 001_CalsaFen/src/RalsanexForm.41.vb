@@ -57,7 +57,7 @@ Partial Public Class RalsanexForm
         LabelRestartDelay.Location = New Point(24, 0)
         LabelRetriggerDelayOK.Text = "OK [s]:"
         LabelRetriggerDelayNOK.Text = "NON OK [s]:"
-        RichTextBoxLog.Text = "Affichage (Connexion/Communication)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Affichage (Connexion/Communication)"
         ' Tab 3 & 4
         ButtonForwardIniatialize.Text = "Initialiser"
         ButtonReverseIniatialize.Text = "Initialiser"

@@ -78,9 +78,9 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayOK.Text = "IO [s]:"
         LabelRetriggerDelayNOK.Text = "NIO [s]:"
 
-        ' Assigning Text replaces the whole contents of the log box, so switching to German
-        ' discards any communication record already shown there.
-        RichTextBoxLog.Text = "Anzeige (Kommunikationsaufzeichnung)"
+        ' The caption is set only while the log box is empty, so switching to German keeps any
+        ' communication record already shown there.
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Anzeige (Kommunikationsaufzeichnung)"
         ButtonForwardIniatialize.Text = "Initialisieren"
         ButtonReverseIniatialize.Text = "Initialisieren"
 

@@ -76,9 +76,9 @@ Partial Public Class RalsanexForm
 		LabelRetriggerDelayOK.Text = "OK [s]:"
 		LabelRetriggerDelayNOK.Text = "NOK [s]:"
 
-		' Assigning Text replaces the whole content of the log box. Any communication log shown so
-		' far is cleared whenever the language is set.
-		RichTextBoxLog.Text = "Display (log di comunicazione)"
+		' The caption is set only while the log box is empty. Any communication log shown so far
+		' is kept whenever the language is set.
+		If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Display (log di comunicazione)"
 		' Both initialize buttons share one caption. The tab they sit on tells them apart.
 		ButtonForwardIniatialize.Text = "Inizializzazione"
 		ButtonReverseIniatialize.Text = "Inizializzazione"

@@ -83,9 +83,9 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayOK.Text = "OK [s]:"
         LabelRetriggerDelayNOK.Text = "NOK [s]:"
 
-        ' Setting Text replaces the whole box content, so any communication log already shown is
-        ' lost when the language changes.
-        RichTextBoxLog.Text = "Pantalla (registro de comunicación)"
+        ' The caption is set only while the box is empty, so any communication log already shown
+        ' is kept when the language changes.
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Pantalla (registro de comunicación)"
         ' The forward and reverse initialize buttons share one caption. The tab they sit on tells
         ' them apart.
         ButtonForwardIniatialize.Text = "Inicializar"

@@ -97,7 +97,7 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayNOK.Text = "není OK [s]:"
 
         'ログ
-        RichTextBoxLog.Text = "Displej (Log komunikace)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Displej (Log komunikace)"
 
         'イニシャライズ
         ButtonForwardIniatialize.Text = "Inicializace"      'イニシャライズ

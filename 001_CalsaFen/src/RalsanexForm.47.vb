@@ -77,7 +77,7 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayOK.Text = "OK [s]:"
         LabelRetriggerDelayNOK.Text = "nie OK [s]:"
         'TEXT for the logging-screen
-        RichTextBoxLog.Text = "Displej (záznam komunikácie)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Displej (záznam komunikácie)"
         'TEXT for buttons on the step-parameter-screen (TabControlStepConfiguration)
         ButtonForwardIniatialize.Text = "Inicializovať"
         ' Both direction tabs use the same caption for their initialise button.

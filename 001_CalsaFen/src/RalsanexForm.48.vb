@@ -71,9 +71,9 @@ Partial Public Class RalsanexForm
         LabelRestartDelay.Location = New Point(18, 0)
         LabelRetriggerDelayOK.Text = "OK [s]:"
         LabelRetriggerDelayNOK.Text = "NOK [s]:"
-        ' Assigning Text replaces the whole contents of the box. Switching to this language wipes
-        ' any communication log lines already shown.
-        RichTextBoxLog.Text = "Kijelző (Kommunikációs napló)"
+        ' The caption is set only while the box is empty. Switching to this language keeps any
+        ' communication log lines already shown.
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Kijelző (Kommunikációs napló)"
 
         ' 下部左：F/R共通
         ButtonForwardIniatialize.Text = "inicializálása"

@@ -81,7 +81,7 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayNOK.Text = "NOK [s]:"
 
         'Monitor
-        RichTextBoxLog.Text = "Wyświetlanie (Rejestr komunikacjii)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Wyświetlanie (Rejestr komunikacjii)"
 
         'Forward/Reverse
         ButtonForwardIniatialize.Text = "Zainicjuj"
