@@ -73,7 +73,7 @@ Partial Public Class RalsanexForm
         LabelImpactspeeddrop.Font = New Font("MS UI Gothic", 11.25)
         LabelOnlineSetting.Font = New Font("MS UI Gothic", 11.25)
 
-        RichTextBoxLog.Text = "Display(通信ログ)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Display(通信ログ)"
 
         TabPageForward.Text = "正逆転切り替えレバー: 正転"
         TabPageReverse.Text = "正逆転切り替えレバー: 逆転 "

@@ -71,7 +71,7 @@ Partial Public Class RalsanexForm
         LabelImpactspeeddrop.Text = "Speed drop detect:"
         LabelOnlineSetting.Text = "Field setting mode:"
 
-        RichTextBoxLog.Text = "Display(Communication Log)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Display(Communication Log)"
 
 
         '------------------------------------------------------------

@@ -78,7 +78,7 @@ Partial Public Class RalsanexForm
 
         '------------------------------------------------------------------------
         '--- Tabpage
-        RichTextBoxLog.Text = "Affichage (Connexion/Communication)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Affichage (Connexion/Communication)"
         ' The Fw/Re suffix pairs follow these two tabs. Each setting is written twice, once per
         ' lever position.
         TabPageForward.Text = "Levier F / R: Position avant"

@@ -62,7 +62,7 @@ Partial Public Class RalsanexForm
         LabelTimming.Text = "Indicazione tempi OK:"
         LabelImpactspeeddrop.Text = "Rilevamento caduta di velocità:"
         LabelOnlineSetting.Text = "Modalità di impostazione campo:"
-        RichTextBoxLog.Text = "Display ( log di comunicazione )"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Display ( log di comunicazione )"
 
         TabPageForward.Text = "Leva reversibilità: avvitatura"
         TabPageReverse.Text = "Leva reversibilità: svitatura"

@@ -58,7 +58,7 @@ Partial Public Class RalsanexForm
         LabelOnlineSetting.Text = "Veld instelling modus:"
 
         '通信Log
-        RichTextBoxLog.Text = "Weergave (communicatie log)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Weergave (communicatie log)"
 
         'タブページ
         TabPageForward.Text = "Omkeerschakelaar: Rechtsom"

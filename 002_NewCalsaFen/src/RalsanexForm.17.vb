@@ -55,9 +55,9 @@ Partial Public Class RalsanexForm
         Me.LabelTimming.Text = "Tiempo de indicación OK:"
         Me.LabelImpactspeeddrop.Text = "Detección de caída de velocidad:"
         Me.LabelOnlineSetting.Text = "Modo de configuración de campo:"
-        ' Setting Text replaces the whole log contents with this placeholder, so any communication
-        ' log already shown is cleared.
-        Me.RichTextBoxLog.Text = "Pantalla (registro de comunicación)"
+        ' The placeholder is set only while the log is empty, so any communication log already
+        ' shown is kept.
+        If Me.RichTextBoxLog.TextLength = 0 Then Me.RichTextBoxLog.Text = "Pantalla (registro de comunicación)"
 
         Me.TabPageForward.Text = "Selector F/R: posición adelante"
         Me.TabPageReverse.Text = "Selector F/R: posición reversa"

@@ -60,9 +60,9 @@ Partial Public Class RalsanexForm
         Me.LabelTimming.Text            = "Horário de indicação OK:"
         Me.LabelImpactspeeddrop.Text    = "Detecção de queda de velocidade:"
         Me.LabelOnlineSetting.Text      = "Modo de configuração de campo:"
-        ' Setting Text replaces the whole box contents, so any communication log already shown is
-        ' cleared by a language switch.
-        Me.RichTextBoxLog.Text          = "Display (registro de comunicação)"
+        ' The placeholder is set only while the box is empty, so any communication log already
+        ' shown is kept by a language switch.
+        If Me.RichTextBoxLog.TextLength = 0 Then Me.RichTextBoxLog.Text          = "Display (registro de comunicação)"
         '-----------------------------------------------
         '正転設定/逆転設定
         '-----------------------------------------------

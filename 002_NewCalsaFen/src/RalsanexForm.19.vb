@@ -106,9 +106,9 @@ Partial Public Class RalsanexForm
         LabelImpactspeeddrop.Font = New Font("MS UI Gothic", 11.25)
         LabelOnlineSetting.Font = New Font("MS UI Gothic", 11.25)
 
-        ' Assigning Text replaces everything already in the log box, so switching language clears
-        ' any communication log shown so far.
-        RichTextBoxLog.Text = "显示（通信记录）"  '        RichTextBoxLog.Text  '[LOG]
+        ' The caption is set only while the log box is empty, so switching language keeps any
+        ' communication log shown so far.
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "显示（通信记录）"  '        RichTextBoxLog.Text  '[LOG]
 
 
         '-------------------------------------------------------------------------------------------------------------------------------

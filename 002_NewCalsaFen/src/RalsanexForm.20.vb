@@ -53,7 +53,7 @@ Partial Public Class RalsanexForm
         LabelTimming.Text = "ไทม์มิ่งแสดงผล OK:"
         LabelImpactspeeddrop.Text = "ตรวจพบความเร็วกระแทกลดลง:"
         LabelOnlineSetting.Text = "โหมดตั้งค่าหน้างาน:"
-        RichTextBoxLog.Text = "แสดงผล(ข้อมูลประวัติการสื่อสาร)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "แสดงผล(ข้อมูลประวัติการสื่อสาร)"
         'Common setting->
         'Setting_FwRev->
         'Setting_Fw

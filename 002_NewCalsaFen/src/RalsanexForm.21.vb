@@ -61,7 +61,7 @@ Partial Public Class RalsanexForm
         LabelImpactspeeddrop.Text = "Deteksi turun kecepatan:"
         LabelOnlineSetting.Text = "Mode pengaturan lapangan:"
 
-        RichTextBoxLog.Text = "Tampilan (Log Komunikasi)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Tampilan (Log Komunikasi)"
 
         TabPageForward.Text = "Tuas F/R ： Posisi Maju"
         TabPageReverse.Text = "Tuas F/R ： Posisi Mundur"

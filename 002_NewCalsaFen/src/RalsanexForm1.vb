@@ -74,7 +74,7 @@ Partial Public Class RalsanexForm
         LabelOnlineSetting.Text = "Feldeinstellungsmodus:"
 
         'LOG
-        RichTextBoxLog.Text = "Anzeige (Kommunikationsaufzeichnung)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Anzeige (Kommunikationsaufzeichnung)"
 
         '+--------------------------------FORWARD--------------------------------+
         'START GROUP / SETTING MODE / SELECT FORWARD OR REVERSE
