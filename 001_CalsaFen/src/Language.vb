@@ -311,7 +311,7 @@ Public Class Language
         ''' language.
         ''' </summary>
         Public Const LABEL_VERSION_NUM As String = "Ver. 2.0.0"
-        Public Const LABEL_COPYRIGHT As String = "CCopyright, Ralsanex Corp."
+        Public Const LABEL_COPYRIGHT As String = "Copyright, Ralsanex Corp."
     End Structure
 
     ''' <summary>
