@@ -51,6 +51,20 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub SwitchingToDutchKeepsTheLog()
+        ToolStandIn.Reset()
+        Ui.Run(Sub()
+                   Dim f = MainForm()
+                   ConnectTests.Connect(f)
+                   Dim strLog As String = f.RichTextBoxLog.Text
+                   f.DToolStripMenuItem.PerformClick()
+                   f.EToolStripMenuItem.PerformClick()
+                   Assert.Contains("Connect!", strLog)
+                   Assert.Equal(strLog, f.RichTextBoxLog.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub VersionDialogOpensInTheCurrentLanguage()
         Dim strVersion As String = Nothing
         Dim texts = Dialogs.Run(Sub()
