@@ -823,7 +823,7 @@ Partial Public Class UserMode
     Public Function UserModeWriteSerialMain(MF As RalsanexForm) As Integer
 
         ' Writes the serial number typed into TextBoxID, then reads it back. There is no Try here,
-        ' so a short reply or another exception reaches the caller instead of becoming -1.
+        ' so a short successful reply or another exception reaches the caller instead of becoming -1.
         Dim Tmp As CommonLib
         Dim Tmp2 As CommunicationLib
         Dim iRes As Integer = 0
@@ -843,7 +843,9 @@ Partial Public Class UserMode
         ' Discharge prohibition is sent first, as in the read path, before any write command is
         ' sent.
         iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 = iRes OrElse Len(strAns) >= 32 Then
+            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        End If
         '戻り値チェック
         If 0 <> iRes Then
             Return iRes
@@ -857,7 +859,9 @@ Partial Public Class UserMode
             Return -1
         End If
         iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 = iRes OrElse Len(strAns) >= 32 Then
+            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        End If
         '戻り値チェック
         If 0 <> iRes Then
             Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Write ID error", String.Empty)
@@ -869,7 +873,9 @@ Partial Public Class UserMode
         ' Reads the serial number back from the second payload block, the same place the read path
         ' takes it from.
         iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 = iRes OrElse Len(strAns) >= 32 Then
+            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        End If
         If 0 <> iRes Then
             Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Model No/Serial No error", iRes.ToString)
             Return iRes
@@ -917,7 +923,9 @@ Partial Public Class UserMode
         'ディスチャージ処理を行う
         strSendData = GetStrRequestDischargeProhibition()
         iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 = iRes OrElse Len(strAns) >= 32 Then
+            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        End If
         '戻り値チェック
         If 0 <> iRes Then
             Return iRes
@@ -931,7 +939,9 @@ Partial Public Class UserMode
             Return -1
         End If
         iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 = iRes OrElse Len(strAns) >= 32 Then
+            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        End If
         '戻り値チェック
         If 0 <> iRes Then
             Return iRes
@@ -945,7 +955,9 @@ Partial Public Class UserMode
             Return -1
         End If
         iRes = Tmp2.CommunicateData(MF, strSendData, strAns)
-        CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        If 0 = iRes OrElse Len(strAns) >= 32 Then
+            CommunicationLib.G_strAuth = Tmp.authentication(strAns.Substring(24, 2), strAns.Substring(26, 2), strAns.Substring(28, 2), strAns.Substring(30, 2))
+        End If
         '戻り値チェック
         If 0 <> iRes Then
             Return iRes
