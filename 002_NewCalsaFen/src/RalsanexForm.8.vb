@@ -558,6 +558,11 @@ Partial Public Class RalsanexForm
             If 0 <> UserMode.G_PhaseCWBefore.uiAfterPhase Then
                 uiSpeed = UserMode.G_SpeedCWBefore.uiAfterSpeed
                 listStrength.Add(uiSpeed)
+                If 1 = G_iPhaseCondition Then
+                    dTimeAfter = UserMode.G_TimeCWBefore.dAfterTime
+                Else
+                    dTimeAfter = UserMode.G_AngleCWBefore.uiAfterAngle
+                End If
             End If
 
             ' From here dTimeTotal is reused as the running x, starting at the 10-pixel left
@@ -604,7 +609,7 @@ Partial Public Class RalsanexForm
 
             If ((0 <> UserMode.G_PhaseCWBefore.uiAfterPhase) AndAlso (((0 <> UserMode.G_AngleCWBefore.uiAfterAngle) Or (0 <> UserMode.G_TimeCWBefore.dAfterTime)))) Then
 
-                ' dTimeAfter stays 0 in this method, so this point lands at x = 740.
+                ' dTimeAfter holds the after phase's own length, measured back from x = 740.
                 dTimeTotal = 740 - GethorizontalPosition(dTimeAfter, dTime)
                 listTime.Add(dTimeTotal)
 
