@@ -1164,7 +1164,7 @@ Partial Public Class RalsanexForm
     Public Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias _
        "WritePrivateProfileStringA" (ByVal lpApplicationName As String, _
         ByVal lpKeyName As String, ByVal lpString As String, _
-        ByVal lpFileName As String) As Long
+        ByVal lpFileName As String) As Integer
 
     ''' <summary>
     ''' Windows sends this message to top-level windows when the device configuration changes, for
