@@ -77,11 +77,8 @@ Partial Public Class RalsanexForm
                     End If
 
                     iRecvRslt = objUsbBasicInfo.UsbBasicInfoMain(Me)
-                    ' A non-zero result here also reaches the code-based message after the loop.
-                    ' For example, -1 shows MSG_ERR_COMMUNICATE twice.
+                    ' A non-zero result here is shown by the code-based message after the loop.
                     If 0 <> iRecvRslt Then
-                        MessageBox.Show(My.Resources.MSG_ERR_COMMUNICATE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
-                        objCmn.OutputLog(MethodBase.GetCurrentMethod.Name, "UsbBasicInfoMain error", iRecvRslt.ToString)
                         Exit Do
                     End If
 
