@@ -32,6 +32,21 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub LightOffStaysChosenWhenTheToolNoLongerOffersDim()
+        ToolStandIn.Control("reset", PECULIAR, "set 0011=AA 11 11 11 11 11 11 FFFFFFFFFFFFFFFFFF")
+        Dim f As RalsanexForm = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    f = MainForm()
+                                    Retrieve(f)
+                                    ToolStandIn.Control("set 0010=AA FF AA AA AA AA AA AA FFFFFFFFFFFFFFFF")
+                                    Retrieve(f)
+                                End Sub)
+        Assert.Empty(texts)
+        Assert.Equal({f.LIST_ITEM_BRIGHT, f.LIST_ITEM_LIGHT_OFF}, f.ComboBoxLighting.Items.Cast(Of String)())
+        Assert.Equal(f.LIST_ITEM_LIGHT_OFF, f.ComboBoxLighting.Text)
+    End Sub
+
+    <Fact>
     Public Sub WrittenSettingsReadBackFromTheTool()
         ToolStandIn.Control("reset", PECULIAR)
         Dim f As RalsanexForm = Nothing
@@ -150,6 +165,34 @@ Public Class ToolTests
         Assert.Contains(expected, texts)
         Assert.Equal(0UI, UserMode.G_uiTripMotorDriveCount)
         Assert.Equal(1200UI, UserMode.G_uiTotalMotorDriveCount)
+    End Sub
+
+    <Fact>
+    Public Sub MaintenanceWriteToASilentToolGivesTheCommunicationError()
+        ToolStandIn.Control("reset", PECULIAR)
+        Dialogs.Answer(Function(d)
+                           Dim mi = TryCast(d, MaintenanceInfomation)
+                           If mi Is Nothing Then Return False
+                           mi.BeginInvoke(Sub()
+                                              ToolStandIn.Control("mode silent")
+                                              mi.ButtonMITripClear.PerformClick()
+                                              mi.ButtonMIWrite.PerformClick()
+                                              mi.DialogResult = DialogResult.OK
+                                          End Sub)
+                           Return True
+                       End Function)
+        Dim expected As String = Nothing
+        Try
+            Dim texts = Dialogs.Run(Sub()
+                                        Dim f = MainForm()
+                                        Retrieve(f)
+                                        f.ButtonMaintenance.PerformClick()
+                                        expected = NewCalsaFen.My.Resources.MSG_ERR_COMMUNICATE
+                                    End Sub)
+            Assert.Contains(expected, texts)
+        Finally
+            ToolStandIn.Reset()
+        End Try
     End Sub
 
     <Fact>
