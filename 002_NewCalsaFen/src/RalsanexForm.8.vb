@@ -23,7 +23,7 @@ Partial Public Class RalsanexForm
             cCommonLib.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Serial No length err", strBuff)
             Return False
         End If
-        If False = Int32.TryParse(strBuff.Substring(0, 2), iTemp) Then
+        If False = System.Text.RegularExpressions.Regex.IsMatch(strBuff.Substring(0, 2), "^[0-9]{2}$") Then
             cCommonLib.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Serial No Year err", strBuff)
             Return False
         End If
@@ -50,7 +50,7 @@ Partial Public Class RalsanexForm
             Return False
         End If
 
-        If False = Int32.TryParse(strBuff.Substring(7, 3), iTemp) Then
+        If False = System.Text.RegularExpressions.Regex.IsMatch(strBuff.Substring(7, 3), "^[0-9]{3}$") Then
             cCommonLib.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "Serial No Number err", strBuff)
             Return False
         End If
@@ -258,13 +258,13 @@ Partial Public Class RalsanexForm
 
         Try
 
-            Dim sw As New StreamWriter(G_strIDFile, False, Encoding.GetEncoding("shift_jis"))
+            Using sw As New StreamWriter(G_strIDFile, False, Encoding.GetEncoding("shift_jis"))
 
             For iLoopCnt = 0 To strIDList.Count - 1
                 sw.WriteLine(strIDList(iLoopCnt))
             Next
 
-            sw.Close()
+            End Using
 
         Catch ex As Exception
             cCommonLib.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, System.String.Empty)
