@@ -30,8 +30,7 @@ Partial Public Class RalsanexForm
         ' Codes here to prevent crash when change language
         i = Me.ComboBoxLighting.SelectedIndex
         ' The index is read before Clear because Clear resets SelectedIndex to -1. A saved -1
-        ' comes back as no selection. A saved index must stay below the new item count, or setting
-        ' SelectedIndex throws ArgumentOutOfRangeException.
+        ' comes back as no selection, and so does a saved index past the new item count.
         Me.ComboBoxLighting.Items.Clear()
 
         ' "66" and "FF" both drop the Dim entry. Example: with three items and Dim selected at
@@ -47,7 +46,9 @@ Partial Public Class RalsanexForm
             Me.ComboBoxLighting.Items.Add(LIST_ITEM_LIGHT_OFF)
         End If
 
-        Me.ComboBoxLighting.SelectedIndex = i
+        If i < Me.ComboBoxLighting.Items.Count Then
+            Me.ComboBoxLighting.SelectedIndex = i
+        End If
 
         ' SELECT/UNSELECT for ComboBoxBuzzer
 
