@@ -168,6 +168,30 @@ Public Class SettingsFileTests
     End Sub
 
     <Fact>
+    Public Sub LoadWithoutAPlanetaryGearLimitsTheUserRatioByTheToolsMaximum()
+        Dim f As RalsanexForm = Nothing
+        Dim strName As String = "SettingsFileTests_noplanetary"
+        Dim texts = Dialogs.Run(Sub()
+                                    ToolStandIn.Reset()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    Dim s = Save(f, strName)
+                                    ' Ratios in hundredths: no planetary gear, head 2.00, user 10.00, total 1.00.
+                                    s.SetKeyValue("TOOL", "PlanetaryGearRation", "0", DataFile(f, strName))
+                                    s.SetKeyValue("TOOL", "HeadGearRation", "200", DataFile(f, strName))
+                                    s.SetKeyValue("TOOL", "UserGearRation", "1000", DataFile(f, strName))
+                                    s.SetKeyValue("TOOL", "TotalGearRation", "100", DataFile(f, strName))
+                                    Load(f, strName)
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_INFO_FILE_READ_COMPLETE, texts)
+        ' The tool's maximum 50.00 over the head ratio 2.00.
+        Assert.Equal(25D, f.NumericUpDownGearRationUser.Maximum)
+        Assert.Equal(10D, f.NumericUpDownGearRationUser.Value)
+        File.Delete(DataFile(f, strName))
+    End Sub
+
+    <Fact>
     Public Sub ModelListShowsTheSavedFilesAndDeletesOne()
         Dim rows As New List(Of String)
         Dim f As RalsanexForm = Nothing

@@ -40,6 +40,20 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub ReadOfAToolWithoutDimAfterLightOffWasChosen()
+        Dim f = Retrieved()
+        ' lighting offers no dim; lighting off
+        ToolStandIn.Control("set 0100=11AAAAAAAAFFFFFFFFFFFFFFFFFFFFFF", "set 0300=AA66661111FFFFFFFFFFFFFFFFFFFFFF")
+        Dim texts = Dialogs.Run(Sub()
+                                    f.ComboBoxLighting.Text = f.LIST_ITEM_LIGHT_OFF
+                                    Press(f.ButtonRestrieve)
+                                End Sub)
+        ToolStandIn.Reset()
+        Assert.Empty(texts)
+        Assert.Equal(f.LIST_ITEM_LIGHT_OFF, f.ComboBoxLighting.Text)
+    End Sub
+
+    <Fact>
     Public Sub WriteAsksThePasswordThenTheToolKeepsTheSettings()
         Dim f = Retrieved()
         Dim strTitle As String = Nothing
