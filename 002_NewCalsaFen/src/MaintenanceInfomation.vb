@@ -544,16 +544,17 @@ Public Class MaintenanceInfomation
                                          iRet.ToString())
             End If
 
-            ' This runs after failures as well as success. Only an exception thrown earlier in the
-            ' Try skips it.
+            ' This runs after failures as well as success; the Catch issues it after an exception.
             oUserMode.ExecDischargeRelease(RalsanexForm)
 
         Catch ex As Exception
             Common.OutputLog(System.Reflection.MethodBase.GetCurrentMethod.Name, ex.Message, _
                              String.Empty)
             ' An exception counts as a failure, so neither the completion box nor the success text
-            ' is shown. No error box is shown for it either; only the log records it.
+            ' is shown. It is shown as a communication error, and the release is issued as well.
             iRet = -1
+            MessageBox.Show(My.Resources.MSG_ERR_COMMUNICATE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
+            oUserMode.ExecDischargeRelease(RalsanexForm)
         End Try
         ' 正常完了時の処理
         If 0 = iRet Then
