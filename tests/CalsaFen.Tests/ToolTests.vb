@@ -99,6 +99,13 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub SettingsWriteDeclaresTheSixteenBytesOfTheUniqueSettings()
+        Dim f = Retrieved()
+        ' second command's CS (chars 10-11): "80" = 16 bytes, as the gear ratios and restart delays take
+        Ui.Run(Sub() Assert.Equal("80", New UserMode().GetStrRequestCommonSettingsWrite(f).Substring(10, 2)))
+    End Sub
+
+    <Fact>
     Public Sub ReadWithoutAnswerShowsTheCommunicationError()
         Dim f = Retrieved()
         ToolStandIn.Control("mode silent")
