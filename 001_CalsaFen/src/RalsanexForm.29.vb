@@ -264,9 +264,10 @@ Partial Public Class RalsanexForm
                         End If
                         NumericUpDownCCW3rdCondition.Maximum = CDec(UserMode.G_AngleMax.ui3rdAngle)
                     End If
-                    ' Current items display in whole units, whatever the increment.
+                    ' Current items show the decimals of the current increment, as time does above.
                     If ComboBoxCCW3rdCondition.Text.Equals(LIST_ITEM_OVER_CURRENT) Or ComboBoxCCW3rdCondition.Text.Equals(LIST_ITEM_UNDER_CURRENT) Then
-                        NumericUpDownCCW3rdCondition2.DecimalPlaces = 0
+                        iScale = (Decimal.GetBits(CDec(UserMode.G_dCurrentIncrement))(3) And &HFF0000) >> 16
+                        NumericUpDownCCW3rdCondition2.DecimalPlaces = If(2 = iScale, 2, 1)
                         ' The maximum is widened first for the same reason as for the time field:
                         ' assigning Value outside the range throws.
                         NumericUpDownCCW3rdCondition2.Maximum = 9999999D
