@@ -372,9 +372,8 @@ Partial Public Class RalsanexForm
                         iDecimalPlace2 = 2
                     End If
 
-                    ' Current is always shown without decimals here, whatever the increment's
-                    ' scale.
-                    NumericUpDownCCW5thCondition2.DecimalPlaces = 0
+                    ' Current shows the decimals of the increment's scale found above.
+                    NumericUpDownCCW5thCondition2.DecimalPlaces = iDecimalPlace2
                     ' The maximum is raised before Value is set for the same reason as at 285. It
                     ' is then narrowed at 360 or 362, where a lower limit clamps the shown
                     ' current.
