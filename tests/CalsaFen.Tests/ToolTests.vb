@@ -238,4 +238,17 @@ Public Class ToolTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TypedCurrentKeepsTheToolsTenthsOfAnAmpere()
+        ' factory current step 0.1 A
+        Dim f = Retrieved()
+        Ui.Run(Sub()
+                   f.ComboBoxCW1stCondition.Text = f.LIST_ITEM_OVER_CURRENT
+                   f.NumericUpDownCW1stCondition2.Text = "10.5"
+                   GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.NumericUpDownCW1stCondition2, {EventArgs.Empty})
+                   Assert.Equal("10.5", f.NumericUpDownCW1stCondition2.Text)
+                   Assert.Equal(10.5, UserMode.G_CurrentCW.d1stCurrent)
+               End Sub)
+    End Sub
+
 End Class
