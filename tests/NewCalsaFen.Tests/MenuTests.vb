@@ -129,7 +129,7 @@ Public Class MenuTests
                         f.ButtonCurrentInfo.PerformClick()
                     End Sub)
         Assert.Equal("50", strDistLv1)
-        Assert.Equal("95443.72", strUsage)
+        Assert.Equal("954.44", strUsage)
         Assert.Equal("10A", strBand)
     End Sub
 

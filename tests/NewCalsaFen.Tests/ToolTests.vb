@@ -196,6 +196,35 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub MaintenanceWritesTheTimesItShows()
+        ' time alarm and stop on (5555), alarm 150 / stop 250 samples of 10 ms: 1.5 s / 2.5 s
+        ToolStandIn.Control("reset", PECULIAR, "set 002B=5555 FFFF 96000000 FA000000 FFFFFFFF")
+        Dim expected As String = Nothing
+        Dialogs.Answer(Function(d)
+                           Dim mi = TryCast(d, MaintenanceInfomation)
+                           If mi Is Nothing Then Return False
+                           mi.BeginInvoke(Sub()
+                                              mi.ButtonMITripClear.PerformClick()
+                                              mi.TextBoxMIAlarmTime.Text = ""
+                                              GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi.TextBoxMIAlarmTime, {EventArgs.Empty})
+                                              mi.ButtonMIWrite.PerformClick()
+                                              mi.DialogResult = DialogResult.OK
+                                          End Sub)
+                           Return True
+                       End Function)
+        Dim texts = Dialogs.Run(Sub()
+                                    Dim f = MainForm()
+                                    Retrieve(f)
+                                    f.ButtonMaintenance.PerformClick()
+                                    Retrieve(f)
+                                    expected = NewCalsaFen.My.Resources.MSG_INFO_WRITE_COMPLETE
+                                End Sub)
+        Assert.Contains(expected, texts)
+        Assert.Equal(0.0, UserMode.G_dAlarmTimeSetting)
+        Assert.Equal(2.5, UserMode.G_dStopTimeSetting)
+    End Sub
+
+    <Fact>
     Public Sub DeviceChangeWithAnotherModelReadsTheToolAgain()
         ToolStandIn.Control("reset", PECULIAR)
         Dim f As RalsanexForm = Nothing
