@@ -78,9 +78,9 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayOK.Text = "IO [s]:"
         LabelRetriggerDelayNOK.Text = "NIO [s]:"
 
-        ' Assigning Text replaces the whole contents of the log box, so switching to German
-        ' discards any communication record already shown there.
-        RichTextBoxLog.Text = "Anzeige (Kommunikationsaufzeichnung)"
+        ' The caption is set only while the log box is empty, so switching to German keeps any
+        ' communication record already shown there.
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Anzeige (Kommunikationsaufzeichnung)"
         ButtonForwardIniatialize.Text = "Initialisieren"
         ButtonReverseIniatialize.Text = "Initialisieren"
 
@@ -555,15 +555,15 @@ Partial Public Class RalsanexForm
         LabelCCW6thRadical.Location = New Point(LabelCCW6thSpeed.Location.X + LabelCCW6thSpeed.Size.Width - 26, LabelCCW6thSpeed.Location.Y - 2)
         LabelCCW7thRadical.Location = New Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
-        ' Each button gets a new Font object, MS UI Gothic at 11.25 pt, replacing the font it had
+        ' Each button gets the shared font, MS UI Gothic at 11.25 pt, replacing the font it had
         ' before this call.
-        ButtonViewdata.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSavesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonRestrieve.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonWritesettings.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonSettingGraph.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonIniatialize.Font = New Font("MS UI Gothic", 11.25F)
-        ButtonMaintenance.Font = New Font("MS UI Gothic", 11.25F)
+        ButtonViewdata.Font = languageButtonFont
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
 
         ' ButtonRestrieve and ButtonMaintenance both read "Lesen" below.
         ButtonViewdata.Text = "Laden"

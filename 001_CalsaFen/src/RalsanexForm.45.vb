@@ -83,9 +83,9 @@ Partial Public Class RalsanexForm
         LabelRetriggerDelayOK.Text = "OK [s]:"
         LabelRetriggerDelayNOK.Text = "NOK [s]:"
 
-        ' Setting Text replaces the whole box content, so any communication log already shown is
-        ' lost when the language changes.
-        RichTextBoxLog.Text = "Pantalla (registro de comunicación)"
+        ' The caption is set only while the box is empty, so any communication log already shown
+        ' is kept when the language changes.
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "Pantalla (registro de comunicación)"
         ' The forward and reverse initialize buttons share one caption. The tab they sit on tells
         ' them apart.
         ButtonForwardIniatialize.Text = "Inicializar"
@@ -544,16 +544,16 @@ Partial Public Class RalsanexForm
         LabelCCW7thRadical.Location = New System.Drawing.Point(LabelCCW7thSpeed.Location.X + LabelCCW7thSpeed.Size.Width - 26, LabelCCW7thSpeed.Location.Y - 2)
 
         '' status - buttons
-        ButtonViewdata.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ' Every status button gets its own new Font at 11.25 pt. If the named family is not
+        ButtonViewdata.Font = languageButtonFont
+        ' Every status button gets the shared font at 11.25 pt. If the named family is not
         ' installed, the framework falls back to a default face, which can change how much caption
         ' text fits.
-        ButtonSavesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonRestrieve.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonWritesettings.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonSettingGraph.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonIniatialize.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
-        ButtonMaintenance.Font = New System.Drawing.Font("MS UI Gothic", 11.25!)
+        ButtonSavesettings.Font = languageButtonFont
+        ButtonRestrieve.Font = languageButtonFont
+        ButtonWritesettings.Font = languageButtonFont
+        ButtonSettingGraph.Font = languageButtonFont
+        ButtonIniatialize.Font = languageButtonFont
+        ButtonMaintenance.Font = languageButtonFont
 
 
         ' Three buttons read "Leer". The group box each one sits in is the only thing that tells

@@ -222,7 +222,11 @@ Public Class MaintenanceInfomation
         TextBoxMIStopTime.Text = strTotalImpactTime
 
         ' 比較用として現在設定値を設定
-        UserMode.G_dSetStopTimeSettingValue = UserMode.G_dStopTimeSetting
+        If UserMode.G_dStopTimeSetting = "4294967295" Then
+            UserMode.G_dSetStopTimeSettingValue = UserMode.G_dAlarmTimeSetting
+        Else
+            UserMode.G_dSetStopTimeSettingValue = UserMode.G_dStopTimeSetting
+        End If
 
         ' メンテナンスグループを無効状態にする
         GroupBoxMIMaintenance.Enabled = False
@@ -540,16 +544,17 @@ Public Class MaintenanceInfomation
                                          iRet.ToString())
             End If
 
-            ' This runs after failures as well as success. Only an exception thrown earlier in the
-            ' Try skips it.
+            ' This runs after failures as well as success; the Catch issues it after an exception.
             oUserMode.ExecDischargeRelease(RalsanexForm)
 
         Catch ex As Exception
             Common.OutputLog(System.Reflection.MethodBase.GetCurrentMethod.Name, ex.Message, _
                              String.Empty)
             ' An exception counts as a failure, so neither the completion box nor the success text
-            ' is shown. No error box is shown for it either; only the log records it.
+            ' is shown. It is shown as a communication error, and the release is issued as well.
             iRet = -1
+            MessageBox.Show(My.Resources.MSG_ERR_COMMUNICATE, My.Resources.MSG_TITLE, MessageBoxButtons.OK)
+            oUserMode.ExecDischargeRelease(RalsanexForm)
         End Try
         ' 正常完了時の処理
         If 0 = iRet Then
@@ -840,6 +845,7 @@ Public Class MaintenanceInfomation
         If "" = strTextBoxMIAlarmTimeValue Then
             ' 入力なしの場合
             TextBoxMIAlarmTime.Text = "00:00:00"
+            UserMode.G_dSetAlarmTimeSettingValue = 0
             Exit Sub
         End If
         strTextBoxMIStopTimeValue = TextBoxMIStopTime.Text
@@ -912,6 +918,7 @@ Public Class MaintenanceInfomation
 
             ullCreMax = ullCreMax - 1
         End If
+        Try
         If ullCreMax = 0 Then
             strAlarmTime(2) = strTextBoxMIAlarmTimeValue
             ullTimeS = Convert.ToUInt32(strAlarmTime(2), 10)
@@ -934,6 +941,10 @@ Public Class MaintenanceInfomation
         ' Fields over 59 are carried over by TimeSpan. For example, "1:75:00" becomes 02:15:00,
         ' and "90" on its own becomes 00:01:30.
         strTextBoxMIAlarmTimeSpan = New TimeSpan(ullTimeH, ullTimeM, ullTimeS)
+        Catch ex As OverflowException
+            ' A value too large to convert is above the maximum, so the maximum is used.
+            strTextBoxMIAlarmTimeSpan = New TimeSpan(0, 0, CInt(UserMode.G_dTimeSettingMax))
+        End Try
 
         ' The total in seconds is the unit used for the maximum check and the alarm/stop
         ' comparison.
@@ -1085,6 +1096,8 @@ Public Class MaintenanceInfomation
             TextBoxMIStopTime.Text = "00:00:00"
             ' An empty stop time also zeroes the alarm time, so alarm ≤ stop still holds.
             TextBoxMIAlarmTime.Text = "00:00:00"
+            UserMode.G_dSetStopTimeSettingValue = 0
+            UserMode.G_dSetAlarmTimeSettingValue = 0
             Exit Sub
         End If
 
@@ -1149,6 +1162,7 @@ Public Class MaintenanceInfomation
 
             ullCreMax = ullCreMax - 1
         End If
+        Try
         If ullCreMax = 0 Then
             strAlarmTime(2) = strTextBoxMIStopTimeValue
             ullTimeS = Convert.ToUInt32(strAlarmTime(2), 10)
@@ -1169,6 +1183,10 @@ Public Class MaintenanceInfomation
         End If
 
         strTextBoxMIStopTimeSpan = New TimeSpan(ullTimeH, ullTimeM, ullTimeS)
+        Catch ex As OverflowException
+            ' A value too large to convert is above the maximum, so the maximum is used.
+            strTextBoxMIStopTimeSpan = New TimeSpan(0, 0, CInt(UserMode.G_dTimeSettingMax))
+        End Try
 
         ullTextBoxMIStopTimeVal = Convert.ToUInt64(strTextBoxMIStopTimeSpan.TotalSeconds)
 

@@ -53,7 +53,7 @@ Partial Public Class RalsanexForm
         LabelTimming.Text = "ไทม์มิ่งแสดงผล OK:"
         LabelImpactspeeddrop.Text = "ตรวจพบความเร็วกระแทกลดลง:"
         LabelOnlineSetting.Text = "โหมดตั้งค่าหน้างาน:"
-        RichTextBoxLog.Text = "แสดงผล(ข้อมูลประวัติการสื่อสาร)"
+        If RichTextBoxLog.TextLength = 0 Then RichTextBoxLog.Text = "แสดงผล(ข้อมูลประวัติการสื่อสาร)"
         'Common setting->
         'Setting_FwRev->
         'Setting_Fw
@@ -281,7 +281,7 @@ Partial Public Class RalsanexForm
 
         LIST_ITEM_CCW_MODE_FREE = "โหมดปรับหมุนถอยหลังอิสระ"              '0x00
         LIST_ITEM_CCW_MODE_IMPACT = "โหมดหยุดอัตโนมัติขันสกรูถอยหลัง"                '0x01
-        LIST_ITEM_CCW_MODE_LOOSE = "โหมดหยุดอัตโนมัติxxถอยหลัง"  '0x05
+        LIST_ITEM_CCW_MODE_LOOSE = "โหมดหยุดอัตโนมัติคลายสกรูถอยหลัง"  '0x05
         '***************************************************************************************
 
         LIST_ITEM_ANGLE = "องศาหมุน"  '0x01

@@ -40,6 +40,20 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub ReadOfAToolWithoutDimAfterLightOffWasChosen()
+        Dim f = Retrieved()
+        ' lighting offers no dim; lighting off
+        ToolStandIn.Control("set 0100=11AAAAAAAAFFFFFFFFFFFFFFFFFFFFFF", "set 0300=AA66661111FFFFFFFFFFFFFFFFFFFFFF")
+        Dim texts = Dialogs.Run(Sub()
+                                    f.ComboBoxLighting.Text = f.LIST_ITEM_LIGHT_OFF
+                                    Press(f.ButtonRestrieve)
+                                End Sub)
+        ToolStandIn.Reset()
+        Assert.Empty(texts)
+        Assert.Equal(f.LIST_ITEM_LIGHT_OFF, f.ComboBoxLighting.Text)
+    End Sub
+
+    <Fact>
     Public Sub WriteAsksThePasswordThenTheToolKeepsTheSettings()
         Dim f = Retrieved()
         Dim strTitle As String = Nothing
@@ -82,6 +96,13 @@ Public Class ToolTests
                                 End Sub)
         ToolStandIn.Reset()
         Assert.Equal({Res.MSG_ERR_OUT_OF_RANGE}, texts)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsWriteDeclaresTheSixteenBytesOfTheUniqueSettings()
+        Dim f = Retrieved()
+        ' second command's CS (chars 10-11): "80" = 16 bytes, as the gear ratios and restart delays take
+        Ui.Run(Sub() Assert.Equal("80", New UserMode().GetStrRequestCommonSettingsWrite(f).Substring(10, 2)))
     End Sub
 
     <Fact>
@@ -214,6 +235,19 @@ Public Class ToolTests
         Ui.Run(Sub()
                    Assert.Equal("NEW-2", f.TextBoxTool.Text)
                    Assert.True(f.ButtonMaintenance.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TypedCurrentKeepsTheToolsTenthsOfAnAmpere()
+        ' factory current step 0.1 A
+        Dim f = Retrieved()
+        Ui.Run(Sub()
+                   f.ComboBoxCW1stCondition.Text = f.LIST_ITEM_OVER_CURRENT
+                   f.NumericUpDownCW1stCondition2.Text = "10.5"
+                   GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.NumericUpDownCW1stCondition2, {EventArgs.Empty})
+                   Assert.Equal("10.5", f.NumericUpDownCW1stCondition2.Text)
+                   Assert.Equal(10.5, UserMode.G_CurrentCW.d1stCurrent)
                End Sub)
     End Sub
 
