@@ -1,4 +1,0 @@
-Partial Public Class RalsanexForm
-    Inherits System.Windows.Forms.Form
-
-End Class
