@@ -4,7 +4,7 @@ Partial Public Class RalsanexForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Forward (CW) copies of the refresh routines of RalsanexForm.10.vb: the fields of the forward
+    ''' Forward (CW) copies of the refresh routines of RalsanexForm.ReverseControlMode.vb: the fields of the forward
     ''' tab follow the control mode and the limit codes of TOOL_SETTINGS_VALID.
     ''' </summary>
     Public Sub RadioButtonControlModeStopImpactFw_Checked()
