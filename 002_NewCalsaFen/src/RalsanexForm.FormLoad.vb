@@ -392,9 +392,9 @@ Partial Public Class RalsanexForm
                 G_bConnectFlag = False
             Else
                 Dim listMsg As New List(Of String)
-                ' The message is chosen from the stored setting, not the resolved
-                ' Language.G_iLanguage. A stored 100, or any value above 10, shows no connect
-                ' message.
+                ' This goes by the saved DefaultLanguage, which SetLanguage above has already set
+                ' to the resolved Language.G_iLanguage, so a stored 100 shows the message of the
+                ' language it resolved to. Only 0 to 10 have a connect message.
                 If (My.Settings.DefaultLanguage = 0) Then
                     OutputErrMsg("Connect!", listMsg)
                 ElseIf (My.Settings.DefaultLanguage = 1) Then
