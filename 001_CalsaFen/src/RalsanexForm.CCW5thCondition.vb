@@ -31,7 +31,7 @@ Partial Public Class RalsanexForm
         Dim strLabelUnit As String = String.Empty
 
         ' These two bytes are decoded as UTF-8 into the same bracketed unit text written to the
-        ' label at 314. A label left by any non-time selection therefore matches strTimeUnit here.
+        ' label below for a non-time selection, so a label left by one matches strTimeUnit here.
         Dim B(1) As Byte
         B(0) = &HC2
         B(1) = &HB0
@@ -62,13 +62,13 @@ Partial Public Class RalsanexForm
         If (bolConverFail = True) Then
 
             ' Any exception in the conversion shows the message and logs it. Controls changed
-            ' before the failure keep their new state, and 372 and 374 still run.
+            ' before the failure keep their new state, and the two calls after the block still run.
             Try
                 'not Angle item,record angle value to angle buffer and clear its time value when it is converted
                 If (ComboBoxCCW5thCondition.Text.Equals(LIST_ITEM_ANGLE) = False And strLabelUnit = strTimeUnit) Then
                     ' The speed-change flag is consumed once. It marks the angle buffer as empty
                     ' (-1) instead of saving the shown value, and it is cleared here. It is
-                    ' cleared at 104 only in the other branch, because the two label tests exclude
+                    ' cleared below only in the other branch, because the two label tests exclude
                     ' each other.
                     If G_bCCW5thSpeedChange Then
                         G_CCWAngleBuf.i5thAngle = -1
@@ -77,8 +77,8 @@ Partial Public Class RalsanexForm
                         If (strLabelUnit = "[-]") Then
                             '[-] don't save angle value,otherwise will save wrong angle
                         Else
-                            ' Keeps the angle shown before leaving angle mode, so that 334 can put
-                            ' it back on return if the gear ratio text has not changed.
+                            ' Keeps the angle shown before leaving angle mode, so that the angle
+                            ' branch below can put it back if the gear ratio text has not changed.
                             G_CCWAngleBuf.i5thAngle = NumericUpDownCCW5thCondition.Value
                         End If
                     End If
@@ -93,8 +93,8 @@ Partial Public Class RalsanexForm
                         If (strLabelUnit = "[-]") Then
                             '[-] don't save time value,otherwise will save wrong time
                         Else
-                            ' Keeps the time shown before leaving time mode, so that 299 can
-                            ' restore it under the same gear ratio condition.
+                            ' Keeps the time shown before leaving time mode, so that the time
+                            ' branch below can restore it under the same gear ratio condition.
                             G_CCWTimeBuf.d5thTime = NumericUpDownCCW5thCondition.Value
                         End If
                     End If
@@ -188,8 +188,8 @@ Partial Public Class RalsanexForm
                                                 True)
                     End If
                 End If
-                ' Current conditions use the second box. The first box is disabled, so 341 writes
-                ' only to NumericUpDownCCW5thCondition2.
+                ' Current conditions use the second box. The first box is disabled, so the current
+                ' block below writes only to NumericUpDownCCW5thCondition2.
                 If (ComboBoxCCW5thCondition.Text.Equals(LIST_ITEM_OVER_CURRENT) = True Or ComboBoxCCW5thCondition.Text.Equals(LIST_ITEM_UNDER_CURRENT) = True) Then
                     NumericUpDownCCW5thCondition.Enabled = False
                     NumericUpDownCCW5thCondition2.Enabled = True
@@ -286,7 +286,7 @@ Partial Public Class RalsanexForm
                     NumericUpDownCCW5thCondition.DecimalPlaces = iDecimalPlace
                     ' Maximum is raised to 9999999 before any Value is assigned, because
                     ' NumericUpDown throws when Value lies above Maximum. The real limit is
-                    ' applied only after the value is written, at 304 or 306.
+                    ' applied only after the value is written, further below.
                     NumericUpDownCCW5thCondition.Maximum = 9999999
                     NumericUpDownCCW5thCondition.Increment = CDec(G_dTimeIncrement)
                     ' While the time buffer is not -1, the time is recomputed from the stored
@@ -345,8 +345,8 @@ Partial Public Class RalsanexForm
                             intAngleValue = G_AngleCCW.ui5thAngle
                         End If
 
-                        ' The angle is rounded to the angle increment before it is shown. 330
-                        ' stores the rounded figure as a whole number.
+                        ' The angle is rounded to the angle increment before it is shown, and
+                        ' G_AngleCCW stores the rounded figure as a whole number.
                         dblTimeValue = ToRoundIncrement(intAngleValue, NumericUpDownCCW5thCondition.Increment)
 
                         NumericUpDownCCW5thCondition.Value = dblTimeValue
@@ -374,8 +374,8 @@ Partial Public Class RalsanexForm
 
                     ' Current shows the decimals of the increment's scale found above.
                     NumericUpDownCCW5thCondition2.DecimalPlaces = iDecimalPlace2
-                    ' The maximum is raised before Value is set for the same reason as at 285. It
-                    ' is then narrowed at 360 or 362, where a lower limit clamps the shown
+                    ' The maximum is raised before Value is set for the same reason as for the time
+                    ' field. It is then narrowed below, where a lower limit clamps the shown
                     ' current.
                     NumericUpDownCCW5thCondition2.Maximum = 9999999
                     NumericUpDownCCW5thCondition2.Increment = CDec(G_dCurrentIncrement)
