@@ -644,7 +644,7 @@ Partial Public Class RalsanexForm
 
     ''' <summary>
     ''' Gear ratio and restart delay factory values follow the same "Init" naming as the working
-    ''' keys above them at 887 to 893.
+    ''' keys above them, KEY_PLANETARY_GEARRATION_STRING to KEY_RESTART_NOK_STRING.
     ''' </summary>
     Public Const KEY_INIT_PLANETARY_GEARRATION_STRING As String = "PlanetaryGearRationInit"
     Public Const KEY_INIT_HEAD_GEARRATION_STRING As String = "HeadGearRationInit"
@@ -656,9 +656,9 @@ Partial Public Class RalsanexForm
     'Factory initialization data CLOCKWISE(FORWARD)
     Public Const KEY_INIT_CW_PHASE_DIRECTION_STRING As String = "PhaseDirectionCWInit"  'Propeller direction
     ''' <summary>
-    ''' Direction-wide factory keys carry CW or CCW in their text, unlike the working keys at 944 to
-    ''' 948. The forward and reverse factory values can therefore sit side by side under one
-    ''' section.
+    ''' Direction-wide factory keys carry CW or CCW in their text, unlike the working keys
+    ''' KEY_PHASE_DIRECTION_STRING to KEY_WAIT_CONDITION_STRING. The forward and reverse factory
+    ''' values can therefore sit side by side under one section.
     ''' </summary>
     Public Const KEY_INIT_CW_LAST_PHASE_STATUS_STRING As String = "LastPhaseStatusCWInit"    'Last phase status
     Public Const KEY_INIT_CW_WORK_OK_STATUS_STRING As String = "WorkOKStatusCWInit"  'Work OK status
@@ -673,7 +673,7 @@ Partial Public Class RalsanexForm
 
     ''' <summary>
     ''' Per-phase factory keys follow ordinal + field + direction + "Init", for example
-    ''' "1stSpeedCWInit". The reverse set at 1280 onward repeats each one with "CCW".
+    ''' "1stSpeedCWInit". The reverse set KEY_INIT_CCW_* repeats each one with "CCW".
     ''' </summary>
     Public Const KEY_INIT_CW_1ST_SPEED_STRING As String = "1stSpeedCWInit"            'First-phase speed
     Public Const KEY_INIT_CW_2ND_SPEED_STRING As String = "2ndSpeedCWInit"            'Second-phase speed
@@ -740,8 +740,8 @@ Partial Public Class RalsanexForm
     Public Const KEY_INIT_CW_7TH_ERROR_CONDITION_TYPE_STRING As String = "7thErrorConditionTypeCWInit"       'Seventh-phase error condition type
 
     ''' <summary>
-    ''' Forward factory error thresholds: six per phase, the same split as 1013 (over and under for
-    ''' angle, time and current), with "CWInit" appended.
+    ''' Forward factory error thresholds: six per phase, the same split as the working error
+    ''' values (over and under for angle, time and current), with "CWInit" appended.
     ''' </summary>
     Public Const KEY_INIT_CW_1ST_ERROR_CONDITION_OVER_ANGLE_VALUE_STRING As String = "1stErrorConditionOverAngleValueCWInit"       'First-phase error condition type
     Public Const KEY_INIT_CW_1ST_ERROR_CONDITION_UNDER_ANGLE_VALUE_STRING As String = "1stErrorConditionUnderAngleValueCWInit"       'First-phase error condition type
@@ -868,7 +868,7 @@ Partial Public Class RalsanexForm
     Public Const KEY_INIT_CCW_7TH_ERROR_CONDITION_TYPE_STRING As String = "7thErrorConditionTypeCCWInit"       'Seventh-phase error condition type
 
     ''' <summary>
-    ''' Reverse factory error thresholds, the counterpart of 1224 with "CCWInit" appended.
+    ''' Reverse factory error thresholds, the counterpart of the forward set with "CCWInit" appended.
     ''' </summary>
     Public Const KEY_INIT_CCW_1ST_ERROR_CONDITION_OVER_ANGLE_VALUE_STRING As String = "1stErrorConditionOverAngleValueCCWInit"       'First-phase error condition type
     Public Const KEY_INIT_CCW_1ST_ERROR_CONDITION_UNDER_ANGLE_VALUE_STRING As String = "1stErrorConditionUnderAngleValueCCWInit"       'First-phase error condition type
@@ -980,9 +980,9 @@ Partial Public Class RalsanexForm
     Public Const NORMAL_STRING As String = "66"                         'Normal
     Public Const SLOW_STRING As String = "AA"                           'Slow
     ''' <summary>
-    ''' The single-byte direction codes are CW "AA" and CCW "55". The two-byte codes at 1432 and
-    ''' 1433 use the opposite pattern ("5555" for CW, "AAAA" for CCW), so a two-byte code cannot be
-    ''' made by doubling the single one.
+    ''' The single-byte direction codes are CW "AA" and CCW "55". The two-byte codes CW_STRING_DOUBLE
+    ''' and CCW_STRING_DOUBLE use the opposite pattern ("5555" for CW, "AAAA" for CCW), so a two-byte
+    ''' code cannot be made by doubling the single one.
     ''' </summary>
     Public Const CW_STRING As String = "AA"                             'Clockwise(forward)
     Public Const CCW_STRING As String = "55"                            'Counterclockwise(reverse)
