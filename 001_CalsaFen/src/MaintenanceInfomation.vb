@@ -189,8 +189,7 @@ Public Class MaintenanceInfomation
             ' Only WM_DEVICECHANGE gets extra handling. Every other message passes straight to
             ' MyBase.WndProc.
             Select Case m.Msg
-                Case &H219
-                    ' WM_DEVICECHANGE
+                Case WM_DEVICECHANGE
                     ' USB抜き差し処理
 
                     Dim deviceInterface As New RalsanexForm.DEV_BROADCAST_VOLUME
