@@ -10,8 +10,7 @@ Partial Public Class ShowSetting
     Public G_iTriLastSubPos As Integer = 0
     Public G_iTriJudgeSubPos As Integer = 0
 
-    ' Phase x positions on the graph, as GetRectanglePositionCW/CCW place them: 11 + 148 per phase.
-    Private Const PHASE_X_START As Integer = 11
+    ' Phase x positions on the graph, as GetRectanglePositionCW/CCW place them: HORIZONTAL_START + 148 per phase.
     Private Const PHASE_X_STEP As Integer = 148
 
     Public Sub New(ByVal MF As RalsanexForm)
@@ -176,12 +175,12 @@ Partial Public Class ShowSetting
             Using g As Graphics = Graphics.FromImage(bmp), penPhase As New Pen(Color.DarkGray)
                 penPhase.DashStyle = Drawing2D.DashStyle.Dash
                 g.Clear(Color.White)
-                g.DrawLine(Pens.Black, PHASE_X_START, VERTICAL_CENTER - 110, PHASE_X_START, VERTICAL_CENTER + 110)
-                g.DrawLine(Pens.Black, PHASE_X_START, VERTICAL_CENTER, PHASE_X_START + PHASE_X_STEP * 7 + 10, VERTICAL_CENTER)
-                g.DrawString(LABEL_CW, Me.Font, Brushes.Black, PHASE_X_START + 4, VERTICAL_CENTER - 110)
-                g.DrawString(LABEL_CCW, Me.Font, Brushes.Black, PHASE_X_START + 4, VERTICAL_CENTER + 96)
+                g.DrawLine(Pens.Black, HORIZONTAL_START, VERTICAL_CENTER - 110, HORIZONTAL_START, VERTICAL_CENTER + 110)
+                g.DrawLine(Pens.Black, HORIZONTAL_START, VERTICAL_CENTER, HORIZONTAL_START + PHASE_X_STEP * 7 + 10, VERTICAL_CENTER)
+                g.DrawString(LABEL_CW, Me.Font, Brushes.Black, HORIZONTAL_START + 4, VERTICAL_CENTER - 110)
+                g.DrawString(LABEL_CCW, Me.Font, Brushes.Black, HORIZONTAL_START + 4, VERTICAL_CENTER + 96)
                 For i As Integer = 0 To strPhase.Length - 1
-                    iX = PHASE_X_START + PHASE_X_STEP * (i + 1)
+                    iX = HORIZONTAL_START + PHASE_X_STEP * (i + 1)
                     g.DrawLine(penPhase, iX, VERTICAL_CENTER - 110, iX, VERTICAL_CENTER + 110)
                     g.DrawString(strPhase(i), Me.Font, Brushes.Black, iX - PHASE_X_STEP \ 2, VERTICAL_CENTER + 112)
                 Next
@@ -235,7 +234,7 @@ Partial Public Class ShowSetting
         Try
             Using g As Graphics = Graphics.FromImage(pic.Image)
                 For i As Integer = 0 To chkLastPhase.Length - 1
-                    iX = PHASE_X_START + PHASE_X_STEP * (i + 1)
+                    iX = HORIZONTAL_START + PHASE_X_STEP * (i + 1)
                     If chkLastPhase(i).Checked Then
                         g.FillPolygon(Brushes.Black, New Point() {New Point(iX, iY), New Point(iX - 5, iY + 9), New Point(iX + 5, iY + 9)})
                         g.DrawString(LABEL_LAST_PHASE_PLUS, Me.Font, Brushes.Black, iX - 20 + G_iTriLastSubPos, iY + 10)
