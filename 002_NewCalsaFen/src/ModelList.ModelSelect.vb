@@ -83,7 +83,6 @@ Partial Public Class ModelList
     ''' </summary>
     Public Sub SetToolData(ByVal filePath As String)
         Dim strValue As String = String.Empty
-        Dim uiTemp As UInteger = 0
         Dim oCmnLib As New CommonLib()
         Dim oUserMode As New UserMode
 
@@ -94,16 +93,16 @@ Partial Public Class ModelList
                 UserMode.G_uiRotationAngle = GetKeyValueUIntger(SECTION_TOOL_STRING, KEY_ROTATION_ANGLE_STRING, filePath, 0UI)
                 UserMode.G_uiRotationTimeBase = GetKeyValueUIntger(SECTION_TOOL_STRING, KEY_ROTATION_TIME_BASE_STRING, filePath, 0UI)
                 UserMode.G_uiRotationCount = GetKeyValueUIntger(SECTION_TOOL_STRING, KEY_ROTATION_COUNT_STRING, filePath, 0UI)
-                UserMode.G_dGearRation = CDbl(GetKeyValueUIntger(SECTION_TOOL_STRING, KEY_GEARRATION_BASIC_STRING, filePath, 0UI) / 100)
+                UserMode.G_dGearRation = GetKeyValueUIntger(SECTION_TOOL_STRING, KEY_GEARRATION_BASIC_STRING, filePath, 0UI) / 100
                 UserMode.G_dGearRationOld = UserMode.G_dGearRation
                 UserMode.G_uiAngleIncrement = UserMode.G_uiRotationAngle
                 UserMode.G_dTimeIncrement = CommonLib.ToHalfAdjust(UserMode.G_uiRotationTimeBase * 0.001, 2)
 
                 'MAXMIN (phase and loosening speeds as SetRotationMaxMin2/3 work them out from the tool's units)
-                UserMode.G_dWorkabletimeMAX = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, filePath, 0UI) / 100)
-                UserMode.G_dWorkabletimeMIN = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, filePath, 0UI) / 100)
-                UserMode.G_dDetectCancelMAX = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MAX_STRING, filePath, 0UI) / 100)
-                UserMode.G_dDetectCancelMIN = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MIN_STRING, filePath, 0UI) / 100)
+                UserMode.G_dWorkabletimeMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, filePath, 0UI) / 100
+                UserMode.G_dWorkabletimeMIN = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, filePath, 0UI) / 100
+                UserMode.G_dDetectCancelMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MAX_STRING, filePath, 0UI) / 100
+                UserMode.G_dDetectCancelMIN = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MIN_STRING, filePath, 0UI) / 100
                 UserMode.G_uiImpactForceNormalSpeedMax = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_FORCE_NORMAL_SPEED_MAX_STRING, filePath, 0UI)
                 UserMode.G_uiImpactForceMiddleSpeedMax = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_FORCE_MIDDLE_SPEED_MAX_STRING, filePath, 0UI)
                 UserMode.G_uiImpactForceSoftSpeedMax = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_IMPACT_FORCE_SOFT_SPEED_MAX_STRING, filePath, 0UI)
@@ -114,19 +113,19 @@ Partial Public Class ModelList
                 UserMode.G_PrePhaseSpeedMin = oUserMode.GetSpeedMin(UserMode.G_uiPrePhaseSpeedMINData, UserMode.G_dGearRation)
                 UserMode.G_PrePhaseSpeedMax = oUserMode.GetSpeedMax(UserMode.G_uiPrePhaseSpeedMAXData, UserMode.G_PrePhaseSpeedMin, UserMode.G_dGearRation)
                 UserMode.G_uiPrePhaseangleMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_ANGLE_MAX_STRING, filePath, 0UI)
-                UserMode.G_dPrePhasetimeMAX = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_TIME_MAX_STRING, filePath, 0UI) / 100)
+                UserMode.G_dPrePhasetimeMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_TIME_MAX_STRING, filePath, 0UI) / 100
                 UserMode.G_uiPostPhaseSpeedMAXData = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MAX_STRING, filePath, 0UI)
                 UserMode.G_uiPostPhaseSpeedMINData = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MIN_STRING, filePath, 0UI)
                 UserMode.G_PostPhaseSpeedMin = oUserMode.GetSpeedMin(UserMode.G_uiPostPhaseSpeedMINData, UserMode.G_dGearRation)
                 UserMode.G_PostPhaseSpeedMax = oUserMode.GetSpeedMax(UserMode.G_uiPostPhaseSpeedMAXData, UserMode.G_PostPhaseSpeedMin, UserMode.G_dGearRation)
                 UserMode.G_uiPostPhaseangleMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_POST_PHASE_ANGLE_MAX_STRING, filePath, 0UI)
-                UserMode.G_dPostPhasetimeMAX = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_POST_PHASE_TIME_MAX_STRING, filePath, 0UI) / 100)
+                UserMode.G_dPostPhasetimeMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_POST_PHASE_TIME_MAX_STRING, filePath, 0UI) / 100
                 UserMode.G_uiAfterLooseSpeedMAXData = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MAX_STRING, filePath, 0UI)
                 UserMode.G_uiAfterLooseSpeedMINData = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MIN_STRING, filePath, 0UI)
                 UserMode.G_AfterLooseSpeedMin = oUserMode.GetSpeedMin(UserMode.G_uiAfterLooseSpeedMINData, UserMode.G_dGearRation)
                 UserMode.G_AfterLooseSpeedMax = oUserMode.GetSpeedMax(UserMode.G_uiAfterLooseSpeedMAXData, UserMode.G_AfterLooseSpeedMin, UserMode.G_dGearRation)
                 UserMode.G_uiAfterlooseangleMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_ANGLE_STRING, filePath, 0UI)
-                UserMode.G_dAfterloosetimeMAX = CDbl(GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_TIME_STRING, filePath, 0UI) / 100)
+                UserMode.G_dAfterloosetimeMAX = GetKeyValueUIntger(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_TIME_STRING, filePath, 0UI) / 100
 
                 'Valid codes of the tool (the same in both direction sections)
                 UserMode.G_strWorkabletimeValid = GetKeyValue(SECTION_CW_STRING, KEY_WORKABLE_RANGE_VALID_STRING, filePath)
@@ -183,9 +182,9 @@ Partial Public Class ModelList
             RalsanexForm.ComboBoxBitLengthFw.Text = GetBitLengthText(GetKeyValue(SECTION_CW_STRING, KEY_BIT_LENGTH_LEVEL_SETTING_STRING, filePath))
             RalsanexForm.CheckBoxWorkableLoFw.Checked = Not "AA".Equals(GetKeyValue(SECTION_CW_STRING, KEY_WORKABLE_RANGE_MIN_TIME_SETTING_STRING, filePath))
             RalsanexForm.CheckBoxWorkableHiFw.Checked = Not "AA".Equals(GetKeyValue(SECTION_CW_STRING, KEY_WORKABLE_RANGE_MAX_TIME_SETTING_STRING, filePath))
-            UserMode.G_dWorkabletimeMinCW = CDbl(GetKeyValueUIntger(SECTION_CW_STRING, KEY_WORKABLE_RANGE_MIN_TIME_STRING, filePath, 0UI) / 100)
+            UserMode.G_dWorkabletimeMinCW = GetKeyValueUIntger(SECTION_CW_STRING, KEY_WORKABLE_RANGE_MIN_TIME_STRING, filePath, 0UI) / 100
             RalsanexForm.NumericWorkableMinFw.Value = UserMode.G_dWorkabletimeMinCW
-            UserMode.G_dWorkabletimeMaxCW = CDbl(GetKeyValueUIntger(SECTION_CW_STRING, KEY_WORKABLE_RANGE_MAX_TIME_STRING, filePath, 0UI) / 100)
+            UserMode.G_dWorkabletimeMaxCW = GetKeyValueUIntger(SECTION_CW_STRING, KEY_WORKABLE_RANGE_MAX_TIME_STRING, filePath, 0UI) / 100
             RalsanexForm.NumericWorkableLimitTimeFw.Value = UserMode.G_dWorkabletimeMaxCW
             ' On the forward tab "AA" selects CCW for a phase, as in CWIniatialize.
             RalsanexForm.CheckBoxPrePhaseFw.Checked = "AA".Equals(GetKeyValue(SECTION_CW_STRING, KEY_PRE_PHASE_ONOFF_SETTING_STRING, filePath))
@@ -199,7 +198,7 @@ Partial Public Class ModelList
             SetConditionValue(SECTION_CW_STRING, KEY_PRE_PHASE_CONDITION_SETTING_STRING, KEY_PRE_PHASE_CONDITION_STRING, filePath, False, RalsanexForm.ComboBoxPreConditionFw, RalsanexForm.NumericPrePhaseMinFw, RalsanexForm.NumericPrePhaseSFw, UserMode.G_uiPrePhaseangleMAX, UserMode.G_dPrePhasetimeMAX, UserMode.G_uiAnglePhaseCW, UserMode.G_dTimePhaseCW)
             SetConditionValue(SECTION_CW_STRING, KEY_POST_PHASE_CONDITION_SETTING_STRING, KEY_POST_PHASE_CONDITION_STRING, filePath, True, RalsanexForm.ComboBoxPostConditionFw, RalsanexForm.NumericPostPhaseMinFw, RalsanexForm.NumericPostPhaseSFw, UserMode.G_uiPostPhaseangleMAX, UserMode.G_dPostPhasetimeMAX, UserMode.G_uiAnglePostCW, UserMode.G_dTimePostCW)
             SetConditionValue(SECTION_CW_STRING, KEY_AFTER_LOOSE_CONDITION_SETTING_STRING, KEY_SFTER_LOOSE_CONDITION_STRING, filePath, False, RalsanexForm.ComboBoxLooseConditionFw, RalsanexForm.NumericLooseMinFw, RalsanexForm.NumericLooseSFw, UserMode.G_uiAfterlooseangleMAX, UserMode.G_dAfterloosetimeMAX, UserMode.G_uiAngleLooseCW, UserMode.G_dTimeLooseCW)
-            UserMode.G_dDetectCancelCW = CDbl(GetKeyValueUIntger(SECTION_CW_STRING, KEY_IMPACT_DETECT_CANCEL_TIME_STRING, filePath, 0UI) / 100)
+            UserMode.G_dDetectCancelCW = GetKeyValueUIntger(SECTION_CW_STRING, KEY_IMPACT_DETECT_CANCEL_TIME_STRING, filePath, 0UI) / 100
             RalsanexForm.NumericDetectCancelFw.Value = UserMode.G_dDetectCancelCW
 
             '####################################################################
@@ -213,9 +212,9 @@ Partial Public Class ModelList
             RalsanexForm.ComboBoxBitLengthRe.Text = GetBitLengthText(GetKeyValue(SECTION_CCW_STRING, KEY_BIT_LENGTH_LEVEL_SETTING_STRING, filePath))
             RalsanexForm.CheckBoxWorkableLoRe.Checked = Not "AA".Equals(GetKeyValue(SECTION_CCW_STRING, KEY_WORKABLE_RANGE_MIN_TIME_SETTING_STRING, filePath))
             RalsanexForm.CheckBoxWorkableHiRe.Checked = Not "AA".Equals(GetKeyValue(SECTION_CCW_STRING, KEY_WORKABLE_RANGE_MAX_TIME_SETTING_STRING, filePath))
-            UserMode.G_dWorkabletimeMinCCW = CDbl(GetKeyValueUIntger(SECTION_CCW_STRING, KEY_WORKABLE_RANGE_MIN_TIME_STRING, filePath, 0UI) / 100)
+            UserMode.G_dWorkabletimeMinCCW = GetKeyValueUIntger(SECTION_CCW_STRING, KEY_WORKABLE_RANGE_MIN_TIME_STRING, filePath, 0UI) / 100
             RalsanexForm.NumericWorkableMinRe.Value = UserMode.G_dWorkabletimeMinCCW
-            UserMode.G_dWorkabletimeMaxCCW = CDbl(GetKeyValueUIntger(SECTION_CCW_STRING, KEY_WORKABLE_RANGE_MAX_TIME_STRING, filePath, 0UI) / 100)
+            UserMode.G_dWorkabletimeMaxCCW = GetKeyValueUIntger(SECTION_CCW_STRING, KEY_WORKABLE_RANGE_MAX_TIME_STRING, filePath, 0UI) / 100
             RalsanexForm.NumericWorkableLimitTimeRe.Value = UserMode.G_dWorkabletimeMaxCCW
             ' On the reverse tab "AA" selects CW, as in CCWIniatialize.
             RalsanexForm.CheckBoxPrePhaseRe.Checked = "AA".Equals(GetKeyValue(SECTION_CCW_STRING, KEY_PRE_PHASE_ONOFF_SETTING_STRING, filePath))
@@ -229,7 +228,7 @@ Partial Public Class ModelList
             SetConditionValue(SECTION_CCW_STRING, KEY_PRE_PHASE_CONDITION_SETTING_STRING, KEY_PRE_PHASE_CONDITION_STRING, filePath, False, RalsanexForm.ComboBoxPreConditionRe, RalsanexForm.NumericPrePhaseMinRe, RalsanexForm.NumericPrePhaseSRe, UserMode.G_uiPrePhaseangleMAX, UserMode.G_dPrePhasetimeMAX, UserMode.G_uiAnglePhaseCCW, UserMode.G_dTimePhaseCCW)
             SetConditionValue(SECTION_CCW_STRING, KEY_POST_PHASE_CONDITION_SETTING_STRING, KEY_POST_PHASE_CONDITION_STRING, filePath, True, RalsanexForm.ComboBoxPostConditionRe, RalsanexForm.NumericPostPhaseMinRe, RalsanexForm.NumericPostPhaseSRe, UserMode.G_uiPostPhaseangleMAX, UserMode.G_dPostPhasetimeMAX, UserMode.G_uiAnglePostCCW, UserMode.G_dTimePostCCW)
             SetConditionValue(SECTION_CCW_STRING, KEY_AFTER_LOOSE_CONDITION_SETTING_STRING, KEY_SFTER_LOOSE_CONDITION_STRING, filePath, False, RalsanexForm.ComboBoxLooseConditionRe, RalsanexForm.NumericLooseMinRe, RalsanexForm.NumericLooseSRe, UserMode.G_uiAfterlooseangleMAX, UserMode.G_dAfterloosetimeMAX, UserMode.G_uiAngleLooseCCW, UserMode.G_dTimeLooseCCW)
-            UserMode.G_dDetectCancelCCW = CDbl(GetKeyValueUIntger(SECTION_CCW_STRING, KEY_IMPACT_DETECT_CANCEL_TIME_STRING, filePath, 0UI) / 100)
+            UserMode.G_dDetectCancelCCW = GetKeyValueUIntger(SECTION_CCW_STRING, KEY_IMPACT_DETECT_CANCEL_TIME_STRING, filePath, 0UI) / 100
             RalsanexForm.NumericDetectCancelRe.Value = UserMode.G_dDetectCancelCCW
 
             ' The enabled state of each field follows the control mode just loaded, as after a
@@ -284,7 +283,7 @@ Partial Public Class ModelList
                                   ByVal cboCondition As ComboBox, ByVal nudSpeed As NumericUpDown, ByVal nudValue As NumericUpDown,
                                   ByVal uiAngleMax As UInteger, ByVal dTimeMax As Double, ByRef uiAngle As UInteger, ByRef dTime As Double)
         Dim strCode As String = GetKeyValue(strSection, strConditionKey, filePath)
-        Dim dValue As Double = CDbl(GetKeyValueUIntger(strSection, strValueKey, filePath, 0UI) / 100)
+        Dim dValue As Double = GetKeyValueUIntger(strSection, strValueKey, filePath, 0UI) / 100
 
         If TIME_STRING.Equals(strCode) Then
             cboCondition.Text = RalsanexForm.LIST_ITEM_TIME
