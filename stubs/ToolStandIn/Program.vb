@@ -172,8 +172,8 @@ Module Program
         Dim strBlock As String
 
         If strAddress = ADDRESS_BASIC_INFO AndAlso strCmd1 = "0000" Then
-            ' Board and battery as CommunicateData reads them: byte-swapped decimal at chars 40-47.
-            strData = "00000000" & SwapBytes(m_objMemory.Board.ToString("D4")) & SwapBytes(m_objMemory.Battery.ToString("D4")) & New String("0"c, 16)
+            ' Board and battery as CommunicateData reads them: byte-swapped hex at chars 40-47.
+            strData = "00000000" & SwapBytes(m_objMemory.Board.ToString("X4")) & SwapBytes(m_objMemory.Battery.ToString("X4")) & New String("0"c, 16)
         ElseIf IsWrite(strCmd1) Then
             strBlock = GetWriteBlock(strCmd1)
             If strBlock <> String.Empty AndAlso strRequest.Length >= 64 Then
