@@ -42,7 +42,7 @@ Public Class ChangeApp
                         RalsanexForm.DEV_BROADCAST_VOLUME)
 
                     'HID以外 かつ ポート番号が取得出来ていた時
-                    If DBV.dbcv_devicetype <> 2UL AndAlso Not String.IsNullOrEmpty(RalsanexForm.G_strPortNum) Then
+                    If DBV.dbcv_devicetype <> DBT_DEVICETYPE.DBT_DEVICETYPE_VOLUME AndAlso Not String.IsNullOrEmpty(RalsanexForm.G_strPortNum) Then
                         'ポートを開く
                         RalsanexForm.SerialPortMF.Open()
 

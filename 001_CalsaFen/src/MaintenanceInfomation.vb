@@ -204,7 +204,7 @@ Public Class MaintenanceInfomation
                     '----------------------------------------------------------------------
                     ' システム通知以外は無視
                     '----------------------------------------------------------------------
-                    If Not (deviceInterface.dbcv_devicetype = 2) Then
+                    If Not (deviceInterface.dbcv_devicetype = DBT_DEVICETYPE.DBT_DEVICETYPE_VOLUME) Then
 
                         ' Device type 2 is DBT_DEVTYP_VOLUME and is skipped. Every other device
                         ' type reaches the port probe. With no port number recorded in

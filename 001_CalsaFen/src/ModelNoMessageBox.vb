@@ -35,7 +35,7 @@ Public Class ModelNoMessageBox
 
                     ' Runs only for device types other than 2, and only once a port name is set.
                     ' With no port chosen, USB changes are ignored.
-                    If (DeviceBroadcast.dbcv_devicetype <> 2) AndAlso (RalsanexForm.G_strPortNum <> vbNullString) Then
+                    If (DeviceBroadcast.dbcv_devicetype <> DBT_DEVICETYPE.DBT_DEVICETYPE_VOLUME) AndAlso (RalsanexForm.G_strPortNum <> vbNullString) Then
                         'シリアルポートをオープン
                         Call RalsanexForm.SerialPortMF.Open()
                         ' The port is opened only as a probe. If it stays shut the dialog closes;

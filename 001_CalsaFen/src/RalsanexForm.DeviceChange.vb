@@ -88,7 +88,7 @@ Partial Public Class RalsanexForm
                     volume = CType(Marshal.PtrToStructure(m.LParam, GetType(DEV_BROADCAST_VOLUME)), DEV_BROADCAST_VOLUME)
                     ' Broadcasts whose device-type field is 2 are ignored. Every other device
                     ' change, arrival or removal alike, triggers one full refresh.
-                    If 2 <> volume.dbcv_devicetype Then
+                    If DBT_DEVICETYPE.DBT_DEVICETYPE_VOLUME <> volume.dbcv_devicetype Then
                         ' BeginInvoke runs the refresh after this message returns, so the serial
                         ' access and modal dialogs in DeviceUpdate never run inside window-message
                         ' dispatch.

@@ -94,7 +94,7 @@ Partial Public Class RalsanexForm
                     dbcv = CType(Marshal.PtrToStructure(m.LParam, GetType(DEV_BROADCAST_VOLUME)), DEV_BROADCAST_VOLUME)
                     ' Notifications whose device type field is 2 leave the Select without queuing
                     ' DeviceUpdate. Base handling still runs for them.
-                    If 2 = dbcv.dbcv_devicetype Then Exit Select
+                    If DBT_DEVICETYPE.DBT_DEVICETYPE_VOLUME = dbcv.dbcv_devicetype Then Exit Select
                     ' BeginInvoke queues DeviceUpdate to run after this message returns, so the
                     ' serial port work and message boxes happen outside message dispatch.
                     Me.BeginInvoke(New MethodInvoker(AddressOf DeviceUpdate))
