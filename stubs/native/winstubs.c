@@ -146,7 +146,7 @@ int GetPrivateProfileStringA(const char *app, const char *key, const char *def, 
  * key. Nonzero on success. (Mono cannot pass Nothing through these Declare lines, so the delete
  * forms are not needed.)
  */
-long WritePrivateProfileStringA(const char *app, const char *key, const char *value, const char *file)
+int WritePrivateProfileStringA(const char *app, const char *key, const char *value, const char *file)
 {
     char *text, *path;
     const char *line, *sec_end, *cut_from, *cut_to;
