@@ -668,9 +668,9 @@ Partial Public Class UserMode
             Tmp.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, "SetMotorDrive error", iRes.ToString)
             iErrFlg = 1
         End If
-        ' Converts the sample count to milliseconds using the sampling interval in
-        ' microseconds. For example, 1500 samples at 2000 us gives 1500 × 2000 × 0.001 = 3000
-        ' ms. It must run after G_uiSamplingInterval is set above.
+        ' Converts the sample count to seconds using the sampling interval in
+        ' milliseconds. For example, 1500 samples at 10 ms gives 1500 × 10 × 0.001 = 15 s.
+        ' It must run after G_uiSamplingInterval is set above.
         G_dTimeSettingMax = G_dTimeSettingMax * G_uiSamplingInterval * 0.001
 
         'MODEL_NOの設定
