@@ -157,8 +157,9 @@ Partial Public Class UserMode
                                               G_CurrentMaskTimeMax.d7thTime)        'ı(uiParam)
 
 
-            ' Each value is rounded to its control's own Increment before display. An exception
-            ' partway through leaves the controls assigned before it already changed.
+            '
+            '   षӫӫМ䏲ŰӫڱֶƲ ü
+            '
             RalsanexForm.NumericUpDownCW1stMaskTime.Maximum = G_CurrentMaskTimeMax.d1stTime
             RalsanexForm.NumericUpDownCW2ndMaskTime.Maximum = G_CurrentMaskTimeMax.d2ndTime
             RalsanexForm.NumericUpDownCW3rdMaskTime.Maximum = G_CurrentMaskTimeMax.d3rdTime
@@ -166,6 +167,8 @@ Partial Public Class UserMode
             RalsanexForm.NumericUpDownCW5thMaskTime.Maximum = G_CurrentMaskTimeMax.d5thTime
             RalsanexForm.NumericUpDownCW6thMaskTime.Maximum = G_CurrentMaskTimeMax.d6thTime
             RalsanexForm.NumericUpDownCW7thMaskTime.Maximum = G_CurrentMaskTimeMax.d7thTime
+            ' Each value is rounded to its control's own Increment before display. An exception
+            ' partway through leaves the controls assigned before it already changed.
             RalsanexForm.NumericUpDownCW1stMaskTime.Value = CommonLib.ToRoundIncrement(dCW1stMaskTime, _
                                             RalsanexForm.NumericUpDownCW1stMaskTime.Increment)
             RalsanexForm.NumericUpDownCW2ndMaskTime.Value = CommonLib.ToRoundIncrement(dCW2ndMaskTime, _
@@ -181,17 +184,6 @@ Partial Public Class UserMode
             RalsanexForm.NumericUpDownCW7thMaskTime.Value = CommonLib.ToRoundIncrement(dCW7thMaskTime, _
                                             RalsanexForm.NumericUpDownCW7thMaskTime.Increment)
 
-
-            '
-            '   षӫӫМ䏲ŰӫڱֶƲ ü
-            '
-            RalsanexForm.NumericUpDownCW1stMaskTime.Maximum = G_CurrentMaskTimeMax.d1stTime
-            RalsanexForm.NumericUpDownCW2ndMaskTime.Maximum = G_CurrentMaskTimeMax.d2ndTime
-            RalsanexForm.NumericUpDownCW3rdMaskTime.Maximum = G_CurrentMaskTimeMax.d3rdTime
-            RalsanexForm.NumericUpDownCW4thMaskTime.Maximum = G_CurrentMaskTimeMax.d4thTime
-            RalsanexForm.NumericUpDownCW5thMaskTime.Maximum = G_CurrentMaskTimeMax.d5thTime
-            RalsanexForm.NumericUpDownCW6thMaskTime.Maximum = G_CurrentMaskTimeMax.d6thTime
-            RalsanexForm.NumericUpDownCW7thMaskTime.Maximum = G_CurrentMaskTimeMax.d7thTime
 
             RalsanexForm.NumericUpDownCW1stMaskTime.Update()
             RalsanexForm.NumericUpDownCW2ndMaskTime.Update()
