@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>Editing the phase settings on the main form.</summary>
 Public Class EditingTests
 
-    Private Shared Sub LeaveField(c As Control)
+    Friend Shared Sub LeaveField(c As Control)
         GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 

@@ -50,7 +50,7 @@ Public Class SettingGraphTests
                    f.NumericUpDownCW2ndSpeed.Maximum = 3000
                    f.NumericUpDownCW2ndSpeed.Increment = 10
                    f.NumericUpDownCW2ndSpeed.Value = 1234D
-                   GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.NumericUpDownCW2ndSpeed, {EventArgs.Empty})
+                   EditingTests.LeaveField(f.NumericUpDownCW2ndSpeed)
 
                    Assert.Equal("1230", view.TextBoxFWSpeed2nd.Text)
                    Assert.Equal(view.LIST_ITEM_OVER_TIME & ":", view.LabelCW2ndNOKCondition1.Text)

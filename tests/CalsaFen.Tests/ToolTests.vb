@@ -245,7 +245,7 @@ Public Class ToolTests
         Ui.Run(Sub()
                    f.ComboBoxCW1stCondition.Text = f.LIST_ITEM_OVER_CURRENT
                    f.NumericUpDownCW1stCondition2.Text = "10.5"
-                   GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.NumericUpDownCW1stCondition2, {EventArgs.Empty})
+                   EditingTests.LeaveField(f.NumericUpDownCW1stCondition2)
                    Assert.Equal("10.5", f.NumericUpDownCW1stCondition2.Text)
                    Assert.Equal(10.5, UserMode.G_CurrentCW.d1stCurrent)
                End Sub)

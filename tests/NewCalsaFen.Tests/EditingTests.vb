@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>The editing rules of the forward and reverse tabs and the checks before a write.</summary>
 Public Class EditingTests
 
-    Private Shared Sub LeaveField(c As Control)
+    Friend Shared Sub LeaveField(c As Control)
         GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 

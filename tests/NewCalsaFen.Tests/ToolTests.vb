@@ -206,7 +206,7 @@ Public Class ToolTests
                            mi.BeginInvoke(Sub()
                                               mi.ButtonMITripClear.PerformClick()
                                               mi.TextBoxMIAlarmTime.Text = ""
-                                              GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi.TextBoxMIAlarmTime, {EventArgs.Empty})
+                                              EditingTests.LeaveField(mi.TextBoxMIAlarmTime)
                                               mi.ButtonMIWrite.PerformClick()
                                               mi.DialogResult = DialogResult.OK
                                           End Sub)
