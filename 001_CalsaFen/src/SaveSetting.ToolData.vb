@@ -82,20 +82,21 @@ Partial Public Class SaveSetting
             SetKeyValue("TOOL", "CurrentStep", UserMode.G_uiCurrentBase.ToString(), configFile)
 
             'PlanetaryGearRation
-            dGearRationValue = UserMode.G_dGearRationPlanetaryOld * 100
-            ' Ratios are stored as whole hundredths. The value is multiplied by 100 and then
-            ' floored, never rounded, so 3.456 becomes 345.6 and then 345. Floor moves toward
-            ' negative infinity, so a negative ratio would drop one step further, with -1.234
-            ' becoming -124.
+            dGearRationValue = CDec(UserMode.G_dGearRationPlanetaryOld) * 100
+            ' Ratios are stored as whole hundredths. The value is multiplied by 100 in Decimal and
+            ' then floored, never rounded, so 3.456 becomes 345.6 and then 345, while 1.15 (sent by
+            ' the tool as 115) stays exactly 115, where the Double product 114.99999999999999 would
+            ' floor to 114. Floor moves toward negative infinity, so a negative ratio would drop
+            ' one step further, with -1.234 becoming -124.
             dGearRationValue = Math.Floor(dGearRationValue)
             SetKeyValue("TOOL", "PlanetaryGearRation", dGearRationValue.ToString(), configFile)
-            dGearRationValue = UserMode.G_dGearRationPlanetary2Old * 100
+            dGearRationValue = CDec(UserMode.G_dGearRationPlanetary2Old) * 100
             ' Same floored-hundredths rule as PlanetaryGearRation. For example 4.0 is written as
             ' 400.
             dGearRationValue = Math.Floor(dGearRationValue)
             SetKeyValue("TOOL", "PlanetaryGearRation2", dGearRationValue.ToString(), configFile)
             'HeadGearRation
-            dGearRationValue = UserMode.G_dGearRationHeadOld * 100
+            dGearRationValue = CDec(UserMode.G_dGearRationHeadOld) * 100
             ' The head ratio is floored to hundredths in the same way, so 1.5 is written as 150.
             dGearRationValue = Math.Floor(dGearRationValue)
             SetKeyValue("TOOL", "HeadGearRation", dGearRationValue.ToString(), configFile)
@@ -113,13 +114,13 @@ Partial Public Class SaveSetting
             ' separator in that text depends on the machine's regional settings.
             SetKeyValue("TOOL", "TotalGearRation", dGearDisp.ToString(), configFile)
             'GearRationMaxEndian
-            dGearRationValue = UserMode.G_dGearRationMax * 100
+            dGearRationValue = CDec(UserMode.G_dGearRationMax) * 100
             ' The upper bound is stored in the same floored hundredths as the ratios above, so
             ' 5.999 becomes 599.
             dGearRationValue = Math.Floor(dGearRationValue)
             SetKeyValue("TOOL", "GearRationMax", dGearRationValue.ToString(), configFile)
             'GearRationMinEndian
-            dGearRationValue = UserMode.G_dGearRationMin * 100
+            dGearRationValue = CDec(UserMode.G_dGearRationMin) * 100
             ' The lower bound is floored, not rounded up, so 0.125 becomes 12.
             dGearRationValue = Math.Floor(dGearRationValue)
             SetKeyValue("TOOL", "GearRationMin", dGearRationValue.ToString(), configFile)

@@ -272,4 +272,24 @@ Public Class SettingsFileTests
         File.Delete(strFile)
     End Sub
 
+    <Fact>
+    Public Sub SaveWritesTheToolsGearRatiosAndLimitsInWholeHundredths()
+        ' Gear ratio max 20.06 / min 0.29; planetary 1.15, planetary 2 2.30, head 1.16.
+        ToolStandIn.Control("reset", "set 0110=D607 1D00 8813 0000 FFFFFFFFFFFFFFFF", "set 0301=7300 E600 7400 6400 6400 F401 F401 FFFF")
+        Dim f As RalsanexForm = Nothing
+        Dim s As SaveSetting = Nothing
+        Dim strName As String = "SettingsFileTests_ratios"
+        Dim texts = Dialogs.Run(Sub()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    s = Save(f, strName)
+                                End Sub)
+        Check()
+        ToolStandIn.Reset()
+        Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
+        Dim strFile As String = DataFile(f, strName)
+        Assert.Equal({"115", "230", "116", "2006", "29"}, {"PlanetaryGearRation", "PlanetaryGearRation2", "HeadGearRation", "GearRationMax", "GearRationMin"}.Select(Function(k) s.GetKeyValue("TOOL", k, strFile)))
+        File.Delete(strFile)
+    End Sub
+
 End Class
