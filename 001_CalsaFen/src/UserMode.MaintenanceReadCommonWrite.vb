@@ -292,7 +292,8 @@ Partial Public Class UserMode
 
         'Common 2 parameters
         '' Gear ration Planetary (100倍)
-        dTemp = G_dGearRationPlanetaryOld * 100
+        dTemp = CDec(G_dGearRationPlanetaryOld) * 100
+        ' The ×100 is done in Decimal, so 1.15 gives exactly 115, not 114.99999999999999.
         ' Floor comes before CUInt so the fraction is cut off; CUInt alone would round. For
         ' example, 3.456 becomes 345.6 and floors to 345, where CUInt would give 346. A negative
         ' value or one above UInteger.MaxValue makes CUInt throw, and nothing in this method
@@ -302,13 +303,13 @@ Partial Public Class UserMode
         sbTemp2.Append(strTempData)
 
         '' Gear ration Planetary2 (100倍)
-        dTemp = G_dGearRationPlanetary2Old * 100
+        dTemp = CDec(G_dGearRationPlanetary2Old) * 100
         dTemp = Math.Floor(dTemp)
         strTempData = ComLib.ConvertIntToSendData(CUInt(dTemp), 2)
         sbTemp2.Append(strTempData)
 
         '' Gear ration Head (100倍)
-        dTemp = G_dGearRationHeadOld * 100
+        dTemp = CDec(G_dGearRationHeadOld) * 100
         dTemp = Math.Floor(dTemp)
         strTempData = ComLib.ConvertIntToSendData(CUInt(dTemp), 2)
         sbTemp2.Append(strTempData)
@@ -322,7 +323,7 @@ Partial Public Class UserMode
         sbTemp2.Append(strTempData)
 
         ''Gear ration total (100倍)
-        dTemp = G_dTotalGearRation * 100
+        dTemp = CDec(G_dTotalGearRation) * 100
         dTemp = Math.Floor(dTemp)
         strTempData = ComLib.ConvertIntToSendData(CUInt(dTemp), 2)
         sbTemp2.Append(strTempData)

@@ -55,7 +55,8 @@ Public Class ToolTests
 
     <Fact>
     Public Sub WriteAsksThePasswordThenTheToolKeepsTheSettings()
-        Dim f = Retrieved()
+        ' gear ratios planetary 1.15, planetary 2 2.30, head 1.16, user 1.00, total 1.15
+        Dim f = Retrieved("0301=7300 E600 7400 6400 7300 F401 F401 FFFF")
         Dim strTitle As String = Nothing
         Dialogs.Answer(Function(d)
                            If TypeOf d IsNot WritePass Then Return False
@@ -83,6 +84,7 @@ Public Class ToolTests
                    Assert.Equal(1.25D, f.NumericUpDownRetriggerDelay.Value)
                    Assert.Equal(f.LIST_ITEM_OFF, f.ComboBoxBuzzer.Text)
                    Assert.Equal(600D, f.NumericUpDownCW1stOverAngle.Value)
+                   Assert.Equal({"1.15", "2.30", "1.16", "1.15"}, {f.TextBoxPlanetary.Text, f.TextBoxPlanetary2.Text, f.TextBoxGearRationHead.Text, f.TextBoxGearRation.Text})
                End Sub)
     End Sub
 
