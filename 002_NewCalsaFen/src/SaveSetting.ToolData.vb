@@ -13,8 +13,9 @@ Partial Public Class SaveSetting
         objCom = New CommonLib
 
         ' Times, gear ratios and limits are written as floored hundredths, as CalsaFen writes its
-        ' ratios; ModelList.SetToolData divides them by 100 again. All writes share one Try, so
-        ' the first exception skips every key after it.
+        ' ratios; ModelList.SetToolData divides them by 100 again. The ×100 is done in Decimal, so
+        ' a ratio of 1.15 stays 115. All writes share one Try, so the first exception skips every
+        ' key after it.
         Try
             '####################################################################
             '■PRODUCT
@@ -31,7 +32,7 @@ Partial Public Class SaveSetting
             SetKeyValue(SECTION_TOOL_STRING, KEY_ROTATION_ANGLE_STRING, UserMode.G_uiRotationAngle.ToString(), configFile)
             SetKeyValue(SECTION_TOOL_STRING, KEY_ROTATION_TIME_BASE_STRING, UserMode.G_uiRotationTimeBase.ToString(), configFile)
             SetKeyValue(SECTION_TOOL_STRING, KEY_ROTATION_COUNT_STRING, UserMode.G_uiRotationCount.ToString(), configFile)
-            SetKeyValue(SECTION_TOOL_STRING, KEY_GEARRATION_BASIC_STRING, Math.Floor(UserMode.G_dGearRation * 100).ToString(), configFile)
+            SetKeyValue(SECTION_TOOL_STRING, KEY_GEARRATION_BASIC_STRING, Math.Floor(CDec(UserMode.G_dGearRation) * 100).ToString(), configFile)
 
             '####################################################################
             '■COMMON
@@ -94,10 +95,10 @@ Partial Public Class SaveSetting
             '■MAXMIN (limits of the tool, read back only before a Read from the tool; the phase and
             '  loosening speeds in the tool's units, as the tool sends them)
             '####################################################################
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, Math.Floor(UserMode.G_dWorkabletimeMAX * 100).ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, Math.Floor(UserMode.G_dWorkabletimeMIN * 100).ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MAX_STRING, Math.Floor(UserMode.G_dDetectCancelMAX * 100).ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MIN_STRING, Math.Floor(UserMode.G_dDetectCancelMIN * 100).ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MAX_STRING, Math.Floor(CDec(UserMode.G_dWorkabletimeMAX) * 100).ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_WORKABLE_TIME_MIN_STRING, Math.Floor(CDec(UserMode.G_dWorkabletimeMIN) * 100).ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MAX_STRING, Math.Floor(CDec(UserMode.G_dDetectCancelMAX) * 100).ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_DETECT_CANCEL_MIN_STRING, Math.Floor(CDec(UserMode.G_dDetectCancelMIN) * 100).ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_FORCE_NORMAL_SPEED_MAX_STRING, UserMode.G_uiImpactForceNormalSpeedMax.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_FORCE_MIDDLE_SPEED_MAX_STRING, UserMode.G_uiImpactForceMiddleSpeedMax.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_IMPACT_FORCE_SOFT_SPEED_MAX_STRING, UserMode.G_uiImpactForceSoftSpeedMax.ToString(), configFile)
@@ -106,15 +107,15 @@ Partial Public Class SaveSetting
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_SPEED_MAX_STRING, UserMode.G_uiPrePhaseSpeedMAXData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_SPEED_MIN_STRING, UserMode.G_uiPrePhaseSpeedMINData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_ANGLE_MAX_STRING, UserMode.G_uiPrePhaseangleMAX.ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_TIME_MAX_STRING, Math.Floor(UserMode.G_dPrePhasetimeMAX * 100).ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_PRE_PHASE_TIME_MAX_STRING, Math.Floor(CDec(UserMode.G_dPrePhasetimeMAX) * 100).ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MAX_STRING, UserMode.G_uiPostPhaseSpeedMAXData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_SPEED_MIN_STRING, UserMode.G_uiPostPhaseSpeedMINData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_ANGLE_MAX_STRING, UserMode.G_uiPostPhaseangleMAX.ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_TIME_MAX_STRING, Math.Floor(UserMode.G_dPostPhasetimeMAX * 100).ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_POST_PHASE_TIME_MAX_STRING, Math.Floor(CDec(UserMode.G_dPostPhasetimeMAX) * 100).ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MAX_STRING, UserMode.G_uiAfterLooseSpeedMAXData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_SPEED_MIN_STRING, UserMode.G_uiAfterLooseSpeedMINData.ToString(), configFile)
             SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_ANGLE_STRING, UserMode.G_uiAfterlooseangleMAX.ToString(), configFile)
-            SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_TIME_STRING, Math.Floor(UserMode.G_dAfterloosetimeMAX * 100).ToString(), configFile)
+            SetKeyValue(SECTION_MAXMIN_STRING, KEY_AFTER_LOOSE_TIME_STRING, Math.Floor(CDec(UserMode.G_dAfterloosetimeMAX) * 100).ToString(), configFile)
 
         Catch ex As Exception
             objCom.OutputLog(System.Reflection.MethodBase.GetCurrentMethod().Name, ex.Message, configFile)

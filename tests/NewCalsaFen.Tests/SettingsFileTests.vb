@@ -160,6 +160,26 @@ Public Class SettingsFileTests
     End Sub
 
     <Fact>
+    Public Sub SaveWritesTheToolsGearRatioAndLimitsInWholeHundredths()
+        ' Gear ratio 1.15; impact detect cancel 0-2.3 s.
+        ToolStandIn.Control("reset", "set 0060=6801 0100 0A00 0100 7300 FFFFFFFFFFFF", "set 0063=00000000 60EA0000 00000000 FC080000")
+        Dim f As RalsanexForm = Nothing
+        Dim s As SaveSetting = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    s = Save(f, "SettingsFileTests_ratio")
+                                End Sub)
+        Check()
+        ToolStandIn.Reset()
+        Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
+        Dim strFile As String = DataFile(f, "SettingsFileTests_ratio")
+        Assert.Equal({"115", "230"}, {s.GetKeyValue(RalsanexForm.SECTION_TOOL_STRING, RalsanexForm.KEY_GEARRATION_BASIC_STRING, strFile),
+                                      s.GetKeyValue(RalsanexForm.SECTION_MAXMIN_STRING, RalsanexForm.KEY_IMPACT_DETECT_CANCEL_MAX_STRING, strFile)})
+        File.Delete(strFile)
+    End Sub
+
+    <Fact>
     Public Sub LoadWithoutTheToolTakesTheLimitsOfTheFile()
         ToolStandIn.Control("reset", PECULIAR)
         Dim f As RalsanexForm = Nothing
