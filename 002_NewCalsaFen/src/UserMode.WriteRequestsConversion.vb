@@ -524,9 +524,10 @@ Partial Public Class UserMode
 
             'ペアリングIDのアスキーコード変換処理
             For i = 0 To strData.Length - 1
-                ' Asc works in the system ANSI code page, so a double-byte character yields four
-                ' hex digits. Codes below 16 yield a single digit because no zero padding is
-                ' applied. Either case changes the length that callers slice at fixed offsets.
+                ' Asc works in the system ANSI code page, so a double-byte character yields a
+                ' negative code and eight hex digits. Codes below 16 yield a single digit because no
+                ' zero padding is applied. Either case changes the length that callers slice at fixed
+                ' offsets; the tool and control number boxes they read take only typed codes 32 to 126.
                 intTempAsc = Asc(strData(i))                            'ID１バイトずつアスキーコード変換
                 strTempAsc = Convert.ToString(intTempAsc, 16).ToUpper   'アスキー数値16進数変換で連結。
                 strBuilder_2.Append(strTempAsc)                         'String.Builderにデータを連結。
