@@ -78,7 +78,9 @@ Public Class ToolTests
         ToolStandIn.Control("reset", PECULIAR,
                             "set 0040=AA 11 11 11 11 11 11 FFFFFFFFFFFFFFFFFF",
                             "set 0042=AA 11 0500 07 11 AA AA F4010000 10270000",
+                            "set 0043=AA 11 11 11 55 55 55 66 3C00 3C00 3C00 FFFF",
                             "set 0045=AA 11 0600 07 11 AA AA F4010000 10270000",
+                            "set 0046=11 11 AA 11 55 55 55 66 3C00 3C00 3C00 FFFF",
                             "set 0047=5A000000 68010000 B4000000 E8030000")
         Dim f As RalsanexForm = Nothing
         Dim lighting As String = Nothing
@@ -98,6 +100,8 @@ Public Class ToolTests
         Assert.Equal(5D, torqueFw)
         Assert.Equal(6D, f.NumericTorqueRe.Value)
         Assert.Equal(90D, f.NumericPrePhaseSRe.Value)
+        ' Pre- and post-phase on/off come from their own flags (0043 forward, 0046 reverse).
+        Assert.Equal({True, False, False, True}, {f.CheckBoxPrePhaseFw.Checked, f.CheckBoxPostPhaseFw.Checked, f.CheckBoxPrePhaseRe.Checked, f.CheckBoxPostPhaseRe.Checked})
     End Sub
 
     <Fact>
