@@ -666,11 +666,12 @@ Partial Public Class UserMode
                 Return uiResult
             End If
 
-            ' This floors rather than rounds, so 1000 at ratio 3 gives 333.33, shown as 333. A
-            ' ratio of 0 gives Infinity or NaN, the UInteger conversion throws, and the result is
-            ' 0 rather than a clamped bound.
+            ' This rounds half up, as GetSpeedMax and GetSpeedMin do, so 1000 at ratio 3 gives
+            ' 333.33, shown as 333, and 100 at ratio 1.5 gives 66.67, shown as 67. A ratio of 0
+            ' gives Infinity or NaN, the UInteger conversion throws, and the result is 0 rather
+            ' than a clamped bound.
             dTempData = uiData / G_dGearRation
-            dTempData = Math.Floor(dTempData)
+            dTempData = CommonLib.ToHalfAdjust(dTempData, 0)
             uiResult = dTempData
 
             If uiResult < uiMin Then
@@ -709,7 +710,7 @@ Partial Public Class UserMode
             ' This works the same as GetSpeedDisp, but with the ratio passed in instead of
             ' G_dGearRation.
             dTempData = uiData / dGearRatio
-            dTempData = Math.Floor(dTempData)
+            dTempData = CommonLib.ToHalfAdjust(dTempData, 0)
             uiResult = dTempData
 
             If uiResult < uiMin Then
@@ -892,7 +893,7 @@ Partial Public Class UserMode
             uiResult = Decimal.ToUInt32(dData)
             ' Multiplying by the Double ratio and storing back into a UInteger rounds to nearest,
             ' with ties going to even. For example, 101 at ratio 2.5 gives 252.5, which is stored
-            ' as 252. GetSpeedDisp floors on the way back, so 252 / 2.5 = 100.8 is shown as 100.
+            ' as 252. GetSpeedDisp rounds on the way back, so 252 / 2.5 = 100.8 is shown as 101.
             uiResult = uiResult * dTempRatio
             If uiMax < uiResult Then
                 uiResult = uiMax
