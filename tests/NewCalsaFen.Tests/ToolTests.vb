@@ -74,6 +74,27 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub WrittenPhaseSpeedsReadBackUnderAGearRatio()
+        ' Gear ratio 1.50: a phase speed of 67 goes to the tool as 100.5, stored as 100.
+        ToolStandIn.Control("reset", "set 0060=6801 0100 0A00 0100 9600 FFFFFFFFFFFF")
+        Dim f As RalsanexForm = Nothing
+        Dim texts = Dialogs.Run(Sub()
+                                    f = MainForm()
+                                    Retrieve(f)
+                                    f.CheckBoxPrePhaseFw.Checked = True
+                                    f.NumericPrePhaseMinFw.Value = 67
+                                    f.CheckBoxPostPhaseRe.Checked = True
+                                    f.NumericPostPhaseMinRe.Value = 67
+                                    f.ButtonWritesettings.PerformClick()
+                                    f.NumericPrePhaseMinFw.Value = 40
+                                    f.NumericPostPhaseMinRe.Value = 40
+                                    Retrieve(f)
+                                End Sub)
+        Assert.Equal({NewCalsaFen.My.Resources.MSG_INFO_WRITE_COMPLETE}, texts)
+        Assert.Equal({67D, 67D}, {f.NumericPrePhaseMinFw.Value, f.NumericPostPhaseMinRe.Value})
+    End Sub
+
+    <Fact>
     Public Sub FactoryInitialiseTakesTheInitValuesOfTheTool()
         ToolStandIn.Control("reset", PECULIAR,
                             "set 0040=AA 11 11 11 11 11 11 FFFFFFFFFFFFFFFFFF",
