@@ -451,8 +451,8 @@ Partial Public Class UserMode
 
         '電流設定値101.23 → 10123
         Try
-            ' The result is truncated, not rounded: 101.239 gives 10123.
-            dwk = dData * 100
+            ' The result is truncated, not rounded: 101.239 gives 10123. Decimal keeps 2.3 at 230.
+            dwk = CDec(dData) * 100
             '小数点以下は切り捨て
             dwk = Math.Floor(dwk)
             ' A negative value fails the conversion to UInt32 and returns 0 through the catch.
@@ -473,14 +473,14 @@ Partial Public Class UserMode
     ''' </summary>
     Public Function ConvertTimeToSendData(ByVal dData As Double) As UInt32
         ' Seconds to milliseconds, truncated: 2.1805 gives 2180. Negative input returns 0
-        ' through the catch.
+        ' through the catch. Decimal keeps 2.01 at 2010, where the Double product floors to 2009.
         Dim result As UInt32 = 0
         Dim dwk As Double = 0
         Dim comLib As New CommonLib
 
         Try
             'ミリ秒単位に変換
-            dwk = dData * 1000
+            dwk = CDec(dData) * 1000
 
             '小数点以下は切り捨て
             dwk = Math.Floor(dwk)
@@ -539,7 +539,7 @@ Partial Public Class UserMode
         'マスク時間設定値2.18 → 2180
         Try
             'ミリ秒単位に変換
-            dwk = dData * 1000
+            dwk = CDec(dData) * 1000
 
             '小数点以下は切り捨て
             dwk = Math.Floor(dwk)

@@ -818,8 +818,8 @@ Partial Public Class UserMode
         Try
             ' This converts seconds to ms and floors the result, so 1.2345 gives 1234. CInt
             ' followed by the UInteger conversion limits the result to 0 through 2,147,483,647.
-            ' Negative or larger input is caught and returns 0.
-            dTempData = dData * 1000
+            ' Negative or larger input is caught and returns 0. Decimal keeps 2.01 s at 2010 ms.
+            dTempData = CDec(dData) * 1000
             dTempData = Math.Floor(dTempData)
             uiResult = CInt(dTempData)
         Catch ex As Exception
@@ -857,8 +857,9 @@ Partial Public Class UserMode
             End If
 
             ' This converts degrees to counts and floors the result. For example, 900 at ratio 2
-            ' and base 1000 gives 900 * 2 * 1000 / 360 = 5000.
-            dTempData = uiData * dTempRatio * G_uiRotationAngleBase / 360
+            ' and base 1000 gives 900 * 2 * 1000 / 360 = 5000. Decimal keeps 100 at ratio 1.13
+            ' and base 360 at 113, where the Double product floors to 112.
+            dTempData = uiData * CDec(dTempRatio) * G_uiRotationAngleBase / 360
             dTempData = Math.Floor(dTempData)
             uiResult = CInt(dTempData)
         Catch ex As Exception

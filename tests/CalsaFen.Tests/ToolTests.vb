@@ -251,4 +251,11 @@ Public Class ToolTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TimesAndCurrentsGoToTheToolInWholeUnits()
+        ' 2.01 s and 2.3 A, whose Double products with 1000 and 100 fall just below 2010 and 230
+        Dim um As New UserMode()
+        Assert.Equal({2010UI, 2010UI, 230UI}, {um.ConvertTimeToSendData(2.01D), um.ConvertMaskTimeToSendData(2.01D), um.ConvertCurrentToSendData(2.3D)})
+    End Sub
+
 End Class

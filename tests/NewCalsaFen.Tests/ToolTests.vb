@@ -276,6 +276,16 @@ Public Class ToolTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TimesAndAnglesGoToTheToolInWholeUnits()
+        ' Gear ratio 1.13: 2.01 s and 100 degrees are 2010 ms and 113 counts, where the Double
+        ' products fall just below and floor to 2009 and 112.
+        ToolStandIn.Control("reset", "set 0060=6801 0100 0A00 0100 7100 FFFFFFFFFFFF")
+        Dialogs.Run(Sub() Retrieve(MainForm()))
+        Dim um As New UserMode()
+        Assert.Equal({2010UI, 113UI}, {um.ConvertTimeToSendData(2.01D), um.ConvertAngleToSendData(100)})
+    End Sub
+
     ''' <summary>WM_DEVICECHANGE / DBT_DEVICEARRIVAL for a port, as Windows hands it to WndProc.</summary>
     Private Shared Sub SendDeviceChange(f As RalsanexForm)
         Dim header As New RalsanexForm.DEV_BROADCAST_VOLUME With {.dbcv_size = 16, .dbcv_devicetype = RalsanexForm.DBT_DEVICETYPE.DBT_DEVICETYPE_PORT}
