@@ -448,6 +448,90 @@ Partial Public Class RalsanexForm
         ViewPaintCW()
 
     End Sub
+
+    ''' <summary>
+    ''' Runs when focus leaves the condition or the current of the 2nd to 7th CW phase. As the 1st
+    ''' CW handlers above do, it keeps the value where the write and the save read it, and the
+    ''' angle base that a gear-ratio change reads.
+    ''' </summary>
+    Private Sub NumericUpDownCWCondition_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDownCW2ndCondition.Leave, NumericUpDownCW3rdCondition.Leave, NumericUpDownCW4thCondition.Leave, NumericUpDownCW5thCondition.Leave,
+            NumericUpDownCW6thCondition.Leave, NumericUpDownCW7thCondition.Leave, NumericUpDownCW2ndCondition2.Leave, NumericUpDownCW3rdCondition2.Leave,
+            NumericUpDownCW4thCondition2.Leave, NumericUpDownCW5thCondition2.Leave, NumericUpDownCW6thCondition2.Leave, NumericUpDownCW7thCondition2.Leave
+
+        If sender Is NumericUpDownCW2ndCondition Then
+            NumericUpDownCW2ndCondition_Update()
+            G_dGearRation_AngleBaseCW.d2ndAngle = UserMode.G_dGearRation * UserMode.G_AngleCW.ui2ndAngle
+        ElseIf sender Is NumericUpDownCW3rdCondition Then
+            NumericUpDownCW3rdCondition_Update()
+            G_dGearRation_AngleBaseCW.d3rdAngle = UserMode.G_dGearRation * UserMode.G_AngleCW.ui3rdAngle
+        ElseIf sender Is NumericUpDownCW4thCondition Then
+            NumericUpDownCW4thCondition_Update()
+            G_dGearRation_AngleBaseCW.d4thAngle = UserMode.G_dGearRation * UserMode.G_AngleCW.ui4thAngle
+        ElseIf sender Is NumericUpDownCW5thCondition Then
+            NumericUpDownCW5thCondition_Update()
+            G_dGearRation_AngleBaseCW.d5thAngle = UserMode.G_dGearRation * UserMode.G_AngleCW.ui5thAngle
+        ElseIf sender Is NumericUpDownCW6thCondition Then
+            NumericUpDownCW6thCondition_Update()
+            G_dGearRation_AngleBaseCW.d6thAngle = UserMode.G_dGearRation * UserMode.G_AngleCW.ui6thAngle
+        ElseIf sender Is NumericUpDownCW7thCondition Then
+            NumericUpDownCW7thCondition_Update()
+            G_dGearRation_AngleBaseCW.d7thAngle = UserMode.G_dGearRation * UserMode.G_AngleCW.ui7thAngle
+        Else
+            ' A current field: the value that ButtonWritesettings_Click stores for the write.
+            Dim dCurrent As Double = Convert.ToDouble(CType(sender, NumericUpDown).Value)
+            If sender Is NumericUpDownCW2ndCondition2 Then UserMode.G_CurrentCW.d2ndCurrent = dCurrent
+            If sender Is NumericUpDownCW3rdCondition2 Then UserMode.G_CurrentCW.d3rdCurrent = dCurrent
+            If sender Is NumericUpDownCW4thCondition2 Then UserMode.G_CurrentCW.d4thCurrent = dCurrent
+            If sender Is NumericUpDownCW5thCondition2 Then UserMode.G_CurrentCW.d5thCurrent = dCurrent
+            If sender Is NumericUpDownCW6thCondition2 Then UserMode.G_CurrentCW.d6thCurrent = dCurrent
+            If sender Is NumericUpDownCW7thCondition2 Then UserMode.G_CurrentCW.d7thCurrent = dCurrent
+        End If
+
+        ViewPaintCW()
+    End Sub
+
+    ''' <summary>
+    ''' The same for the condition or the current of a CCW phase.
+    ''' </summary>
+    Private Sub NumericUpDownCCWCondition_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDownCCW1stCondition.Leave, NumericUpDownCCW2ndCondition.Leave, NumericUpDownCCW3rdCondition.Leave, NumericUpDownCCW4thCondition.Leave,
+            NumericUpDownCCW5thCondition.Leave, NumericUpDownCCW6thCondition.Leave, NumericUpDownCCW7thCondition.Leave, NumericUpDownCCW1stCondition2.Leave,
+            NumericUpDownCCW2ndCondition2.Leave, NumericUpDownCCW3rdCondition2.Leave, NumericUpDownCCW4thCondition2.Leave, NumericUpDownCCW5thCondition2.Leave,
+            NumericUpDownCCW6thCondition2.Leave, NumericUpDownCCW7thCondition2.Leave
+
+        If sender Is NumericUpDownCCW1stCondition Then
+            NumericUpDownCCW1stCondition_Update()
+            G_dGearRation_AngleBaseCCW.d1stAngle = UserMode.G_dGearRation * UserMode.G_AngleCCW.ui1stAngle
+        ElseIf sender Is NumericUpDownCCW2ndCondition Then
+            NumericUpDownCCW2ndCondition_Update()
+            G_dGearRation_AngleBaseCCW.d2ndAngle = UserMode.G_dGearRation * UserMode.G_AngleCCW.ui2ndAngle
+        ElseIf sender Is NumericUpDownCCW3rdCondition Then
+            NumericUpDownCCW3rdCondition_Update()
+            G_dGearRation_AngleBaseCCW.d3rdAngle = UserMode.G_dGearRation * UserMode.G_AngleCCW.ui3rdAngle
+        ElseIf sender Is NumericUpDownCCW4thCondition Then
+            NumericUpDownCCW4thCondition_Update()
+            G_dGearRation_AngleBaseCCW.d4thAngle = UserMode.G_dGearRation * UserMode.G_AngleCCW.ui4thAngle
+        ElseIf sender Is NumericUpDownCCW5thCondition Then
+            NumericUpDownCCW5thCondition_Update()
+            G_dGearRation_AngleBaseCCW.d5thAngle = UserMode.G_dGearRation * UserMode.G_AngleCCW.ui5thAngle
+        ElseIf sender Is NumericUpDownCCW6thCondition Then
+            NumericUpDownCCW6thCondition_Update()
+            G_dGearRation_AngleBaseCCW.d6thAngle = UserMode.G_dGearRation * UserMode.G_AngleCCW.ui6thAngle
+        ElseIf sender Is NumericUpDownCCW7thCondition Then
+            NumericUpDownCCW7thCondition_Update()
+            G_dGearRation_AngleBaseCCW.d7thAngle = UserMode.G_dGearRation * UserMode.G_AngleCCW.ui7thAngle
+        Else
+            Dim dCurrent As Double = Convert.ToDouble(CType(sender, NumericUpDown).Value)
+            If sender Is NumericUpDownCCW1stCondition2 Then UserMode.G_CurrentCCW.d1stCurrent = dCurrent
+            If sender Is NumericUpDownCCW2ndCondition2 Then UserMode.G_CurrentCCW.d2ndCurrent = dCurrent
+            If sender Is NumericUpDownCCW3rdCondition2 Then UserMode.G_CurrentCCW.d3rdCurrent = dCurrent
+            If sender Is NumericUpDownCCW4thCondition2 Then UserMode.G_CurrentCCW.d4thCurrent = dCurrent
+            If sender Is NumericUpDownCCW5thCondition2 Then UserMode.G_CurrentCCW.d5thCurrent = dCurrent
+            If sender Is NumericUpDownCCW6thCondition2 Then UserMode.G_CurrentCCW.d6thCurrent = dCurrent
+            If sender Is NumericUpDownCCW7thCondition2 Then UserMode.G_CurrentCCW.d7thCurrent = dCurrent
+        End If
+
+        ViewPaintCCW()
+    End Sub
     ''' <summary>
     ''' Same steps as the 1st speed handler, attached through Handles. The base is stored as 2nd
     ''' speed × gear ratio, rounded to 2 decimals.

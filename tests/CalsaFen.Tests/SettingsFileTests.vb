@@ -115,6 +115,30 @@ Public Class SettingsFileTests
     End Sub
 
     <Fact>
+    Public Sub SaveBeforeWriteKeepsTheEnteredCurrentsOfLaterAndReversePhases()
+        Dim f As RalsanexForm = Nothing
+        Dim s As SaveSetting = Nothing
+        Dim strName As String = "SettingsFileTests_current"
+        Dim texts = Dialogs.Run(Sub()
+                                    ToolStandIn.Reset()
+                                    f = MainForm()
+                                    f.ButtonRestrieve.PerformClick()
+                                    f.ComboBoxCW4thCondition.Text = f.LIST_ITEM_OVER_CURRENT
+                                    f.ComboBoxCCW3rdCondition.Text = f.LIST_ITEM_UNDER_CURRENT
+                                    f.NumericUpDownCW4thCondition2.Value = 12.5D
+                                    EditingTests.LeaveField(f.NumericUpDownCW4thCondition2)
+                                    f.NumericUpDownCCW3rdCondition2.Value = 7.5D
+                                    EditingTests.LeaveField(f.NumericUpDownCCW3rdCondition2)
+                                    s = Save(f, strName)
+                                End Sub)
+        Check()
+        Assert.Contains(Resources.MSG_ERR_OUTPUT_FILE_COMPLETE, texts)
+        ' In hundredths of an ampere.
+        Assert.Equal({"1250", "750"}, {s.GetKeyValue("CLOCKWISE", "4thCurrent", DataFile(f, strName)), s.GetKeyValue("COUNTERCLOCKWISE", "3rdCurrent", DataFile(f, strName))})
+        File.Delete(DataFile(f, strName))
+    End Sub
+
+    <Fact>
     Public Sub LoadBeforeAnyReadShowsTheFileAndWritesItToTheTool()
         Dim f As RalsanexForm = Nothing
         Dim strName As String = "SettingsFileTests_noread"

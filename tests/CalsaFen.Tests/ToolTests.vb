@@ -251,4 +251,35 @@ Public Class ToolTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EnteredConditionsOfLaterAndReversePhasesAreWrittenToTheTool()
+        Dim f = Retrieved()
+        Dim texts = Dialogs.Run(Sub()
+                                    RalsanexForm.G_bSecurityPass = True
+                                    f.ComboBoxCW3rdCondition.Text = f.LIST_ITEM_ANGLE
+                                    f.ComboBoxCCW2ndCondition.Text = f.LIST_ITEM_ANGLE
+                                    f.NumericUpDownCW3rdCondition.Value = 500D
+                                    EditingTests.LeaveField(f.NumericUpDownCW3rdCondition)
+                                    f.NumericUpDownCCW2ndCondition.Value = 600D
+                                    EditingTests.LeaveField(f.NumericUpDownCCW2ndCondition)
+                                    Press(f.ButtonWritesettings)
+                                    Press(f.ButtonRestrieve)
+                                End Sub)
+        Assert.Contains(Res.MSG_INFO_WRITE_COMPLETE, texts)
+        Assert.Equal({500D, 600D}, {f.NumericUpDownCW3rdCondition.Value, f.NumericUpDownCCW2ndCondition.Value})
+    End Sub
+
+    <Fact>
+    Public Sub EnteredLaterPhaseAngleFollowsAGearRatioChange()
+        ' gear ratio 1.00
+        Dim f = Retrieved()
+        Ui.Run(Sub()
+                   f.ComboBoxCCW3rdCondition.Text = f.LIST_ITEM_ANGLE
+                   f.NumericUpDownCCW3rdCondition.Value = 500D
+                   EditingTests.LeaveField(f.NumericUpDownCCW3rdCondition)
+                   f.NumericUpDownGearRationUser.Value = 2D
+                   Assert.Equal(250D, f.NumericUpDownCCW3rdCondition.Value)
+               End Sub)
+    End Sub
+
 End Class
