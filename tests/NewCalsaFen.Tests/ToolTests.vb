@@ -79,6 +79,7 @@ Public Class ToolTests
         ToolStandIn.Control("reset", "set 0060=6801 0100 0A00 0100 9600 FFFFFFFFFFFF")
         Dim f As RalsanexForm = Nothing
         Dim texts = Dialogs.Run(Sub()
+                                    RalsanexForm.G_bSecurityPass = True
                                     f = MainForm()
                                     Retrieve(f)
                                     f.CheckBoxPrePhaseFw.Checked = True
@@ -277,6 +278,7 @@ Public Class ToolTests
                                         Dim f = MainForm()
                                         Retrieve(f)
                                         ToolStandIn.Control("mode range")
+                                        RalsanexForm.G_bSecurityPass = True
                                         f.ButtonWritesettings.PerformClick()
                                         expected = NewCalsaFen.My.Resources.MSG_ERR_OUT_OF_RANGE
                                     End Sub)
